@@ -44,7 +44,7 @@ Public Class Downloads_Manager
     Private Sub CancelSelectedDownload()
         Dim dlit As DownloadItem = GetSelectedDownload()
         If (dlit IsNot Nothing) AndAlso dlit.IsActive Then
-            If MessageBox.Show(Me, String.Format("Are you sure you want to cancel downloading {0}?", dlit.FileName), "MelreRia", _
+            If System.Windows.Forms.MessageBox.Show(Me, String.Format("Are you sure you want to cancel downloading {0}?", dlit.FileName), "MelreRia", _
             MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ' IsActive is checked again because the download may finish while the modal
                 ' confirmation is open.

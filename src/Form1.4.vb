@@ -208,23 +208,23 @@ Partial Public Class Form1
 
         Try
             ' The list is cleared first so that a repeated load does not duplicate entries.
-            Block_List.ListBox4.Items.Clear()
+            BlockUrls.ListBox1.Items.Clear()
             Dim objReaderBL As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\LB_BGJUKYh7g9UN.lbrbl")
             Do While objReaderBL.Peek() > -1
-                Block_List.ListBox4.Items.Add(objReaderBL.ReadLine())
+                BlockUrls.ListBox1.Items.Add(objReaderBL.ReadLine())
             Loop
             objReaderBL.Close()
             Dim objReaderBL2 As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\LB_Y5E6CVYYDHWJjbjsa88bDS.lbrph")
-            Block_List.TextBoxX1.Text = objReaderBL2.ReadLine()
+            BlockUrls.TextBoxX1.Text = objReaderBL2.ReadLine()
             objReaderBL2.Close()
             Dim objReaderBL3 As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\LB_79tvb876R867rV8.lbrpw")
-            Block_List.TextBoxX2.Text = objReaderBL3.ReadLine()
+            BlockUrls.TextBoxX2.Text = objReaderBL3.ReadLine()
             objReaderBL3.Close()
             ' LockPanel is shown only when all three block-list files are read without an
             ' exception. Any failure hides it.
-            Block_List.LockPanel.Show()
+            BlockUrls.PasswordScreen.Show()
         Catch ex As Exception
-            Block_List.LockPanel.Hide()
+            BlockUrls.PasswordScreen.Hide()
         End Try
 
 

@@ -9,7 +9,6 @@ Imports Microsoft.WindowsAPICodePack.Shell
 Partial Public Class NewTab
     Inherits System.Windows.Forms.UserControl
 
-    Private Const DISABLE_SOUNDS As Integer = 21
 
     Public WithEvents Animator1 As AnimatorNS.Animator
     Public WithEvents WebControlMAINLB As Awesomium.Windows.Forms.WebControl
@@ -24,7 +23,7 @@ Partial Public Class NewTab
             If key = Keys.Enter Then
 
 
-                If Block_List.ListBox4.Items.Contains(TextBoxDropDown1.Text) Then
+                If BlockUrls.ListBox1.Items.Contains(TextBoxDropDown1.Text) Then
                     BlockedURLpanel.Show()
                     PictureBox1.Image = My.Resources.blocked_medium
                 ElseIf TextBoxDropDown1.Text.Contains("about:") Then

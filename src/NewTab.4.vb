@@ -18,7 +18,7 @@ Partial Public Class NewTab
 
 
             'CHECK TO SEE IF URL IS BLOCKED
-            If Block_List.ListBox4.Items.Contains(TextBoxDropDown1.Text) = True Then
+            If BlockUrls.ListBox1.Items.Contains(TextBoxDropDown1.Text) = True Then
                 BlockedURLpanel.Show()
                 PictureBox1.Image = My.Resources.blocked_medium
 

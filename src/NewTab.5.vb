@@ -8,7 +8,6 @@ Imports FastColoredTextBoxNS
 Imports System.Runtime.InteropServices
 Partial Public Class NewTab
 	Inherits System.Windows.Forms.UserControl
-	Implements IResourceInterceptor
 
 
 

@@ -79,7 +79,7 @@ Partial Public Class NewTab
         ' turned into a Uri and the rest of the handler is abandoned.
         qcexpand.Hide()
         Try
-            If Block_List.ListBox4.Items.Contains(WebControlMAINLB.Selection.Text) Then
+            If BlockUrls.ListBox1.Items.Contains(WebControlMAINLB.Selection.Text) Then
                 BlockedURLpanel.Show()
                 PictureBox1.Image = My.Resources.blocked_medium
             Else

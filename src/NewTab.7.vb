@@ -2,7 +2,6 @@ Imports System.IO
 Imports Awesomium.Core
 Partial Public Class NewTab
     Inherits System.Windows.Forms.UserControl
-    Implements IResourceInterceptor
 
     Private WithEvents WebControl1 As Awesomium.Windows.Forms.WebControl
 

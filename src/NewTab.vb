@@ -10,7 +10,6 @@ Imports Awesomium.Core
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class NewTab
     Inherits System.Windows.Forms.UserControl
-    Implements IResourceInterceptor
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
