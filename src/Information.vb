@@ -234,6 +234,16 @@ Public Class Information
         CType(MelreRia.TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate(ListBox2.SelectedItem)
     End Sub
 
+    ''' <summary>
+    ''' "Open in New Tab ..." on the image preview opens the selected image in a new tab, as a
+    ''' double click on its entry does.
+    ''' </summary>
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ListBox2.SelectedItem IsNot Nothing Then
+            ListBox2_DoubleClick(sender, e)
+        End If
+    End Sub
+
     Private Sub BackToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackToolStripMenuItem.Click
         ' Only an image that PictureBox2 has actually loaded can be saved. If nothing has loaded,
         ' the menu item does nothing.

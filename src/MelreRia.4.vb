@@ -29,11 +29,6 @@ Partial Public Class MelreRia
         Button1.Enabled = True
     End Sub
 
-    <System.Runtime.InteropServices.DllImport("user32", SetLastError:=True, CharSet:=System.Runtime.InteropServices.CharSet.Auto)> _
-    Private Shared Function SystemParametersInfo(ByVal uiAction As UInteger, ByVal uiParam As UInteger, ByRef pvParam As UInteger, ByVal fWinIni As UInteger) As Boolean
-
-    End Function
-
     Private Sub InformationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InformationToolStripMenuItem.Click
         Information.ShowDialog()
     End Sub

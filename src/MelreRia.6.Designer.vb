@@ -46,7 +46,7 @@ Partial Class MelreRia
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents AreonButton3 As AreonControls.AreonButton
-    Friend WithEvents WebBrowserEx1 As MelreRia.Priletix.Controls.WebBrowserEx
+    Friend WithEvents WebBrowserEx1 As Global.MelreRia.Priletix.Controls.WebBrowserEx
     Friend WithEvents FullScreenModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
 End Class

@@ -16,7 +16,7 @@ Partial Public Class MelreRia
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents TabControlPanel4 As DevComponents.DotNetBar.TabControlPanel
-    Friend WithEvents WebBrowserEx2 As MelreRia.Priletix.Controls.WebBrowserEx
+    Friend WithEvents WebBrowserEx2 As Global.MelreRia.Priletix.Controls.WebBrowserEx
     Friend WithEvents TabItem4 As DevComponents.DotNetBar.TabItem
 
     ''' <summary>

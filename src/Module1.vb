@@ -1,6 +1,6 @@
 Module Module1
     Sub Main()
-        Dim lpEntryInfo As MelreRia.Class1.INTERNET_CACHE_ENTRY_INFOA
+        Dim lpEntryInfo As Global.MelreRia.Class1.INTERNET_CACHE_ENTRY_INFOA
 
         Dim lpGroupId As Long = 0
 
@@ -10,19 +10,19 @@ Module Module1
         Dim lpCacheEntryInfoBuffer As IntPtr = IntPtr.Zero
         Dim hEnumHandle As IntPtr = IntPtr.Zero
         Dim bDone As Boolean = False
-        hEnumHandle = MelreRia.Class1.FindFirstUrlCacheGroup(0, 0, IntPtr.Zero, 0, lpGroupId, IntPtr.Zero)
+        hEnumHandle = Global.MelreRia.Class1.FindFirstUrlCacheGroup(0, 0, IntPtr.Zero, 0, lpGroupId, IntPtr.Zero)
 
         If Not hEnumHandle.Equals(IntPtr.Zero) And 259.Equals(Runtime.InteropServices.Marshal.GetLastWin32Error()) Then
 
         Else
             Do While True
-                bDone = MelreRia.Class1.DeleteUrlCacheGroup(lpGroupId, 2, System.IntPtr.Zero)
+                bDone = Global.MelreRia.Class1.DeleteUrlCacheGroup(lpGroupId, 2, System.IntPtr.Zero)
 
                 ' A failed delete that sets error 2 moves on to the next group, and the exit test
                 ' below reads that step's result.
                 If Not bDone And 2.Equals(Runtime.InteropServices.Marshal.GetLastWin32Error()) Then
                     ' Retrieve the group id of the next cache group
-                    bDone = MelreRia.Class1.FindNextUrlCacheGroup(hEnumHandle, lpGroupId, IntPtr.Zero)
+                    bDone = Global.MelreRia.Class1.FindNextUrlCacheGroup(hEnumHandle, lpGroupId, IntPtr.Zero)
                 End If
 
                 ' The loop ends only after a failure with last error 259 or 2; any other failure
@@ -33,7 +33,7 @@ Module Module1
             Loop
 
             'Enumerate the cache subkeys
-            hEnumHandle = MelreRia.Class1.FindFirstUrlCacheEntry(1, IntPtr.Zero, cbCacheEntryInfoSize)
+            hEnumHandle = Global.MelreRia.Class1.FindFirstUrlCacheEntry(1, IntPtr.Zero, cbCacheEntryInfoSize)
             'If the call to FindFirstUrlCacheEntry finds no items then exit
             If hEnumHandle.Equals(IntPtr.Zero) And 259.Equals(Runtime.InteropServices.Marshal.GetLastWin32Error()) Then
                 Exit Sub
@@ -43,21 +43,21 @@ Module Module1
             cbCacheEntryInfoBufferSize = cbCacheEntryInfoSize
             lpCacheEntryInfoBuffer = Runtime.InteropServices.Marshal.AllocHGlobal(cbCacheEntryInfoBufferSize)
 
-            hEnumHandle = MelreRia.Class1.FindFirstUrlCacheEntry(1, lpCacheEntryInfoBuffer, cbCacheEntryInfoSize)
+            hEnumHandle = Global.MelreRia.Class1.FindFirstUrlCacheEntry(1, lpCacheEntryInfoBuffer, cbCacheEntryInfoSize)
             Do While True
                 lpEntryInfo = CType(Runtime.InteropServices.Marshal.PtrToStructure(lpCacheEntryInfoBuffer, _
-                    GetType(MelreRia.Class1.INTERNET_CACHE_ENTRY_INFOA)), MelreRia.Class1.INTERNET_CACHE_ENTRY_INFOA)
+                    GetType(Global.MelreRia.Class1.INTERNET_CACHE_ENTRY_INFOA)), Global.MelreRia.Class1.INTERNET_CACHE_ENTRY_INFOA)
                 Dim succeded As Boolean
 
                 ' FindNextUrlCacheEntry overwrites this with the size it needed, so it is restored
                 ' on every pass.
                 cbCacheEntryInfoSize = cbCacheEntryInfoBufferSize 'Reuse the rather large buffer we allocated for the cache entry
-                succeded = MelreRia.Class1.DeleteUrlCacheEntry(lpEntryInfo.lpszSourceUrlName)
+                succeded = Global.MelreRia.Class1.DeleteUrlCacheEntry(lpEntryInfo.lpszSourceUrlName)
 
                 If Not succeded Then
                 End If
 
-                succeded = MelreRia.Class1.FindNextUrlCacheEntry(hEnumHandle, lpCacheEntryInfoBuffer, cbCacheEntryInfoSize)
+                succeded = Global.MelreRia.Class1.FindNextUrlCacheEntry(hEnumHandle, lpCacheEntryInfoBuffer, cbCacheEntryInfoSize)
 
                 If Not succeded And 259.Equals(Runtime.InteropServices.Marshal.GetLastWin32Error()) Then
                     Exit Do
@@ -70,7 +70,7 @@ Module Module1
                     cbCacheEntryInfoBufferSize = cbCacheEntryInfoSize
                     lpCacheEntryInfoBuffer = Runtime.InteropServices.Marshal.ReAllocHGlobal(lpCacheEntryInfoBuffer, New System.IntPtr(cbCacheEntryInfoBufferSize))
                     ' The entry read into the grown buffer is deleted at the top of the next pass.
-                    succeded = MelreRia.Class1.FindNextUrlCacheEntry(hEnumHandle, lpCacheEntryInfoBuffer, cbCacheEntryInfoSize)
+                    succeded = Global.MelreRia.Class1.FindNextUrlCacheEntry(hEnumHandle, lpCacheEntryInfoBuffer, cbCacheEntryInfoSize)
                 End If
             Loop
             ' The early Exit Sub returns before any allocation, so nothing else needs freeing.

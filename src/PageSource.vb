@@ -1,0 +1,3 @@
+Public Class PageSource
+
+End Class
