@@ -52,13 +52,13 @@ Partial Class Downloads_Manager
         Me.OK_Button = New DevComponents.DotNetBar.ButtonX()
         Me.Cancel_Button = New DevComponents.DotNetBar.ButtonX()
         Me.downloadsImageList = New System.Windows.Forms.ImageList(Me.components)
-        Me.DataGridViewStatusColumn1 = New MelreRia.ComponentModel.DataGridViewStatusColumn()
+        Me.DataGridViewStatusColumn1 = New Global.MelreRia.ComponentModel.DataGridViewStatusColumn()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
-        Me.dataGridViewCheckBoxColumn1 = New MelreRia.ComponentModel.DataGridViewStatusColumn()
+        Me.dataGridViewCheckBoxColumn1 = New Global.MelreRia.ComponentModel.DataGridViewStatusColumn()
         Me.dataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.dataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.dataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.dataGridViewTextBoxColumn2 = New MelreRia.ComponentModel.DataGridViewProgressBarColumn()
+        Me.dataGridViewTextBoxColumn2 = New Global.MelreRia.ComponentModel.DataGridViewProgressBarColumn()
         Me.dataGridViewCheckBoxColumn2 = New DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn()
         Me.Panel1.SuspendLayout()
         CType(Me.downloadCollectionDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -493,13 +493,13 @@ Partial Class Downloads_Manager
     Private dataGridViewCheckBoxColumn3 As System.Windows.Forms.DataGridViewCheckBoxColumn
     Private dataGridViewCheckBoxColumn4 As System.Windows.Forms.DataGridViewCheckBoxColumn
     Private WithEvents downloadCollectionDataGridView As System.Windows.Forms.DataGridView
-    Friend WithEvents DataGridViewStatusColumn1 As MelreRia.ComponentModel.DataGridViewStatusColumn
+    Friend WithEvents DataGridViewStatusColumn1 As Global.MelreRia.ComponentModel.DataGridViewStatusColumn
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Public WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents dataGridViewCheckBoxColumn1 As MelreRia.ComponentModel.DataGridViewStatusColumn
+    Friend WithEvents dataGridViewCheckBoxColumn1 As Global.MelreRia.ComponentModel.DataGridViewStatusColumn
     Friend WithEvents dataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents dataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents dataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents dataGridViewTextBoxColumn2 As MelreRia.ComponentModel.DataGridViewProgressBarColumn
+    Friend WithEvents dataGridViewTextBoxColumn2 As Global.MelreRia.ComponentModel.DataGridViewProgressBarColumn
     Friend WithEvents dataGridViewCheckBoxColumn2 As DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn
 End Class
