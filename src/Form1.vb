@@ -96,6 +96,16 @@ Partial Public Class Form1
     Public Shared Function DwmExtendFrameIntoClientArea(ByVal hWnd As IntPtr, ByRef pMarinset As MARGINS) As Integer
     End Function
 
+    ''' <summary>
+    ''' Field order must stay left, right, top, bottom to match the native DWM MARGINS layout.
+    ''' </summary>
+    Public Structure MARGINS
+        Public cxLeftWidth As Integer
+        Public cxRightWidth As Integer
+        Public cyTopHeight As Integer
+        Public cyBottomHeight As Integer
+    End Structure
+
 
     ''' <summary>
     ''' Without WithEvents, Handles clauses can't bind to this item, so its events need AddHandler.

@@ -2,7 +2,6 @@ Imports Awesomium.Core
 
 Partial Public Class NewTab
     Inherits System.Windows.Forms.UserControl
-    Implements Awesomium.Core.IResourceInterceptor
 
     ''' <summary>
     ''' Updates the address box and requests page info on every address change. Only these three
