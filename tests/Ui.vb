@@ -57,7 +57,7 @@ Module Ui
     Public Function Start(Optional startPage As String = Nothing) As Form1
         ResetSettings()
         WriteSetting("MelreRia3_Settings.lbrst", If(startPage, Page("Start Page")))
-        Dim main = My.MyProject.Forms.Form1
+        Dim main = Global.MelreRia.My.MyProject.Forms.Form1
         main.Show()
         WaitFor(Function() CurrentTab(main) IsNot Nothing AndAlso CurrentTab(main).WebControlMAINLB.IsDocumentReady)
         Return main
@@ -76,7 +76,7 @@ Module Ui
             If TypeOf f Is Form1 Then DirectCast(f, Form1).StartClosingLB = True
             f.Dispose()
         Next
-        My.MyProject.Forms.Form1 = Nothing
+        Global.MelreRia.My.MyProject.Forms.Form1 = Nothing
         Pump(0.1)
     End Sub
 
