@@ -166,7 +166,7 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         ' A click from a host, a menu or a shortcut.
-        Friend Overridable Sub PerformClick()
+        Public Overridable Sub PerformClick()
             RaiseEvent Click(Me, EventArgs.Empty)
         End Sub
 
@@ -302,7 +302,7 @@ Namespace DevComponents.DotNetBar
             End If
         End Sub
 
-        Friend Overrides Sub PerformClick()
+        Public Overrides Sub PerformClick()
             If AutoCheckOnClick Then Checked = Not Checked
             MyBase.PerformClick()
         End Sub
@@ -314,7 +314,7 @@ Namespace DevComponents.DotNetBar
 
         Public Property SelectedColor As Color
 
-        Friend Overrides Sub PerformClick()
+        Public Overrides Sub PerformClick()
             Using dialog As New ColorDialog With {.Color = SelectedColor}
                 If dialog.ShowDialog() = DialogResult.OK Then SelectedColor = dialog.Color
             End Using
