@@ -1,0 +1,3 @@
+Public Class CrashDialog
+
+End Class
