@@ -340,9 +340,9 @@ Partial Public Class NewTab
 
 
     ''' <summary>
-    ''' There is no Handles clause, so this runs only if it is attached to Load with AddHandler.
+    ''' Runs when the tab is first shown.
     ''' </summary>
-    Private Sub NewTab_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub NewTab_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         WebCore.AutoUpdatePeriod = 1
         WebControlMAINLB.SynchronousMessageTimeout = 10
         ' WebbrowserEDITOR must already be assigned when this runs. This method only configures it

@@ -350,6 +350,31 @@ Partial Public Class NewTab
 
     End Sub
 
+    Private Sub TextBoxDropDown1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxDropDown1.GotFocus
+        DropDownPanel.Show()
+    End Sub
+    Private Sub TextBoxDropDown1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxDropDown1.Click, TextBoxDropDown1.DoubleClick
+        TextBoxDropDown1.SelectAll()
+    End Sub
+
+    'toolbar
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+        WebControlMAINLB.GoBack()
+    End Sub
+    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
+        WebControlMAINLB.GoForward()
+    End Sub
+    Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
+        If WebControlMAINLB.IsLoading Then
+            WebControlMAINLB.Stop()
+        Else
+            WebControlMAINLB.Reload(False)
+        End If
+    End Sub
+    Private Sub ButtonX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX4.Click
+        WebControlMAINLB.Source = New Uri(Form1.StartUpURL.Text)
+    End Sub
+
     'context menu
     Private Sub ButtonItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem28.Click
         ' With no picture captured there is nothing to save, so no dialog is shown.

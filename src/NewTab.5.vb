@@ -12,7 +12,7 @@ Partial Public Class NewTab
 
 
 
-	Private Sub GeckoWebbrowser1_LoadingFrame(sender As Object, e As Awesomium.Core.LoadingFrameEventArgs)
+	Private Sub GeckoWebbrowser1_LoadingFrame(sender As Object, e As Awesomium.Core.LoadingFrameEventArgs) Handles WebControlMAINLB.LoadingFrame
 		Form1.SuperTabControl1.SelectedTab.EnableImageAnimation = True
 		Form1.SuperTabControl1.SelectedTab.Image = My.Resources.transparent_loading
 		' The editor view is sent to the same address on every frame load, keeping the developer
@@ -33,7 +33,7 @@ Partial Public Class NewTab
 	End Sub
 
 
-	Private Sub GeckoWebbrowser1_LoadingFrameComplete(sender As Object, e As Awesomium.Core.FrameEventArgs)
+	Private Sub GeckoWebbrowser1_LoadingFrameComplete(sender As Object, e As Awesomium.Core.FrameEventArgs) Handles WebControlMAINLB.LoadingFrameComplete
 
 		ButtonItem4.Enabled = True
 		ButtonItem22.Enabled = True
@@ -107,11 +107,11 @@ Partial Public Class NewTab
 	End Sub
 
 
-	Private Sub WebControlMAINLB_LoadingFrameFailed(sender As Object, e As Awesomium.Core.LoadingFrameFailedEventArgs)
+	Private Sub WebControlMAINLB_LoadingFrameFailed(sender As Object, e As Awesomium.Core.LoadingFrameFailedEventArgs) Handles WebControlMAINLB.LoadingFrameFailed
 		Form1.SuperTabControl1.SelectedTab.Image = New Bitmap(My.Resources.Error_Logo, New Size(15, 15))
 	End Sub
 
-	Private Sub GeckoWebbrowser1_LoginRequest(sender As Object, e As Awesomium.Core.LoginRequestEventArgs)
+	Private Sub GeckoWebbrowser1_LoginRequest(sender As Object, e As Awesomium.Core.LoginRequestEventArgs) Handles WebControlMAINLB.LoginRequest
 		' A cancelled request hides the badge instead of showing it.
 		If e.Cancel Then
 			Animator1.Hide(LoginBadge)
@@ -122,24 +122,24 @@ Partial Public Class NewTab
 	End Sub
 
 
-	Private Sub GeckoWebbrowser1_PrintComplete(sender As Object, e As Awesomium.Core.PrintCompleteEventArgs)
+	Private Sub GeckoWebbrowser1_PrintComplete(sender As Object, e As Awesomium.Core.PrintCompleteEventArgs) Handles WebControlMAINLB.PrintComplete
 		PrintNotificationPic.Image = My.Resources.Print_Notification
 		Animator1.Show(PrintNotificationPic)
 		My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Beep)
 	End Sub
 
-	Private Sub GeckoWebbrowser1_PrintFailed(sender As Object, e As Awesomium.Core.PrintOperationEventArgs)
+	Private Sub GeckoWebbrowser1_PrintFailed(sender As Object, e As Awesomium.Core.PrintOperationEventArgs) Handles WebControlMAINLB.PrintFailed
 		PrintNotificationPic.Image = My.Resources.Print_Fail_Notification
 		Animator1.Show(PrintNotificationPic)
 	End Sub
 
 
-	Private Sub GeckoWebbrowser1_Printing(sender As Object, e As Awesomium.Core.PrintOperationEventArgs)
+	Private Sub GeckoWebbrowser1_Printing(sender As Object, e As Awesomium.Core.PrintOperationEventArgs) Handles WebControlMAINLB.Printing
 		PrintNotificationPic.Image = My.Resources.Print_Success_Notification
 		Animator1.Show(PrintNotificationPic)
 	End Sub
 
-	Private Sub GeckoWebbrowser1_SelectionChanged(sender As Object, e As Awesomium.Core.WebSelectionEventArgs)
+	Private Sub GeckoWebbrowser1_SelectionChanged(sender As Object, e As Awesomium.Core.WebSelectionEventArgs) Handles WebControlMAINLB.SelectionChanged
 		If Form1.QuickCutsEnabled = True Then
 			' An empty selection hides the quick-cut controls, including qcexpand, which is not
 			' shown again when text is selected.
@@ -157,11 +157,11 @@ Partial Public Class NewTab
 			End If
 		End If
 	End Sub
-	Private Sub GeckoWebbrowser1_SelectLocalFiles(sender As Object, e As Awesomium.Core.FileDialogEventArgs)
+	Private Sub GeckoWebbrowser1_SelectLocalFiles(sender As Object, e As Awesomium.Core.FileDialogEventArgs) Handles WebControlMAINLB.SelectLocalFiles
 		Animator1.Show(FileSelectBadge)
 	End Sub
 
-	Private Sub WEBBROWSER_ShowContextMenu(sender As Object, e As Awesomium.Core.ContextMenuEventArgs)
+	Private Sub WEBBROWSER_ShowContextMenu(sender As Object, e As Awesomium.Core.ContextMenuEventArgs) Handles WebControlMAINLB.ShowContextMenu
 		' Prevent the view from displaying its default context menu
 		e.Handled = True
 		' Images and files both store their source in ImageSaveURL. For other media types
@@ -212,14 +212,14 @@ Partial Public Class NewTab
 	''' <summary>
 	''' Pages that open a new view are routed to a new tab through Form1.
 	''' </summary>
-	Private Sub GeckoWebbrowser1_ShowCreatedWebView(sender As Object, e As Awesomium.Core.ShowCreatedWebViewEventArgs)
+	Private Sub GeckoWebbrowser1_ShowCreatedWebView(sender As Object, e As Awesomium.Core.ShowCreatedWebViewEventArgs) Handles WebControlMAINLB.ShowCreatedWebView
 		Form1.NewLinkTab = e.TargetURL.ToString
 		Form1.NewLinkTabClick()
 	End Sub
 
 
 
-	Private Sub GeckoWebbrowser1_ShowPageInfo(sender As Object, e As Awesomium.Core.PageInfoEventArgs)
+	Private Sub GeckoWebbrowser1_ShowPageInfo(sender As Object, e As Awesomium.Core.PageInfoEventArgs) Handles WebControlMAINLB.ShowPageInfo
 
 		' Branch order matters. This branch also needs the path, so other pages on these hosts
 		' fall through to the later checks. "isearch." is not a subdomain of "search." because the
@@ -345,7 +345,7 @@ Partial Public Class NewTab
 	End Sub
 
 
-	Private Sub GeckoWebbrowser1_TargetURLChanged(sender As Object, e As Awesomium.Core.UrlEventArgs)
+	Private Sub GeckoWebbrowser1_TargetURLChanged(sender As Object, e As Awesomium.Core.UrlEventArgs) Handles WebControlMAINLB.TargetURLChanged
 
 		' On a certificate error the page content is replaced with the CertificateError resource
 		' HTML.
@@ -394,6 +394,26 @@ Partial Public Class NewTab
 		End If
 	End Sub
 
+
+	Private Sub ButtonItem3_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem3.Click
+		If Form1.SettingsTab.Visible = False Then
+			Dim int As Integer = Form1.Button2.Location.X + 190
+			Form1.Button2.Location = New System.Drawing.Point(int, Form1.Button2.Location.Y)
+			Dim int2 As Integer = Form1.PictureBox12.Size.Width - 190
+			Form1.PictureBox12.Size = New System.Drawing.Size(int2, Form1.PictureBox12.Size.Height)
+			Dim int3 As Integer
+			int3 = Form1.PictureBox12.Location.X + 190
+			Form1.PictureBox12.Location = New System.Drawing.Point(int3, Form1.PictureBox12.Location.Y)
+			Form1.SettingsTab.Visible = True
+			Form1.Animator1.Show(Form1.PictureBox1)
+			Form1.TabControl1.SelectedTab = Form1.SettingsTabItem
+			Form1.SuperTabControl1.SelectedTab = Form1.SettingsTab
+		Else
+			Form1.Animator1.Show(Form1.PictureBox1)
+			Form1.TabControl1.SelectedTab = Form1.SettingsTabItem
+			Form1.SuperTabControl1.SelectedTab = Form1.SettingsTab
+		End If
+	End Sub
 
 	Private Sub ButtonItem7_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem7.Click
 		If Form1.SettingsTab.Visible = False Then
@@ -479,7 +499,7 @@ Partial Public Class NewTab
 	''' <summary>
 	''' Each title change is recorded in both this tab's history and the main form's history.
 	''' </summary>
-	Private Sub GeckoWebbrowser1_TitleChanged(sender As Object, e As Awesomium.Core.TitleChangedEventArgs)
+	Private Sub GeckoWebbrowser1_TitleChanged(sender As Object, e As Awesomium.Core.TitleChangedEventArgs) Handles WebControlMAINLB.TitleChanged
 		HistoryClick()
 		Form1.HistoryClick()
 	End Sub

@@ -83,18 +83,17 @@ Partial Public Class NewTab
                 BlockedURLpanel.Show()
                 PictureBox1.Image = My.Resources.blocked_medium
             Else
-                ' These three checks read the address box, not the selection. Contains matches
-                ' anywhere in the text, not only at the start. When one matches, the box text is
-                ' loaded, the selection is ignored and the search-engine branches below are never
-                ' reached.
-                If TextBoxDropDown1.Text.Contains("about:") Then
-                    WebControlMAINLB.Source = New Uri(TextBoxDropDown1.Text)
+                ' Contains matches anywhere in the text, not only at the start. When one matches,
+                ' the selection is loaded as an address and the search-engine branches below are
+                ' never reached.
+                If WebControlMAINLB.Selection.Text.Contains("about:") Then
+                    WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                 Else
-                    If TextBoxDropDown1.Text.Contains("file:///") Then
-                        WebControlMAINLB.Source = New Uri(TextBoxDropDown1.Text)
+                    If WebControlMAINLB.Selection.Text.Contains("file:///") Then
+                        WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                     Else
-                        If TextBoxDropDown1.Text.Contains("javascript:") Then
-                            WebControlMAINLB.Source = New Uri(TextBoxDropDown1.Text)
+                        If WebControlMAINLB.Selection.Text.Contains("javascript:") Then
+                            WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                         Else
                             ' The engine is picked by an exact, case-sensitive comparison with the
                             ' selector's text. Text that matches none of the named engines falls

@@ -54,7 +54,7 @@ Partial Public Class NewTab
         End If
     End Sub
 
-    Private Sub ButtonItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem15.Click
         If Form1.SettingsTab.Visible = False Then
             ' On the first opening, Button2 and PictureBox12 move 190 right and PictureBox12
             ' shrinks by 190, so its right edge stays put. For example, X 100 and width 500 become
@@ -82,34 +82,34 @@ Partial Public Class NewTab
     End Sub
 
    
-    Private Sub GeckoWebbrowser1_WindowClose(ByVal sender As Object, ByVal e As Awesomium.Core.WindowCloseEventArgs)
+    Private Sub GeckoWebbrowser1_WindowClose(ByVal sender As Object, ByVal e As Awesomium.Core.WindowCloseEventArgs) Handles WebControlMAINLB.WindowClose
         ' This closes whichever tab is selected in Form1 at that moment.
         Form1.SuperTabControl1.SelectedTab.Close()
     End Sub
 
-    Private Sub ZoomTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ZoomTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomTimer.Tick
         ' The zoom value is shown raw, with no unit.
         LabelZoom.Text = WebControlMAINLB.Zoom.ToString
     End Sub
 
-    Private Sub ButtonItem20_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem20.Click
         ActiveDownloadsPanel.Hide()
     End Sub
 
-    Private Sub ButtonItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem34.Click
         Downloader.Show()
     End Sub
 
-    Private Sub ButtonItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem35.Click
         Downloads_Manager.Show()
     End Sub
 
     
-    Private Sub PanelEx7_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PanelEx7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelEx7.Click
         Animator1.Hide(TrustedBrowserPage)
     End Sub
 
-    Private Sub QCpanel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub QCpanel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles QCpanel.Click
         If qcexpand.Visible = False Then
             Animator2.Show(qcexpand)
             QCpanel.BackgroundImage = My.Resources.qc_NW_open1
@@ -121,7 +121,7 @@ Partial Public Class NewTab
         WebControlMAINLB.Focus()
     End Sub
 
-    Private Sub FastColoredTextBox1_TextAreaKeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FastColoredTextBox1_TextAreaKeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles FastColoredTextBox1.KeyPress
         If Me.CanEditHTML = True Then
             Try
                 WebControlMAINLB.Stop()
@@ -137,11 +137,11 @@ Partial Public Class NewTab
     End Sub
 
 
-    Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         FastColoredTextBox1.ShowFindDialog()
     End Sub
 
-    Private Sub WebControlContextMenu1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub WebControlContextMenu1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles WebControlContextMenu1.ItemClicked
 
         If e.ClickedItem.Name = "ToolPageSource" Then
             ' The editor loads the page from its URL again rather than copying the shown page.
@@ -186,7 +186,7 @@ Partial Public Class NewTab
         End If
     End Sub
 
-    Private Sub ToolStripSaveImage_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripSaveImage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripSaveImage.Click
 
         ' The name is the text after the last slash, with any query string kept. A URL ending in a
         ' slash gives an empty name.
@@ -206,7 +206,7 @@ Partial Public Class NewTab
         System.Diagnostics.Process.Start(e.ClickedItem.ToolTipText)
     End Sub
 
-    Private Sub ButtonX7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonX7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX7.Click
         Downloads_Manager.Show()
     End Sub
 
@@ -215,53 +215,53 @@ Partial Public Class NewTab
         ActiveDownloadsPanel.Show()
     End Sub
 
-    Private Sub OpenImageInNewTabToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenImageInNewTabToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenImageInNewTabToolStripMenuItem.Click
         Form1.NewLinkTab = ImageSaveURL
         Form1.NewLinkTabClick()
     End Sub
 
-    Private Sub ButtonItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem38.Click
         DesignModeFRM.Show()
     End Sub
 
 
-    Private Sub ButtonX8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonX8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonX8.Click
         AppCol.Show()
     End Sub
 
-    Private Sub ButtonItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem39.Click
         AppCol.Show()
     End Sub
 
-    Private Sub ButtonItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem36.Click
         DesignModeFRM.Show()
     End Sub
 
-    Private Sub ButtonItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem40.Click
         SuperTabControl1.SelectedTab = SuperTabItem5
         ExpandableSplitter1.Show()
         DeveloperTools.Show()
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         ' True makes the reload ignore the cache.
         WebControl1.Reload(True)
     End Sub
 
-    Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Form1.NewLinkTab = WebControl1.Source.ToString
         Form1.NewLinkTabClick()
     End Sub
 
-    Private Sub ButtonX13_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonX13_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX13.Click
         WebControl1.GoBack()
     End Sub
 
-    Private Sub ButtonX12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonX12_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX12.Click
         WebControl1.GoForward()
     End Sub
 
-    Private Sub ButtonItem41_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem41_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem41.Click
         If Form1.SettingsTab.Visible = False Then
             Dim point As Integer = Form1.Button2.Location.X + 190
             Form1.Button2.Location = New Point(point, Form1.Button2.Location.Y)
