@@ -379,6 +379,25 @@ Namespace Awesomium.Windows.Forms
             CheckSelection()
         End Sub
 
+        ' A drop on the page is the control's own drop (DragDrop), when AllowDrop is on.
+        Public Overrides Property AllowDrop As Boolean
+            Get
+                Return MyBase.AllowDrop
+            End Get
+            Set(value As Boolean)
+                MyBase.AllowDrop = value
+                If View IsNot Nothing Then View.AllowDrop = value
+            End Set
+        End Property
+
+        Private Sub View_DragOver(sender As Object, e As DragEventArgs) Handles View.DragEnter, View.DragOver
+            e.Effect = e.AllowedEffect And (DragDropEffects.Copy Or DragDropEffects.Link)
+        End Sub
+
+        Private Sub View_DragDrop(sender As Object, e As DragEventArgs) Handles View.DragDrop
+            OnDragDrop(e)
+        End Sub
+
         ' The text box without its own context menu: a right click raises ShowContextMenu.
         Private Class PageBox
             Inherits TextBox
