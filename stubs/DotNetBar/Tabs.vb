@@ -345,7 +345,7 @@ Namespace DevComponents.DotNetBar
 
     Public Class TabControl
         Inherits Control
-        Implements IStripHost
+        Implements IStripHost, System.ComponentModel.ISupportInitialize
 
         Friend ReadOnly Strip As TabStripView
         Private SelectedValue As TabItem
@@ -377,6 +377,12 @@ Namespace DevComponents.DotNetBar
             SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             Strip = New TabStripView(Me) With {.Dock = DockStyle.Top}
             Controls.Add(Strip)
+        End Sub
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
 
         Public Property SelectedTab As TabItem
