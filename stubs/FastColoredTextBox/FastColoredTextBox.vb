@@ -1,8 +1,8 @@
 ' Stand-in for FastColoredTextBoxNS (the FastColoredTextBox editor component, not available here):
 ' a multi-line TextBox doing the editing work the project calls for: undo/redo, cut/copy/paste,
 ' insert, find/replace/go-to dialogs, read-only ranges, indent, bookmarks by line, macros of typed
-' keys and the text HTML-escaped. It draws no colours: CurrentLineColor, BookmarkColor and the
-' other look properties are kept as given, and folding hides no lines (every line stays shown).
+' keys, folding tag blocks and the text HTML-escaped. It draws no syntax colours: of the look
+' properties only CurrentLineColor shows (over the caret's line); the others are kept as given.
 Imports System.ComponentModel
 
 Namespace FastColoredTextBoxNS
@@ -24,6 +24,8 @@ Namespace FastColoredTextBoxNS
         Private Replaying As Boolean
         Private Reverting As Boolean
         Private FindDialog As FindDialogForm
+        Private LineColor As Color = Color.White
+        Private ReadOnly Folds As New List(Of KeyValuePair(Of String, String))
         Private ReplaceDialog As ReplaceDialogForm
 
         Public Sub New()
@@ -44,7 +46,6 @@ Namespace FastColoredTextBoxNS
         Public Property CharHeight As Integer
         Public Property CharWidth As Integer
         Public Property CommentPrefix As String
-        Public Property CurrentLineColor As Color = Color.Transparent
         Public Property DelayedEventsInterval As Integer
         Public Property DelayedTextChangedInterval As Integer
         Public Property DisabledColor As Color
@@ -63,15 +64,32 @@ Namespace FastColoredTextBoxNS
         Public Property TextAreaBorderColor As Color
         Public Property Zoom As Integer = 100
 
+        ' White, as the box, shows no highlight.
+        Public Property CurrentLineColor As Color
+            Get
+                Return LineColor
+            End Get
+            Set(value As Color)
+                LineColor = value
+                Invalidate()
+            End Set
+        End Property
+
         Public ReadOnly Property Bookmarks As Bookmarks
         Public ReadOnly Property MacrosManager As MacrosManager
 
-        ' Text given by code is a new document: the read-only ranges of the old one are dropped.
+        ' Text given by code is a new document: the read-only ranges and folds of the old one are
+        ' dropped. Read, the text has its folded blocks back in place.
         Public Overrides Property Text As String
             Get
-                Return MyBase.Text
+                Dim t As String = MyBase.Text
+                For i As Integer = Folds.Count - 1 To 0 Step -1
+                    t = t.Replace(Folds(i).Key, Folds(i).Value)
+                Next
+                Return t
             End Get
             Set(value As String)
+                Folds.Clear()
                 SettingText = True
                 MyBase.Text = value
                 SettingText = False
@@ -146,8 +164,32 @@ Namespace FastColoredTextBoxNS
             End Using
         End Sub
 
-        ' Folding needs lines drawn apart from the text; a plain text box shows them all.
+        ' The lines of the tag block that opens on iLine, down to the line that closes it, leave the
+        ' box for a marker at the end of iLine; a double-click on the marker's line puts them back.
         Public Sub CollapseFoldingBlock(iLine As Integer)
+            If iLine < 0 OrElse iLine >= LinesCount Then Return
+            Dim line As String = LineText(iLine)
+            If Folds.Any(Function(f) line.Contains(f.Key)) Then Return
+            Dim depth As Integer = OpenedTags(line)
+            Dim last As Integer = iLine
+            While depth > 0 AndAlso last < LinesCount - 1
+                last += 1
+                depth += OpenedTags(LineText(last))
+            End While
+            If last = iLine OrElse depth > 0 Then Return
+            Dim start As Integer = LineStart(iLine) + line.Length
+            Dim finish As Integer = LineStart(last) + LineText(last).Length
+            Dim marker As String = " [+" & (last - iLine) & " lines #" & (Folds.Count + 1) & "]"
+            Folds.Add(New KeyValuePair(Of String, String)(marker, ShownText.Substring(start, finish - start)))
+            ReplaceRange(start, finish - start, marker)
+        End Sub
+
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            MyBase.OnDoubleClick(e)
+            Dim iLine As Integer = LineOf(SelectionStart)
+            Dim line As String = LineText(iLine)
+            Dim fold = Folds.LastOrDefault(Function(f) line.Contains(f.Key))
+            If fold.Key IsNot Nothing Then ReplaceRange(LineStart(iLine) + line.IndexOf(fold.Key), fold.Key.Length, fold.Value)
         End Sub
 
         Public Sub IncreaseIndent()
@@ -282,6 +324,32 @@ Namespace FastColoredTextBoxNS
             Return ReadOnlySpans.Any(Function(r) r.Overlaps(start, length))
         End Function
 
+        ' The caret's line is painted over in CurrentLineColor after the box paints itself.
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            MyBase.WndProc(m)
+            If m.Msg <> &HF OrElse LineColor.A = 0 Then Return
+            Dim y As Integer = GetPositionFromCharIndex(LineStart(LineOf(SelectionStart))).Y
+            Using g As Graphics = CreateGraphics(), b As New SolidBrush(Color.FromArgb(80, LineColor))
+                g.FillRectangle(b, 0, y, ClientSize.Width, Font.Height)
+            End Using
+        End Sub
+
+        Protected Overrides Sub OnKeyUp(e As KeyEventArgs)
+            MyBase.OnKeyUp(e)
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            Invalidate()
+        End Sub
+
+        Friend ReadOnly Property ShownText As String
+            Get
+                Return MyBase.Text
+            End Get
+        End Property
+
         Friend Sub ReplaceRange(start As Integer, length As Integer, value As String)
             SelectionStart = start
             SelectionLength = length
@@ -292,16 +360,16 @@ Namespace FastColoredTextBoxNS
 
         Friend ReadOnly Property LinesCount As Integer
             Get
-                Return CountLines(Text, Text.Length) + 1
+                Return CountLines(ShownText, ShownText.Length) + 1
             End Get
         End Property
 
         Friend Function LineOf(index As Integer) As Integer
-            Return CountLines(Text, index)
+            Return CountLines(ShownText, index)
         End Function
 
         Friend Function LineStart(iLine As Integer) As Integer
-            Dim t As String = Text
+            Dim t As String = ShownText
             Dim pos As Integer = 0
             For i As Integer = 1 To Math.Min(iLine, LinesCount - 1)
                 pos = t.IndexOf(vbLf, pos) + 1
@@ -310,7 +378,7 @@ Namespace FastColoredTextBoxNS
         End Function
 
         Friend Function LineText(iLine As Integer) As String
-            Dim t As String = Text
+            Dim t As String = ShownText
             Dim start As Integer = LineStart(iLine)
             Dim finish As Integer = t.IndexOf(vbLf, start)
             If finish < 0 Then finish = t.Length
@@ -322,14 +390,15 @@ Namespace FastColoredTextBoxNS
             SelectionStart = LineStart(Math.Max(0, Math.Min(iLine, LinesCount - 1)))
             SelectionLength = 0
             ScrollToCaret()
+            Invalidate()
         End Sub
 
         Friend Function FindNext(pattern As String, matchCase As Boolean) As Boolean
             If pattern = "" Then Return False
             Dim kind As StringComparison = If(matchCase, StringComparison.Ordinal, StringComparison.OrdinalIgnoreCase)
             Dim from As Integer = SelectionStart + SelectionLength
-            Dim found As Integer = If(from <= Text.Length, Text.IndexOf(pattern, from, kind), -1)
-            If found < 0 Then found = Text.IndexOf(pattern, 0, kind)
+            Dim found As Integer = If(from <= ShownText.Length, ShownText.IndexOf(pattern, from, kind), -1)
+            If found < 0 Then found = ShownText.IndexOf(pattern, 0, kind)
             If found < 0 Then Return False
             SelectionStart = found
             SelectionLength = pattern.Length
@@ -341,17 +410,17 @@ Namespace FastColoredTextBoxNS
             If pattern = "" Then Return 0
             Dim kind As StringComparison = If(matchCase, StringComparison.Ordinal, StringComparison.OrdinalIgnoreCase)
             Dim count As Integer = 0
-            Dim found As Integer = Text.IndexOf(pattern, 0, kind)
+            Dim found As Integer = ShownText.IndexOf(pattern, 0, kind)
             While found >= 0
-                Dim before As String = Text
+                Dim before As String = ShownText
                 ReplaceRange(found, pattern.Length, replacement)
-                If Text = before Then
+                If ShownText = before Then
                     found += pattern.Length
                 Else
                     count += 1
                     found += replacement.Length
                 End If
-                found = If(found <= Text.Length, Text.IndexOf(pattern, found, kind), -1)
+                found = If(found <= ShownText.Length, ShownText.IndexOf(pattern, found, kind), -1)
             End While
             Return count
         End Function
@@ -381,7 +450,7 @@ Namespace FastColoredTextBoxNS
         ' Joins changed lines with the line breaks the text had between them.
         Private Function RejoinLines(start As Integer, finish As Integer, lines As List(Of String)) As String
             Dim breaks As New List(Of String)
-            Dim t As String = Text
+            Dim t As String = ShownText
             Dim pos As Integer = t.IndexOf(vbLf, start)
             While pos >= 0 AndAlso pos < finish
                 breaks.Add(If(pos > 0 AndAlso t(pos - 1) = vbCr, vbCrLf, vbLf))
@@ -592,7 +661,7 @@ Namespace FastColoredTextBoxNS
         End Sub
 
         Private Sub Replay(key As Keys)
-            Dim t As String = Owner.Text
+            Dim t As String = Owner.ShownText
             Dim caret As Integer = Owner.SelectionStart
             Dim line As Integer = Owner.LineOf(caret)
             Dim lineStart As Integer = Owner.LineStart(line)
