@@ -350,10 +350,32 @@ Namespace DevComponents.DotNetBar
     Public Class ItemContainer
         Inherits BaseItem
 
-        Public Property LayoutOrientation As eOrientation
-        Public Property MultiLine As Boolean
+        Private OrientationValue As eOrientation
+        Private MultiLineValue As Boolean
+
         Public Property ResizeItemsToFit As Boolean = True
         Public ReadOnly Property BackgroundStyle As New ElementStyle
+
+        ' Designers set these after the container is in its host: the view follows them.
+        Public Property LayoutOrientation As eOrientation
+            Get
+                Return OrientationValue
+            End Get
+            Set(value As eOrientation)
+                OrientationValue = value
+                Changed()
+            End Set
+        End Property
+
+        Public Property MultiLine As Boolean
+            Get
+                Return MultiLineValue
+            End Get
+            Set(value As Boolean)
+                MultiLineValue = value
+                Changed()
+            End Set
+        End Property
 
         Protected Friend Overrides Function CreateView() As Control
             Return New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Margin = New Padding(0)}
