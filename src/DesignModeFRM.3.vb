@@ -339,7 +339,7 @@ Partial Public Class DesignModeFRM
 
         ' Width comes from TextBoxX11 and height from TextBoxX1. The same colour fills both color
         ' and background-color.
-        FastColoredTextBox1.InsertText("<hr noshade=" + Chr(34) + "noshade" + Chr(34) + " style=" + Chr(34) + "color:" & convert & ";" + Chr(34) + "background-color:" + Chr(34) & convert & Chr(34) + ";" + "width:" + TextBoxX11.Text + "px;height:" + TextBoxX1.Text + "px" + Chr(34) + ">")
+        FastColoredTextBox1.InsertText("<hr noshade=" + Chr(34) + "noshade" + Chr(34) + " style=" + Chr(34) + "color:#" & convert & ";" + "background-color:#" & convert & ";" + "width:" + TextBoxX11.Text + "px;height:" + TextBoxX1.Text + "px" + Chr(34) + ">")
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
