@@ -730,6 +730,7 @@ Namespace DevComponents.DotNetBar
         Private SelectedFontValue As Font
         Private FixedSizeValue As Size
         Private CloseOnTabsValue As Boolean
+        Private ReadOnly OpenedTabs As New HashSet(Of SuperTabItem)
 
         Public Event SelectedTabChanged(sender As Object, e As SuperTabStripSelectedTabChangedEventArgs)
         Public Event TabItemOpen(sender As Object, e As SuperTabStripTabItemOpenEventArgs)
@@ -820,7 +821,7 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        ' Makes a tab with its panel at the end, selects it and raises TabItemOpen.
+        ' Makes a tab with its panel at the end (adding it raises TabItemOpen) and selects it.
         Public Function CreateTab(text As String) As SuperTabItem
             Dim panel As New SuperTabControlPanel With {.Dock = DockStyle.Fill}
             Dim tab As New SuperTabItem With {.Text = text}
@@ -828,7 +829,6 @@ Namespace DevComponents.DotNetBar
             Controls.Add(panel)
             Tabs.Add(tab)
             SelectedTab = tab
-            RaiseEvent TabItemOpen(Me, New SuperTabStripTabItemOpenEventArgs(tab))
             Return tab
         End Function
 
@@ -849,6 +849,7 @@ Namespace DevComponents.DotNetBar
             If e.Cancel Then Return
             If tab Is SelectedValue Then SelectedTab = TabControl.Neighbour(Tabs.OfType(Of SuperTabItem)(), tab)
             Tabs.Remove(tab)
+            OpenedTabs.Remove(tab)
             If tab.AttachedControl IsNot Nothing Then
                 Controls.Remove(tab.AttachedControl)
                 tab.AttachedControl.Dispose()
@@ -860,6 +861,11 @@ Namespace DevComponents.DotNetBar
                 SelectedValue = TryCast(Tabs(PendingIndex), SuperTabItem)
             End If
             ShowSelectedPanel()
+            ' Each tab added to Tabs (by a designer or by CreateTab) raises TabItemOpen once.
+            For Each added As SuperTabItem In Tabs.OfType(Of SuperTabItem)().Where(Function(t) Not OpenedTabs.Contains(t)).ToList()
+                OpenedTabs.Add(added)
+                RaiseEvent TabItemOpen(Me, New SuperTabStripTabItemOpenEventArgs(added))
+            Next
         End Sub
 
         Private Sub ShowSelectedPanel()
