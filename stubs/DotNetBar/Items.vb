@@ -322,8 +322,10 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
+    ' In a SuperTabControl's Tabs, a label is shown in the tab strip like a tab.
     Public Class LabelItem
         Inherits BaseItem
+        Implements IStripTab
 
         Public Property BackColor As Color = Color.Empty
         Public Property ForeColor As Color = Color.Empty
@@ -344,6 +346,29 @@ Namespace DevComponents.DotNetBar
                 view.Size = New Size(If(Width > 0, Width, view.PreferredSize.Width), If(Height > 0, Height, view.PreferredSize.Height))
             End If
         End Sub
+
+        Protected Overrides Sub Changed()
+            MyBase.Changed()
+            If TypeOf Parent Is SuperTabControl Then DirectCast(Parent, SuperTabControl).TabsChanged()
+        End Sub
+
+        Private ReadOnly Property StripText As String Implements IStripTab.StripText
+            Get
+                Return Text
+            End Get
+        End Property
+
+        Private ReadOnly Property StripImage As Image Implements IStripTab.StripImage
+            Get
+                Return Nothing
+            End Get
+        End Property
+
+        Private ReadOnly Property StripVisible As Boolean Implements IStripTab.StripVisible
+            Get
+                Return Visible
+            End Get
+        End Property
     End Class
 
     ' A row or column of items.

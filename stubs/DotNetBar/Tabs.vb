@@ -894,16 +894,17 @@ Namespace DevComponents.DotNetBar
             End Get
         End Property
 
+        ' A label in the strip (LabelItem) is shown but not selected or closed.
         Private Sub StripSelect(tab As Object) Implements IStripHost.StripSelect
-            SelectedTab = DirectCast(tab, SuperTabItem)
+            If TypeOf tab Is SuperTabItem Then SelectedTab = DirectCast(tab, SuperTabItem)
         End Sub
 
         Private Sub StripClose(tab As Object) Implements IStripHost.StripClose
-            CloseTab(DirectCast(tab, SuperTabItem))
+            If TypeOf tab Is SuperTabItem Then CloseTab(DirectCast(tab, SuperTabItem))
         End Sub
 
         Private Sub StripMove(tab As Object, newIndex As Integer) Implements IStripHost.StripMove
-            Dim item = DirectCast(tab, SuperTabItem)
+            Dim item = DirectCast(tab, BaseItem)
             Dim oldIndex = Tabs.IndexOf(item)
             Dim selected = SelectedValue
             Tabs.RemoveAt(oldIndex)
