@@ -736,6 +736,7 @@ Namespace DevComponents.DotNetBar
         Private SelectedFontValue As Font
         Private FixedSizeValue As Size
         Private CloseOnTabsValue As Boolean
+        Private ReadOnly OpenedTabs As New HashSet(Of SuperTabItem)
 
         Public Event SelectedTabChanged(sender As Object, e As SuperTabStripSelectedTabChangedEventArgs)
         Public Event TabItemOpen(sender As Object, e As SuperTabStripTabItemOpenEventArgs)
@@ -826,7 +827,7 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        ' Makes a tab with its panel at the end, selects it and raises TabItemOpen.
+        ' Makes a tab with its panel at the end (adding it raises TabItemOpen) and selects it.
         Public Function CreateTab(text As String) As SuperTabItem
             Dim panel As New SuperTabControlPanel With {.Dock = DockStyle.Fill}
             Dim tab As New SuperTabItem With {.Text = text}
@@ -834,7 +835,6 @@ Namespace DevComponents.DotNetBar
             Controls.Add(panel)
             Tabs.Add(tab)
             SelectedTab = tab
-            RaiseEvent TabItemOpen(Me, New SuperTabStripTabItemOpenEventArgs(tab))
             Return tab
         End Function
 
@@ -855,6 +855,7 @@ Namespace DevComponents.DotNetBar
             If e.Cancel Then Return
             If tab Is SelectedValue Then SelectedTab = TabControl.Neighbour(Tabs.OfType(Of SuperTabItem)(), tab)
             Tabs.Remove(tab)
+            OpenedTabs.Remove(tab)
             If tab.AttachedControl IsNot Nothing Then
                 Controls.Remove(tab.AttachedControl)
                 tab.AttachedControl.Dispose()
@@ -866,6 +867,11 @@ Namespace DevComponents.DotNetBar
                 SelectedValue = TryCast(Tabs(PendingIndex), SuperTabItem)
             End If
             ShowSelectedPanel()
+            ' Each tab added to Tabs (by a designer or by CreateTab) raises TabItemOpen once.
+            For Each added As SuperTabItem In Tabs.OfType(Of SuperTabItem)().Where(Function(t) Not OpenedTabs.Contains(t)).ToList()
+                OpenedTabs.Add(added)
+                RaiseEvent TabItemOpen(Me, New SuperTabStripTabItemOpenEventArgs(added))
+            Next
         End Sub
 
         Private Sub ShowSelectedPanel()
@@ -894,16 +900,17 @@ Namespace DevComponents.DotNetBar
             End Get
         End Property
 
+        ' A label in the strip (LabelItem) is shown but not selected or closed.
         Private Sub StripSelect(tab As Object) Implements IStripHost.StripSelect
-            SelectedTab = DirectCast(tab, SuperTabItem)
+            If TypeOf tab Is SuperTabItem Then SelectedTab = DirectCast(tab, SuperTabItem)
         End Sub
 
         Private Sub StripClose(tab As Object) Implements IStripHost.StripClose
-            CloseTab(DirectCast(tab, SuperTabItem))
+            If TypeOf tab Is SuperTabItem Then CloseTab(DirectCast(tab, SuperTabItem))
         End Sub
 
         Private Sub StripMove(tab As Object, newIndex As Integer) Implements IStripHost.StripMove
-            Dim item = DirectCast(tab, SuperTabItem)
+            Dim item = DirectCast(tab, BaseItem)
             Dim oldIndex = Tabs.IndexOf(item)
             Dim selected = SelectedValue
             Tabs.RemoveAt(oldIndex)
