@@ -1,0 +1,3 @@
+Public Class LBMessageBox
+
+End Class
