@@ -32,12 +32,12 @@ Partial Public Class Form1
             ' In here we start the close event 
 
             If TABCOUNTER = 1 Then
-                ' An empty list still produces a file holding a single line break, not a
-                ' zero-length file.
+                ' An empty list gives an empty file, so no blank bookmark comes back on the
+                ' next start.
                 Dim BackCob As StreamWriter
                 If ListBox3.Items.Count = 0 Then
                     BackCob = New StreamWriter(Application.StartupPath + "\MelreRia3_Bookmarks.lbrb")
-                    BackCob.WriteLine("")
+                    BackCob.Write("")
                     BackCob.Close()
                 Else
                     Dim Backup = New StreamWriter(Application.StartupPath + "\MelreRia3_Bookmarks.lbrb")
@@ -233,7 +233,7 @@ Partial Public Class Form1
                         Dim BackCob As StreamWriter
                         If ListBox3.Items.Count = 0 Then
                             BackCob = New StreamWriter(Application.StartupPath + "\MelreRia3_Bookmarks.lbrb")
-                            BackCob.WriteLine("")
+                            BackCob.Write("")
                             BackCob.Close()
                         Else
                             Dim Backup = New StreamWriter(Application.StartupPath + "\MelreRia3_Bookmarks.lbrb")
@@ -415,7 +415,7 @@ Partial Public Class Form1
 
                     If ListBox3.Items.Count = 0 Then
                         BackCob = New StreamWriter(Application.StartupPath + "\MelreRia3_Bookmarks.lbrb")
-                        BackCob.WriteLine("")
+                        BackCob.Write("")
                         BackCob.Close()
 
                     Else
