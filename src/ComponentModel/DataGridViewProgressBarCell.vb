@@ -18,7 +18,9 @@ Namespace ComponentModel
         End Function
 
         Protected Overrides Sub Paint(graphics As Graphics, clipBounds As Rectangle, cellBounds As Rectangle, rowIndex As Integer, cellState As DataGridViewElementStates, value As Object, formattedValue As Object, errorText As String, cellStyle As DataGridViewCellStyle, advancedBorderStyle As DataGridViewAdvancedBorderStyle, paintParts As DataGridViewPaintParts)
-            MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, cellState, value, Nothing, errorText, cellStyle, advancedBorderStyle, paintParts)
+            ' The base paints background, border and selection only (its image would be the error
+            ' image); the bar is drawn over them.
+            MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, cellState, value, Nothing, errorText, cellStyle, advancedBorderStyle, paintParts And Not DataGridViewPaintParts.ContentForeground)
             Dim progress As Integer = 0
             If value IsNot Nothing AndAlso Not IsDBNull(value) Then
                 progress = Math.Max(0, Math.Min(100, CInt(value)))

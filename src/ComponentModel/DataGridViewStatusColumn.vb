@@ -17,15 +17,18 @@ Namespace ComponentModel
     Public Class DataGridViewStatusCell
         Inherits DataGridViewImageCell
 
+        Private Shared ReadOnly Busy As Image = My.Resources.Download_Busy
+        Private Shared ReadOnly Done As Image = My.Resources.Download_Done
+
         Public Sub New()
             ValueType = GetType(Boolean)
         End Sub
 
         Protected Overrides Function GetFormattedValue(value As Object, rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, valueTypeConverter As TypeConverter, formattedValueTypeConverter As TypeConverter, context As DataGridViewDataErrorContexts) As Object
             If TypeOf value Is Boolean AndAlso CBool(value) Then
-                Return My.Resources.Download_Busy
+                Return Busy
             End If
-            Return My.Resources.Download_Done
+            Return Done
         End Function
 
     End Class
