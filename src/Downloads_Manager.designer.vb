@@ -383,10 +383,11 @@ Partial Class Downloads_Manager
         Me.dataGridViewCheckBoxColumn1.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCellsExceptHeader
         Me.dataGridViewCheckBoxColumn1.DataPropertyName = "IsActive"
         Me.dataGridViewCheckBoxColumn1.HeaderText = ""
+        Me.dataGridViewCheckBoxColumn1.MinimumWidth = 20
         Me.dataGridViewCheckBoxColumn1.Name = "dataGridViewCheckBoxColumn1"
         Me.dataGridViewCheckBoxColumn1.ReadOnly = True
         Me.dataGridViewCheckBoxColumn1.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.dataGridViewCheckBoxColumn1.Width = 5
+        Me.dataGridViewCheckBoxColumn1.Width = 20
         '
         'dataGridViewTextBoxColumn3
         '
@@ -398,8 +399,8 @@ Partial Class Downloads_Manager
         'dataGridViewTextBoxColumn4
         '
         Me.dataGridViewTextBoxColumn4.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
-        Me.dataGridViewTextBoxColumn4.DataPropertyName = "TotalBytes"
         Me.dataGridViewTextBoxColumn4.HeaderText = "Size"
+        Me.dataGridViewTextBoxColumn4.MinimumWidth = 52
         Me.dataGridViewTextBoxColumn4.Name = "dataGridViewTextBoxColumn4"
         Me.dataGridViewTextBoxColumn4.ReadOnly = True
         Me.dataGridViewTextBoxColumn4.Width = 52
@@ -431,6 +432,7 @@ Partial Class Downloads_Manager
         Me.dataGridViewCheckBoxColumn2.HeaderText = ""
         Me.dataGridViewCheckBoxColumn2.HoverImage = CType(resources.GetObject("dataGridViewCheckBoxColumn2.HoverImage"), System.Drawing.Image)
         Me.dataGridViewCheckBoxColumn2.Image = CType(resources.GetObject("dataGridViewCheckBoxColumn2.Image"), System.Drawing.Image)
+        Me.dataGridViewCheckBoxColumn2.MinimumWidth = 24
         Me.dataGridViewCheckBoxColumn2.Name = "dataGridViewCheckBoxColumn2"
         Me.dataGridViewCheckBoxColumn2.PressedImage = CType(resources.GetObject("dataGridViewCheckBoxColumn2.PressedImage"), System.Drawing.Image)
         Me.dataGridViewCheckBoxColumn2.ReadOnly = True
@@ -438,7 +440,7 @@ Partial Class Downloads_Manager
         Me.dataGridViewCheckBoxColumn2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
         Me.dataGridViewCheckBoxColumn2.Text = Nothing
         Me.dataGridViewCheckBoxColumn2.ToolTipText = "Stop Download"
-        Me.dataGridViewCheckBoxColumn2.Width = 5
+        Me.dataGridViewCheckBoxColumn2.Width = 24
         '
         'Downloads_Manager
         '

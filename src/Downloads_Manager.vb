@@ -62,7 +62,8 @@ Public Class Downloads_Manager
     End Sub
 
     Private Sub downloadCollectionDataGridView_CellContentDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) _
-        Handles downloadCollectionDataGridView.CellContentDoubleClick
+        Handles downloadCollectionDataGridView.CellDoubleClick
+        ' Mono's grid raises CellDoubleClick for a double-click, never CellContentDoubleClick.
         ' Column 1 is File Name, counted in the order the columns are added. Reordering them
         ' breaks these index checks.
         If e.ColumnIndex <> 1 Then
@@ -76,7 +77,9 @@ Public Class Downloads_Manager
     End Sub
 
     Private Sub downloadCollectionDataGridView_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) _
-        Handles downloadCollectionDataGridView.CellContentClick
+        Handles downloadCollectionDataGridView.CellClick
+        ' Mono's grid raises CellContentClick only for a cell of the current row, so a first
+        ' click on another download's button would only select it.
         ' Column 5 is the stop button column.
         If e.ColumnIndex <> 5 Then
             Return
@@ -114,7 +117,10 @@ Public Class Downloads_Manager
             Return
         End If
 
-        ' Only finished or cancelled entries are removed; active downloads stay listed.
+        ' Only finished or cancelled entries are removed; active downloads stay listed. Mono's
+        ' grid goes back to its row position after each removal, which could be past the end of
+        ' the shorter list: the first row is made current before.
+        downloadCollectionBindingSource.Position = 0
         WebCore.Downloads.ClearNonActive()
     End Sub
 
@@ -150,17 +156,20 @@ Public Class Downloads_Manager
         If dlit IsNot Nothing Then
             ' The thresholds are powers of 1024 (1024^5 down to 1024^1), checked largest first so
             ' each size gets the biggest unit it reaches. For example, 1048576 bytes is shown in
-            ' MB. Sizes under 1024 bytes keep the raw byte count.
+            ' MB. Sizes under 1024 bytes keep the raw byte count. The Size column is unbound: a cell
+            ' bound to TotalBytes would keep showing the Long and never this text.
             If dlit.TotalBytes >= 1125899906842624L Then
-                downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value = Convert_FileSize_Tool.ConvertBytes(CLng(downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value), Convert_FileSize_Tool.convTo.PB)
+                downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value = Convert_FileSize_Tool.ConvertBytes(dlit.TotalBytes, Convert_FileSize_Tool.convTo.PB)
             ElseIf dlit.TotalBytes >= 1099511627776L Then
-                downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value = Convert_FileSize_Tool.ConvertBytes(CLng(downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value), Convert_FileSize_Tool.convTo.TB)
+                downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value = Convert_FileSize_Tool.ConvertBytes(dlit.TotalBytes, Convert_FileSize_Tool.convTo.TB)
             ElseIf dlit.TotalBytes >= 1073741824L Then
-                downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value = Convert_FileSize_Tool.ConvertBytes(CLng(downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value), Convert_FileSize_Tool.convTo.GB)
+                downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value = Convert_FileSize_Tool.ConvertBytes(dlit.TotalBytes, Convert_FileSize_Tool.convTo.GB)
             ElseIf dlit.TotalBytes >= 1048576L Then
-                downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value = Convert_FileSize_Tool.ConvertBytes(CLng(downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value), Convert_FileSize_Tool.convTo.MB)
+                downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value = Convert_FileSize_Tool.ConvertBytes(dlit.TotalBytes, Convert_FileSize_Tool.convTo.MB)
             ElseIf dlit.TotalBytes >= 1024L Then
-                downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value = Convert_FileSize_Tool.ConvertBytes(CLng(downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value), Convert_FileSize_Tool.convTo.KB)
+                downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value = Convert_FileSize_Tool.ConvertBytes(dlit.TotalBytes, Convert_FileSize_Tool.convTo.KB)
+            Else
+                downloadCollectionDataGridView.CurrentRow.Cells("dataGridViewTextBoxColumn4").Value = dlit.TotalBytes
             End If
         End If
     End Sub
