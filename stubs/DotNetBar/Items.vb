@@ -322,8 +322,10 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
+    ' In a SuperTabControl's Tabs, a label is shown in the tab strip like a tab.
     Public Class LabelItem
         Inherits BaseItem
+        Implements IStripTab
 
         Public Property BackColor As Color = Color.Empty
         Public Property ForeColor As Color = Color.Empty
@@ -344,16 +346,61 @@ Namespace DevComponents.DotNetBar
                 view.Size = New Size(If(Width > 0, Width, view.PreferredSize.Width), If(Height > 0, Height, view.PreferredSize.Height))
             End If
         End Sub
+
+        Protected Overrides Sub Changed()
+            MyBase.Changed()
+            If TypeOf Parent Is SuperTabControl Then DirectCast(Parent, SuperTabControl).TabsChanged()
+        End Sub
+
+        Private ReadOnly Property StripText As String Implements IStripTab.StripText
+            Get
+                Return Text
+            End Get
+        End Property
+
+        Private ReadOnly Property StripImage As Image Implements IStripTab.StripImage
+            Get
+                Return Nothing
+            End Get
+        End Property
+
+        Private ReadOnly Property StripVisible As Boolean Implements IStripTab.StripVisible
+            Get
+                Return Visible
+            End Get
+        End Property
     End Class
 
     ' A row or column of items.
     Public Class ItemContainer
         Inherits BaseItem
 
-        Public Property LayoutOrientation As eOrientation
-        Public Property MultiLine As Boolean
+        Private OrientationValue As eOrientation
+        Private MultiLineValue As Boolean
+
         Public Property ResizeItemsToFit As Boolean = True
         Public ReadOnly Property BackgroundStyle As New ElementStyle
+
+        ' Designers set these after the container is in its host: the view follows them.
+        Public Property LayoutOrientation As eOrientation
+            Get
+                Return OrientationValue
+            End Get
+            Set(value As eOrientation)
+                OrientationValue = value
+                Changed()
+            End Set
+        End Property
+
+        Public Property MultiLine As Boolean
+            Get
+                Return MultiLineValue
+            End Get
+            Set(value As Boolean)
+                MultiLineValue = value
+                Changed()
+            End Set
+        End Property
 
         Protected Friend Overrides Function CreateView() As Control
             Return New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Margin = New Padding(0)}
