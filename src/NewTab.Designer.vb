@@ -1669,6 +1669,7 @@ Partial Class NewTab
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.WhiteSmoke
         Me.Controls.Add(Me.DropDownPanel)
         Me.Controls.Add(Me.PageInfoPanel)
         Me.Controls.Add(Me.CertificateErrorPanelHover)
