@@ -320,6 +320,7 @@ Namespace Awesomium.Windows.Forms
             CertIssuer = r.CertIssuer
             HoveredLink = Nothing
             View.Text = shown.Text
+            View.Select(0, 0)
             If newEntry AndAlso Not (HistoryIndex >= 0 AndAlso History(HistoryIndex).ToString() = r.Url.ToString()) Then
                 History.RemoveRange(HistoryIndex + 1, History.Count - HistoryIndex - 1)
                 History.Add(r.Url)
