@@ -248,7 +248,6 @@ Partial Class NewTab
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.OpenImageInNewTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolPageSource = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveFileDialog2 = New System.Windows.Forms.SaveFileDialog()
         Me.DownloaderClientMain = New System.Net.WebClient()
@@ -1616,7 +1615,7 @@ Partial Class NewTab
         '
         'WebControlContextMenu1
         '
-        Me.WebControlContextMenu1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripNtab, Me.ToolStripNwindow, Me.ToolStripSeparatorNW, Me.ToolStripSaveImage, Me.SaveAudioAsToolStripMenuItem, Me.ToolStripSeparator2, Me.OpenImageInNewTabToolStripMenuItem, Me.ToolStripSeparator3, Me.ToolStripSeparator1, Me.ToolPageSource})
+        Me.WebControlContextMenu1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripNtab, Me.ToolStripNwindow, Me.ToolStripSeparatorNW, Me.ToolStripSaveImage, Me.SaveAudioAsToolStripMenuItem, Me.ToolStripSeparator2, Me.OpenImageInNewTabToolStripMenuItem, Me.ToolStripSeparator3, Me.ToolPageSource})
         Me.WebControlContextMenu1.Name = "WebControlContextMenu1"
         '
         'ToolStripNtab
@@ -1655,10 +1654,6 @@ Partial Class NewTab
         'ToolStripSeparator3
         '
         Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
-        '
-        'ToolStripSeparator1
-        '
-        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         '
         'ToolPageSource
         '
