@@ -156,9 +156,9 @@ Partial Public Class NewTab
             Form1.NewLinkTabClick()
         ElseIf e.ClickedItem.Text = "Open link in new window" Then
             Dim frm As Form1 = New Form1
-            frm.Show()
             frm.NewWindowURL = TargURL
             frm.NewWindowCreated = True
+            frm.Show()
         End If
 
     End Sub
