@@ -188,6 +188,9 @@ Namespace Awesomium.Windows.Forms
             Dim status As SecurityStatus = SecurityStatus.Unauthenticated
             If Source IsNot Nothing AndAlso Source.Scheme = Uri.UriSchemeHttps Then
                 status = If(HasCertificateError, SecurityStatus.AuthenticationBroken, SecurityStatus.Authenticated)
+            ElseIf Source Is Nothing OrElse Source.Scheme = "about" Then
+                ' No connection to judge (about: pages, HTML given to LoadHTML).
+                status = SecurityStatus.Unknown
             End If
             Dim info As New PageInfo(Source, status, CertIssuer)
             CurrentContext().Post(Sub(state) RaiseEvent ShowPageInfo(Me, New PageInfoEventArgs(info)), Nothing)
