@@ -298,7 +298,6 @@ Namespace Awesomium.Windows.Forms
                 Post(id, Sub()
                              ShowPage(r, page, newEntry)
                              If fromHtml Then ShownHtml = r.Html
-                             If r.LoginRequested Then RaiseEvent LoginRequest(Me, New LoginRequestEventArgs)
                              RaiseEvent AddressChanged(Me, New UrlEventArgs)
                          End Sub)
                 Post(id, Sub() RaiseEvent TitleChanged(Me, New TitleChangedEventArgs))
@@ -309,6 +308,8 @@ Namespace Awesomium.Windows.Forms
                 Post(id, Sub()
                              _IsLoading = False
                              RaiseEvent LoadingFrameComplete(Me, New FrameEventArgs)
+                             ' A page that answers 401 asks for a login once it is shown.
+                             If r.LoginRequested Then RaiseEvent LoginRequest(Me, New LoginRequestEventArgs)
                          End Sub)
             End If
         End Sub
