@@ -545,6 +545,25 @@ Public Class NewTabTests
         End Try
     End Sub
 
+    ' A link dropped on the page opens in a new tab (the dropped text, not the data's type name).
+    <Fact>
+    Public Sub DroppedLinkOpensInANewTab()
+        Try
+            Open()
+            Dim view = Tab.WebControlMAINLB.Controls(0)
+            Dim drop As New DragEventArgs(New DataObject(DataFormats.Text, Ui.Page("Dropped")), 0, 1, 1, DragDropEffects.Copy Or DragDropEffects.Link, DragDropEffects.None)
+            Raise(view, "OnDragOver", drop)
+            Assert.NotEqual(DragDropEffects.None, drop.Effect)
+            Raise(view, "OnDragDrop", drop)
+            Dim first = Tab
+            Tab = Ui.CurrentTab(Main)
+            Assert.NotSame(first, Tab)
+            Assert.True(Loaded("Dropped"))
+        Finally
+            Ui.Finish()
+        End Try
+    End Sub
+
     ' Starts the program with a local start page; Tab is its first tab.
     Private Sub Open()
         Main = Ui.Start()
