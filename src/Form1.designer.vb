@@ -199,7 +199,8 @@ Partial Class Form1
         '
         'ThemePictureBox
         '
-        Me.ThemePictureBox.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ThemePictureBox.BackColor = System.Drawing.SystemColors.Control
+        Me.ThemePictureBox.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
         Me.ThemePictureBox.Controls.Add(Me.AddBookmarkPanel)
         Me.ThemePictureBox.Controls.Add(Me.BookmarkImageStatus)
         Me.ThemePictureBox.Controls.Add(Me.PictureBox9)
