@@ -77,6 +77,7 @@ Partial Public Class Form1
         Dim objReader10 As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\MelreRia3_fnctVC.lbrst")
         Dim m1 As String
         m1 = objReader10.ReadLine()
+        objReader10.Close()
         ' Only the exact lowercase "yes" enables CanMultiTbCls. Either way, exactly one of
         ' ButtonX18 and ButtonX19 ends up enabled.
         If m1 = "yes" Then
