@@ -402,6 +402,13 @@ Namespace Awesomium.Windows.Forms
         Private Class PageBox
             Inherits TextBox
 
+            ' Mono selects the whole text when a text box gets the focus; a page keeps its selection.
+            Protected Overrides Sub OnGotFocus(e As EventArgs)
+                Dim start = SelectionStart, length = SelectionLength
+                MyBase.OnGotFocus(e)
+                [Select](start, length)
+            End Sub
+
             Protected Overrides Sub WndProc(ByRef m As Message)
                 Const WM_CONTEXTMENU As Integer = &H7B
                 If m.Msg <> WM_CONTEXTMENU Then MyBase.WndProc(m)

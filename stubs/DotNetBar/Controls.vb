@@ -16,6 +16,21 @@ Namespace DevComponents.DotNetBar
         Public Property Shape As ShapeDescriptor
         Public Property Style As eDotNetBarStyle
 
+        ' A DotNetBar button paints its face from its ColorTable, so a transparent one, or one on a
+        ' dark parent, still shows as a button.
+        Public Sub New()
+            BackColor = SystemColors.Control
+        End Sub
+
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                MyBase.BackColor = If(value = Color.Transparent, SystemColors.Control, value)
+            End Set
+        End Property
+
         Protected Overrides ReadOnly Property ShowFocusCues As Boolean
             Get
                 Return FocusCuesEnabled AndAlso MyBase.ShowFocusCues
