@@ -95,12 +95,13 @@ Namespace Awesomium.Core
             Return Not IsActive AndAlso File.Exists(SavePath)
         End Function
 
+        ' The desktop's opener (xdg-open) opens the file or its folder, as the shell would.
         Public Sub OpenDownloadedFile()
-            Process.Start(SavePath)
+            Process.Start("xdg-open", """" & SavePath & """")
         End Sub
 
         Public Sub OpenDownloadedFileFolder()
-            Process.Start(Path.GetDirectoryName(SavePath))
+            Process.Start("xdg-open", """" & Path.GetDirectoryName(SavePath) & """")
         End Sub
 
         Private Sub Client_DownloadProgressChanged(sender As Object, e As DownloadProgressChangedEventArgs) Handles Client.DownloadProgressChanged
