@@ -478,7 +478,9 @@ Partial Public Class Form1
         Theme.Text = ThemeFile
         Theme.Tooltip = ThemePath
         Theme.ImagePosition = eImagePosition.Top
-        Theme.Image = New Bitmap(Image.FromFile(ThemePath), New Size(96, 54))
+        Using Picture As Image = Image.FromFile(ThemePath)
+            Theme.Image = New Bitmap(Picture, New Size(96, 54))
+        End Using
         AddHandler Theme.Click, AddressOf Theme_Click
         ItemPanel2.Items.Add(Theme)
     End Sub
