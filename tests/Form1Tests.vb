@@ -269,8 +269,8 @@ Public Class Form1Tests
     End Sub
 
     ' W10: the star opens the add panel with the page's address; Add puts it in the bookmarks and
-    ' the tabs' list, checks the star and is saved; a double-click opens it in a new tab; the
-    ' panel's Remove and the menu's Delete remove one.
+    ' the tabs' list, checks the star (CanBookmark, kept by Timer1 for the selected page) and is
+    ' saved; a double-click opens it in a new tab; the panel's Remove and the menu's Delete remove one.
     <Fact>
     Public Sub BookmarkAPage()
         Try
@@ -285,8 +285,8 @@ Public Class Form1Tests
             Assert.Equal({address}, main.ListBox3.Items.Cast(Of String)())
             Assert.Equal({address}, main.ListBoxItem.Items.Cast(Of String)())
             Assert.False(main.CanBookmark)
-            Ui.Pump(0.7)
-            Assert.False(main.CanBookmark)
+            Ui.CurrentTab(main).WebControlMAINLB.Source = New Uri(Ui.Page("Not Bookmarked"))
+            Assert.True(Ui.WaitFor(Function() main.CanBookmark, 3))
             OpenSettings(main, main.Button6)
             DoubleClick(main.ListBox3, 20, 5)
             Assert.Equal(2, BrowserTabs(main).Count)
@@ -434,6 +434,8 @@ Public Class Form1Tests
             Assert.True(File.Exists(Path.Combine(ThemesFolder, "Addon_Theme.png")))
             Assert.Equal(100, main.ProgressBarX1.Value)
             Assert.Equal("Store Two", addons.Title)
+            main.Button9.PerformClick()
+            Assert.Equal("http://vendor.example/addons.html", addons.Source.ToString)
         Finally
             Ui.Finish()
             File.Delete(Path.Combine(ThemesFolder, "Addon_Theme.png"))
