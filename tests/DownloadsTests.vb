@@ -49,12 +49,11 @@ Public Class DownloadsTests
         End Sub
     End Class
 
-    ' Starts a download the way a tab does: a web control navigated to a file that is not a page.
-    Private Shared Function DownloadFrom(host As Form, url As String) As DownloadItem
-        Dim web As New Awesomium.Windows.Forms.WebControl With {.Dock = DockStyle.Fill}
-        host.Controls.Add(web)
-        host.Show()
-        web.Source = New Uri(url)
+    ' Starts a download from the program's tab: its web control navigated to a file that is not a
+    ' page.
+    Private Shared Function DownloadFrom(url As String) As DownloadItem
+        If Application.OpenForms.OfType(Of Form1).Count = 0 Then Ui.Start()
+        Ui.CurrentTab(Global.MelreRia.My.MyProject.Forms.Form1).WebControlMAINLB.Source = New Uri(url)
         Dim item As DownloadItem = Nothing
         Ui.WaitFor(Function()
                        item = WebCore.Downloads.LastOrDefault(Function(d) d.Url.AbsoluteUri = New Uri(url).AbsoluteUri)
@@ -111,7 +110,7 @@ Public Class DownloadsTests
         File.WriteAllBytes(zip, New Byte(1572863) {})
         Dim item As DownloadItem = Nothing
         Try
-            item = DownloadFrom(New Form, New Uri(zip).AbsoluteUri)
+            item = DownloadFrom(New Uri(zip).AbsoluteUri)
             Assert.True(Ui.WaitFor(Function() Not item.IsActive))
             Dim manager = Global.MelreRia.My.MyProject.Forms.Downloads_Manager
             Dim errors As New List(Of Exception)
@@ -124,6 +123,15 @@ Public Class DownloadsTests
                                    End Function))
             ClickCell(Grid(manager), 1, item)
             Assert.True(Ui.WaitFor(Function() "1.5 MB".Equals(row.Cells(2).FormattedValue)))
+            ' A double-click on the name opens the finished file with the desktop's opener.
+            Dim opener = Path.Combine(Ui.Folder, "opener")
+            Directory.CreateDirectory(opener)
+            File.WriteAllText(Path.Combine(opener, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opener & "/opened""" & vbLf)
+            Process.Start("chmod", "+x " & Path.Combine(opener, "xdg-open")).WaitForExit()
+            Environment.SetEnvironmentVariable("PATH", opener & ":" & Environment.GetEnvironmentVariable("PATH"))
+            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Grid(manager), {New DataGridViewCellEventArgs(1, row.Index)})
+            Assert.True(Ui.WaitFor(Function() File.Exists(Path.Combine(opener, "opened"))))
+            Assert.Equal(item.SavePath, File.ReadAllText(Path.Combine(opener, "opened")).Trim())
             Assert.Equal(item.FileName, row.Cells(1).FormattedValue)
             Assert.Equal(100, row.Cells(4).Value)
             Assert.Empty(errors)
@@ -152,9 +160,9 @@ Public Class DownloadsTests
         Dim finished As DownloadItem = Nothing
         Dim item As DownloadItem = Nothing
         Try
-            finished = DownloadFrom(New Form, New Uri(zip).AbsoluteUri)
+            finished = DownloadFrom(New Uri(zip).AbsoluteUri)
             Assert.True(Ui.WaitFor(Function() Not finished.IsActive))
-            item = DownloadFrom(New Form, server.Prefix & "slow.zip")
+            item = DownloadFrom(server.Prefix & "slow.zip")
             Assert.True(item.IsActive)
             Dim manager = Global.MelreRia.My.MyProject.Forms.Downloads_Manager
             manager.Show()

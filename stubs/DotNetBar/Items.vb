@@ -141,7 +141,7 @@ Namespace DevComponents.DotNetBar
 
         ' Copies the item's properties onto its view.
         Protected Friend Overridable Sub UpdateView(view As Control)
-            view.Text = Text
+            view.Text = System.Text.RegularExpressions.Regex.Replace(If(Text, ""), "<[^>]*>", "") ' text markup shows as plain text
             view.Visible = Visible
             view.Enabled = Enabled
             If Cursor IsNot Nothing Then view.Cursor = Cursor
