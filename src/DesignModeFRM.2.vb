@@ -439,7 +439,6 @@ Partial Public Class DesignModeFRM
         Me.Button19.Location = New System.Drawing.Point(95, 1)
         Me.Button19.Name = "Button19"
         Me.Button19.Size = New System.Drawing.Size(47, 40)
-        Me.SuperTooltip1.SetSuperTooltip(Me.Button19, New DevComponents.DotNetBar.SuperTooltipInfo("Reload the source and edit the page", "", "", Nothing, Nothing, DevComponents.DotNetBar.eTooltipColor.[Default]))
         Me.Button19.TabIndex = 6
         Me.Button19.UseVisualStyleBackColor = False
         '
@@ -455,7 +454,6 @@ Partial Public Class DesignModeFRM
         Me.Button20.Location = New System.Drawing.Point(48, 1)
         Me.Button20.Name = "Button20"
         Me.Button20.Size = New System.Drawing.Size(47, 40)
-        Me.SuperTooltip1.SetSuperTooltip(Me.Button20, New DevComponents.DotNetBar.SuperTooltipInfo("Forward", "", "", Nothing, Nothing, DevComponents.DotNetBar.eTooltipColor.[Default]))
         Me.Button20.TabIndex = 4
         Me.Button20.UseVisualStyleBackColor = False
         '
@@ -471,7 +469,6 @@ Partial Public Class DesignModeFRM
         Me.Button21.Location = New System.Drawing.Point(1, 1)
         Me.Button21.Name = "Button21"
         Me.Button21.Size = New System.Drawing.Size(47, 40)
-        Me.SuperTooltip1.SetSuperTooltip(Me.Button21, New DevComponents.DotNetBar.SuperTooltipInfo("Back", "", "", Nothing, Nothing, DevComponents.DotNetBar.eTooltipColor.[Default]))
         Me.Button21.TabIndex = 5
         Me.Button21.UseVisualStyleBackColor = False
         '
@@ -2110,7 +2107,6 @@ Partial Public Class DesignModeFRM
         Me.Button6.Location = New System.Drawing.Point(1055, -1)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(32, 28)
-        Me.SuperTooltip1.SetSuperTooltip(Me.Button6, New DevComponents.DotNetBar.SuperTooltipInfo("Exit HTML Editor", "", "", Nothing, Nothing, DevComponents.DotNetBar.eTooltipColor.[Default]))
         Me.Button6.TabIndex = 18
         Me.Button6.UseVisualStyleBackColor = False
         '
@@ -2128,7 +2124,6 @@ Partial Public Class DesignModeFRM
         Me.Button16.Location = New System.Drawing.Point(1022, -2)
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(32, 31)
-        Me.SuperTooltip1.SetSuperTooltip(Me.Button16, New DevComponents.DotNetBar.SuperTooltipInfo("Maximize / restore", "", "", Nothing, Nothing, DevComponents.DotNetBar.eTooltipColor.[Default]))
         Me.Button16.TabIndex = 19
         Me.Button16.UseVisualStyleBackColor = False
         '
@@ -2146,7 +2141,6 @@ Partial Public Class DesignModeFRM
         Me.Button22.Location = New System.Drawing.Point(990, -2)
         Me.Button22.Name = "Button22"
         Me.Button22.Size = New System.Drawing.Size(32, 31)
-        Me.SuperTooltip1.SetSuperTooltip(Me.Button22, New DevComponents.DotNetBar.SuperTooltipInfo("Minimize", "", "", Nothing, Nothing, DevComponents.DotNetBar.eTooltipColor.[Default]))
         Me.Button22.TabIndex = 20
         Me.Button22.UseVisualStyleBackColor = False
         '

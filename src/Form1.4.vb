@@ -223,7 +223,7 @@ Partial Public Class Form1
             Dim objReaderBL3 As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\LB_79tvb876R867rV8.lbrpw")
             BlockUrls.TextBoxX2.Text = objReaderBL3.ReadLine()
             objReaderBL3.Close()
-            ' LockPanel is shown only when all three block-list files are read without an
+            ' PasswordScreen is shown only when all three block-list files are read without an
             ' exception. Any failure hides it.
             BlockUrls.PasswordScreen.Show()
         Catch ex As Exception
@@ -548,7 +548,7 @@ Partial Public Class Form1
         WebBrowser1.Reload(False)
     End Sub
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
-        WebBrowser1.Source = New Uri("http://vendor.example/addons.html")
+        WebBrowser1.Source = New Uri("http://www.vendor.example")
     End Sub
 
     'History
@@ -678,13 +678,16 @@ Partial Public Class Form1
         TabControl1.SelectedTab = AddonsTabItem
     End Sub
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
-        ' Hides the settings page, the inverse of opening it: the strip moves back 190 and the
-        ' last browser tab is shown.
-        If SettingsTab.Visible = True Then
+        HidePage(SettingsTab)
+    End Sub
+    Private Sub HidePage(ByVal Page As SuperTabItem)
+        ' Hides the settings or feedback page, the inverse of opening it: the strip moves back 190
+        ' and the last browser tab is shown.
+        If Page.Visible = True Then
             Button2.Location = New Point(Button2.Location.X - 190, Button2.Location.Y)
             PictureBox12.Size = New Size(PictureBox12.Size.Width + 190, PictureBox12.Size.Height)
             PictureBox12.Location = New Point(PictureBox12.Location.X - 190, PictureBox12.Location.Y)
-            SettingsTab.Visible = False
+            Page.Visible = False
             SuperTabControl1.SelectedTab = SuperTabControl1.Tabs(SuperTabControl1.Tabs.Count - 1)
         End If
     End Sub
@@ -734,8 +737,8 @@ Partial Public Class Form1
         CheckBoxX11.Checked = True
     End Sub
     Private Sub ButtonX6_Click(sender As Object, e As EventArgs) Handles ButtonX6.Click
-        ' The dialog lists the chosen data. Clear empties the lists; cache, cookies and themes are
-        ' flagged for the close (FormClosed resets the themes).
+        ' The dialog lists the chosen data. Clear empties the lists and sets the flags for cache,
+        ' cookies and themes (FormClosed resets the themes).
         ClearDataDialog.HistoryChecked.Visible = CheckBoxX5.Checked
         ClearDataDialog.BookmarksChecked.Visible = CheckBoxX6.Checked
         ClearDataDialog.CacheChecked.Visible = CheckBoxX7.Checked
@@ -764,14 +767,7 @@ Partial Public Class Form1
         MessageFeedBack.Text = ""
     End Sub
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
-        ' Hides the feedback page, the inverse of opening it (NewTab.3.vb).
-        If FeedbackTab.Visible = True Then
-            Button2.Location = New Point(Button2.Location.X - 190, Button2.Location.Y)
-            PictureBox12.Size = New Size(PictureBox12.Size.Width + 190, PictureBox12.Size.Height)
-            PictureBox12.Location = New Point(PictureBox12.Location.X - 190, PictureBox12.Location.Y)
-            FeedbackTab.Visible = False
-            SuperTabControl1.SelectedTab = SuperTabControl1.Tabs(SuperTabControl1.Tabs.Count - 1)
-        End If
+        HidePage(FeedbackTab)
     End Sub
 
     'Quick access: ButtonItem10, ButtonItem11 (tab menu), PictureBox9 and ButtonItem12 (beside the tabs)
@@ -784,7 +780,7 @@ Partial Public Class Form1
     Private Sub ButtonItem12_Click(sender As Object, e As EventArgs) Handles ButtonItem12.Click
         QuickAccess(QAB_3_IsSettings, QAB_3_IsBookmark, QAB_3_IsAppColl)
     End Sub
-    Private Sub QuickAccess(ByVal IsSettings As Boolean, ByVal IsBookmark As Boolean, ByVal IsAppColl As Boolean)
+    Friend Sub QuickAccess(ByVal IsSettings As Boolean, ByVal IsBookmark As Boolean, ByVal IsAppColl As Boolean)
         If IsAppColl = True Then
             AppCol.Show()
         ElseIf IsSettings = True Or IsBookmark = True Then

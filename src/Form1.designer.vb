@@ -1143,7 +1143,7 @@ Partial Class Form1
         '
         Me.WebBrowser1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.WebBrowser1.Name = "WebBrowser1"
-        Me.WebBrowser1.Source = New System.Uri("http://vendor.example/addons.html", System.UriKind.Absolute)
+        Me.WebBrowser1.Source = New System.Uri("http://www.vendor.example", System.UriKind.Absolute)
         '
         'SuperTabControlPanel1
         '

@@ -396,23 +396,7 @@ Partial Public Class NewTab
 
 
 	Private Sub ButtonItem3_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem3.Click
-		If Form1.SettingsTab.Visible = False Then
-			Dim int As Integer = Form1.Button2.Location.X + 190
-			Form1.Button2.Location = New System.Drawing.Point(int, Form1.Button2.Location.Y)
-			Dim int2 As Integer = Form1.PictureBox12.Size.Width - 190
-			Form1.PictureBox12.Size = New System.Drawing.Size(int2, Form1.PictureBox12.Size.Height)
-			Dim int3 As Integer
-			int3 = Form1.PictureBox12.Location.X + 190
-			Form1.PictureBox12.Location = New System.Drawing.Point(int3, Form1.PictureBox12.Location.Y)
-			Form1.SettingsTab.Visible = True
-			Form1.Animator1.Show(Form1.PictureBox1)
-			Form1.TabControl1.SelectedTab = Form1.SettingsTabItem
-			Form1.SuperTabControl1.SelectedTab = Form1.SettingsTab
-		Else
-			Form1.Animator1.Show(Form1.PictureBox1)
-			Form1.TabControl1.SelectedTab = Form1.SettingsTabItem
-			Form1.SuperTabControl1.SelectedTab = Form1.SettingsTab
-		End If
+		Form1.QuickAccess(True, False, False)
 	End Sub
 
 	Private Sub ButtonItem7_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem7.Click

@@ -126,6 +126,7 @@ Public Class DownloadsTests
             ' A double-click on the name opens the finished file with the desktop's opener.
             Dim opener = Path.Combine(Ui.Folder, "opener")
             Directory.CreateDirectory(opener)
+            File.Delete(Path.Combine(opener, "opened"))
             File.WriteAllText(Path.Combine(opener, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opener & "/opened""" & vbLf)
             Process.Start("chmod", "+x " & Path.Combine(opener, "xdg-open")).WaitForExit()
             Environment.SetEnvironmentVariable("PATH", opener & ":" & Environment.GetEnvironmentVariable("PATH"))

@@ -14,7 +14,7 @@ Public Class EditorTests
             f.FastColoredTextBox1.Select(0, 0)
             TypeKeys(f.FastColoredTextBox1, "<hr>")
             Dim saved = TempFile()
-            AnswerFile("Save As", saved)
+            AnswerFile("Save As", saved, "Save")
             f.Button9.PerformClick()
             Assert.Equal("<hr>" & Page, File.ReadAllText(saved))
             f.Button7.PerformClick()
@@ -31,7 +31,7 @@ Public Class EditorTests
             Dim f = OpenEditor()
             Dim saved = TempFile()
             Answer("MelreRia | Save HTML file", Sub(d) Click(d, "Yes"))
-            AnswerFile("Save As", saved)
+            AnswerFile("Save As", saved, "Save")
             f.Button10.PerformClick()
             Assert.True(f.IsDisposed)
             Assert.Contains("&lt;p&gt;hello world&lt;/p&gt;", File.ReadAllText(saved))
@@ -288,7 +288,7 @@ Public Class EditorTests
         File.WriteAllText(input, Page)
         Dim f = Global.MelreRia.My.MyProject.Forms.DesignModeFRM
         f.Show()
-        AnswerFile("Open", input)
+        AnswerFile("Open", input, "Open")
         f.Button8.PerformClick()
         Return f
     End Function
@@ -297,50 +297,12 @@ Public Class EditorTests
         Return Path.Combine(Path.GetTempPath(), "editor-" & Guid.NewGuid().ToString("N") & ".html")
     End Function
 
-    ' Answers the next shown window with the given title (Mono's message box and file dialogs).
-    Private Shared Sub Answer(title As String, action As Action(Of Form))
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Visible AndAlso o.Text = title)
-                                   If d Is Nothing Then Return
-                                   timer.Dispose()
-                                   action(d)
-                               End Sub
-        timer.Start()
-    End Sub
-
-    Private Shared Sub AnswerFile(title As String, fileName As String)
-        Answer(title, Sub(d)
-                          d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                          Click(d, title.Split(" "c)(0))
-                      End Sub)
-    End Sub
-
     Private Shared Function OpenForm(title As String) As Form
         Return Application.OpenForms.Cast(Of Form)().First(Function(o) o.Visible AndAlso o.Text = title)
     End Function
 
-    Private Shared Sub Click(d As Form, text As String)
-        d.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
-    End Sub
-
-    ' Keys and mouse reach a control as the window system hands them over: as messages to its WndProc.
-    Private Shared ReadOnly WndProcMethod As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
-
-    Private Shared Sub TypeKeys(target As Control, text As String)
-        For Each c In text
-            Post(target, &H100, AscW(Char.ToUpper(c)), 0)
-            Post(target, &H102, AscW(c), 0)
-            Post(target, &H101, AscW(Char.ToUpper(c)), 0)
-        Next
-    End Sub
-
     Private Shared Sub Mouse(target As Control, msg As Integer, x As Integer, y As Integer)
-        Post(target, msg, If(msg = &H202, 0, 1), (y << 16) Or x)
-    End Sub
-
-    Private Shared Sub Post(target As Control, msg As Integer, wParam As Integer, lParam As Integer)
-        WndProcMethod.Invoke(target, New Object() {Message.Create(target.Handle, msg, New IntPtr(wParam), New IntPtr(lParam))})
+        Send(target, msg, If(msg = &H202, 0, 1), (y << 16) Or x)
     End Sub
 
 End Class

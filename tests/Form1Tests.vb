@@ -369,7 +369,7 @@ Public Class Form1Tests
             Assert.True(main.BStyleG.Checked)
             Assert.Null(main.ThemePictureBox.BackgroundImage)
             OpenSettings(main, main.Button4)
-            AnswerFile("Choose a background picture", picture)
+            AnswerFile("Choose a background picture", picture, "Open")
             main.ButtonX8.PerformClick()
             Assert.Equal(picture, main.TextBoxX4.Text)
             Assert.True(main.BStyleI.Checked)
@@ -435,7 +435,7 @@ Public Class Form1Tests
             Assert.Equal(100, main.ProgressBarX1.Value)
             Assert.Equal("Store Two", addons.Title)
             main.Button9.PerformClick()
-            Assert.Equal("http://vendor.example/addons.html", addons.Source.ToString)
+            Assert.Equal("http://www.vendor.example/", addons.Source.ToString)
         Finally
             Ui.Finish()
             File.Delete(Path.Combine(ThemesFolder, "Addon_Theme.png"))
@@ -704,30 +704,14 @@ Public Class Form1Tests
         Return png
     End Function
 
-    ' Answers Mono's file dialog with the given title with a file name.
-    Private Shared Sub AnswerFile(title As String, fileName As String)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Visible AndAlso o.Text = title)
-                                   If d Is Nothing Then Return
-                                   timer.Dispose()
-                                   Dim box = d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-                                   box.Text = fileName
-                                   d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                               End Sub
-        timer.Start()
-    End Sub
-
     Private Shared Sub Invoke(target As Control, method As String, e As EventArgs)
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
         Ui.Pump(0.1)
     End Sub
 
     ' The mouse reaches a control as the window system hands it over: as messages to its WndProc.
-    Private Shared ReadOnly WndProcMethod As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
-
     Private Shared Sub Send(target As Control, msg As Integer, keys As Integer, x As Integer, y As Integer)
-        WndProcMethod.Invoke(target, New Object() {Message.Create(target.Handle, msg, New IntPtr(keys), New IntPtr((y << 16) Or x))})
+        Ui.Send(target, msg, keys, (y << 16) Or x)
     End Sub
 
     Private Shared Sub Click(target As Control)

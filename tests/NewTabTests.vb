@@ -199,12 +199,12 @@ Public Class NewTabTests
             Open()
             Dim saved = Path.Combine(TempFolder(), "saved.html")
             Tab.RichTextBox1.Text = "kept words"
-            AnswerFile("Save HTML ...", saved)
+            AnswerFile("Save HTML ...", saved, "Save")
             Tab.ButtonItem22.PerformClick()
             Assert.Contains("kept words", File.ReadAllText(saved))
             File.Delete(saved)
             Tab.ButtonItem9.PerformClick()
-            AnswerFile("Save HTML ...", saved)
+            AnswerFile("Save HTML ...", saved, "Save")
             Tab.Save.PerformClick()
             Assert.Contains("kept words", File.ReadAllText(saved))
             Dim folder = TempFolder()
@@ -216,7 +216,7 @@ Public Class NewTabTests
             Assert.True(Ui.WaitFor(Function() Tab.PrintNotificationPic.Visible))
             Assert.True(Ui.WaitFor(Function() File.Exists(Path.Combine(folder, "Start Page.txt")) AndAlso Not Tab.WebControlMAINLB.IsPrinting))
             Dim other = TempFolder()
-            AnswerFile("Print To PDF ...", Path.Combine(other, "page.pdf"))
+            AnswerFile("Print To PDF ...", Path.Combine(other, "page.pdf"), "Save")
             Tab.Button9.PerformClick()
             Assert.True(Ui.WaitFor(Function() File.Exists(Path.Combine(other, "Start Page.txt"))))
         Finally
@@ -439,7 +439,7 @@ Public Class NewTabTests
             RightClick(view.Text.IndexOf("[pic]") + 1)
             Assert.True(first.ToolStripSaveImage.Visible AndAlso first.OpenImageInNewTabToolStripMenuItem.Visible AndAlso Not first.ToolStripNtab.Visible)
             Dim copy = Path.Combine(TempFolder(), "copy.png")
-            AnswerFile("Save As", copy)
+            AnswerFile("Save As", copy, "Save")
             MenuClick(first.ToolStripSaveImage)
             Assert.Equal(File.ReadAllBytes(picture), File.ReadAllBytes(copy))
             MenuClick(first.OpenImageInNewTabToolStripMenuItem)
@@ -617,8 +617,8 @@ Public Class NewTabTests
         Dim view = CType(Tab.WebControlMAINLB.Controls(0), TextBox)
         Dim p = view.GetPositionFromCharIndex(index)
         Dim position = ((p.Y + 3) << 16) Or (p.X + 2)
-        WndProcMethod.Invoke(view, {Message.Create(view.Handle, &H200, IntPtr.Zero, New IntPtr(position))})
-        WndProcMethod.Invoke(view, {Message.Create(view.Handle, buttonUp, IntPtr.Zero, New IntPtr(position))})
+        Send(view, &H200, 0, position)
+        Send(view, buttonUp, 0, position)
     End Sub
 
     ' A click on an entry of the page's menu: the menu's ItemClicked, then the entry's Click.
@@ -632,29 +632,6 @@ Public Class NewTabTests
         Directory.CreateDirectory(folder)
         Return folder
     End Function
-
-    ' Answers the next shown window with the given title (Mono's file and folder dialogs).
-    Private Shared Sub Answer(title As String, action As Action(Of Form))
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Visible AndAlso o.Text = title)
-                                   If d Is Nothing Then Return
-                                   timer.Dispose()
-                                   action(d)
-                               End Sub
-        timer.Start()
-    End Sub
-
-    Private Shared Sub AnswerFile(title As String, fileName As String)
-        Answer(title, Sub(d)
-                          d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                          Click(d, "Save")
-                      End Sub)
-    End Sub
-
-    Private Shared Sub Click(d As Form, text As String)
-        d.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
-    End Sub
 
     ' A web server on this machine that gives every request the same response, after Released.
     Private Class Server
@@ -695,14 +672,6 @@ Public Class NewTabTests
         Return "HTTP/1.1 " & status & vbCrLf & "Content-Type: text/html" & vbCrLf & "Content-Length: " & Text.Encoding.UTF8.GetByteCount(body) & vbCrLf & "Connection: close" & vbCrLf & vbCrLf & body
     End Function
 
-    Private Shared Sub TypeKeys(target As Control, text As String)
-        For Each c In text
-            WndProcMethod.Invoke(target, {Message.Create(target.Handle, &H100, New IntPtr(AscW(Char.ToUpper(c))), IntPtr.Zero)})
-            WndProcMethod.Invoke(target, {Message.Create(target.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
-            WndProcMethod.Invoke(target, {Message.Create(target.Handle, &H101, New IntPtr(AscW(Char.ToUpper(c))), IntPtr.Zero)})
-        Next
-    End Sub
-
     ' No network here: the search engines' addresses are refused before a request (many at once
     ' would keep Mono's name lookups busy for a minute).
     Private Class NoNetwork
@@ -717,10 +686,8 @@ Public Class NewTabTests
         End Function
     End Class
 
-    Private Shared ReadOnly WndProcMethod As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
-
     Private Shared Sub Key(target As Control, k As Keys)
-        WndProcMethod.Invoke(target, {Message.Create(target.Handle, &H100, New IntPtr(k), IntPtr.Zero)})
+        Send(target, &H100, k, 0)
     End Sub
 
 End Class

@@ -95,4 +95,46 @@ Module Ui
         timer.Start()
     End Sub
 
+    ''' <summary>
+    ''' Answers the next shown window with the given title (Mono's message boxes and file dialogs
+    ''' are forms).
+    ''' </summary>
+    Public Sub Answer(title As String, action As Action(Of Form))
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Visible AndAlso o.Text = title)
+                                   If d Is Nothing Then Return
+                                   timer.Dispose()
+                                   action(d)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    '''<summary>Answers Mono's file dialog with the given title: the file name, then the button.</summary>
+    Public Sub AnswerFile(title As String, fileName As String, button As String)
+        Answer(title, Sub(d)
+                          d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                          Click(d, button)
+                      End Sub)
+    End Sub
+
+    Public Sub Click(d As Form, text As String)
+        d.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
+    End Sub
+
+    ' Keys and mouse reach a control as the window system hands them over: as messages to its WndProc.
+    Private ReadOnly WndProcMethod As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+
+    Public Sub Send(target As Control, msg As Integer, wParam As Integer, lParam As Integer)
+        WndProcMethod.Invoke(target, New Object() {Message.Create(target.Handle, msg, New IntPtr(wParam), New IntPtr(lParam))})
+    End Sub
+
+    Public Sub TypeKeys(target As Control, text As String)
+        For Each c In text
+            Send(target, &H100, AscW(Char.ToUpper(c)), 0)
+            Send(target, &H102, AscW(c), 0)
+            Send(target, &H101, AscW(Char.ToUpper(c)), 0)
+        Next
+    End Sub
+
 End Module
