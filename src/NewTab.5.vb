@@ -55,6 +55,8 @@ Partial Public Class NewTab
 			INFOfavicon.Image = My.Resources.MelreRia_redesigned_logo_blue_large_trusted_page
 			Form1.SuperTabControl1.SelectedTab.Image = New Bitmap(My.Resources.MelreRia_redesigned_logo_blue_large_trusted_page, New Size(15, 15))
 		Else
+			' The tab takes the page's title whether or not its favicon loads below.
+			Form1.SuperTabControl1.SelectedTab.Text = (WebControlMAINLB.Title)
 			Try
 
 				Dim u As Uri = WebControlMAINLB.Source
@@ -73,10 +75,6 @@ Partial Public Class NewTab
 
 				PictureBox1.Image = img
 				INFOfavicon.Image = img
-
-				' The tab title is only updated when the favicon loads. When the icon fetch fails,
-				' the tab keeps its previous text.
-				Form1.SuperTabControl1.SelectedTab.Text = (WebControlMAINLB.Title)
 
 
 				' The settings and feedback tabs keep their own icons, so only other tabs get the

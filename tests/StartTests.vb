@@ -12,6 +12,7 @@ Public Class StartTests
             Assert.True(main.Visible)
             Assert.Equal(1, main.SuperTabControl1.Tabs.OfType(Of SuperTabItem)().Count(Function(t) t.Visible))
             Assert.Equal("Local Start", Ui.CurrentTab(main).WebControlMAINLB.Title)
+            Assert.True(Ui.WaitFor(Function() main.SuperTabControl1.SelectedTab.Text = "Local Start"))
         Finally
             Ui.Finish()
         End Try
