@@ -294,7 +294,7 @@ Public Class EditorTests
     End Function
 
     Private Shared Function TempFile() As String
-        Return Path.Combine(Path.GetTempPath(), "editor-" & Guid.NewGuid().ToString("N") & ".html")
+        Return Path.Combine(Ui.Files, "editor-" & Guid.NewGuid().ToString("N") & ".html")
     End Function
 
     Private Shared Function OpenForm(title As String) As Form

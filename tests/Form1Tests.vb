@@ -352,6 +352,7 @@ Public Class Form1Tests
             Assert.NotNull(main.ThemePictureBox.BackgroundImage)
         Finally
             Ui.Finish()
+            File.Delete(picture)
             File.Delete(png)
         End Try
     End Sub
@@ -360,7 +361,7 @@ Public Class Form1Tests
     ' as an image background.
     <Fact>
     Public Sub OwnPictureBackground()
-        Dim picture = Path.Combine(Ui.Folder, "own-picture.png")
+        Dim picture = Path.Combine(Ui.Files, "own-picture.png")
         Using bmp As New Bitmap(40, 20)
             bmp.Save(picture, Imaging.ImageFormat.Png)
         End Using

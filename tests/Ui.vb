@@ -8,6 +8,13 @@ Imports MelreRia
 Module Ui
 
     Public ReadOnly Folder As String = Application.StartupPath
+
+    ''' <summary>
+    ''' The folder for files that tests pick in file dialogs. Mono's file dialog opens in the folder of
+    ''' the last file picked and makes thumbnails of the pictures there on a thread that deadlocks
+    ''' with an answer given at the same moment, so a test removes the pictures it leaves here.
+    ''' </summary>
+    Public ReadOnly Files As String = Directory.CreateDirectory(Path.Combine(Folder, "files")).FullName
     Private ReadOnly Defaults As String = Path.Combine(Folder, "..", "..", "src", "Defaults")
 
     ''' <summary>Pumps the message loop until the condition holds; False when the time runs out.</summary>
