@@ -352,7 +352,6 @@ Public Class Form1Tests
             Assert.NotNull(main.ThemePictureBox.BackgroundImage)
         Finally
             Ui.Finish()
-            File.Delete(picture)
             File.Delete(png)
         End Try
     End Sub
@@ -382,6 +381,7 @@ Public Class Form1Tests
             Assert.NotNull(main.ThemePictureBox.BackgroundImage)
         Finally
             Ui.Finish()
+            File.Delete(picture)
         End Try
     End Sub
 
