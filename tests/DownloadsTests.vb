@@ -212,15 +212,7 @@ Public Class DownloadsTests
             ' Browse asks where to save; the answer goes into the file box.
             downloader.TextBoxX1.Text = server.Prefix & "file.zip"
             downloader.TextBoxX2.Text = ""
-            Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = "File Location ...")
-                                       If dialog Is Nothing Then Return
-                                       timer.Stop()
-                                       dialog.Controls.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith("file.zip")).Text = target
-                                       dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()
-                                   End Sub
-            timer.Start()
+            AnswerFile("File Location ...", target, "Save")
             downloader.ButtonX2.PerformClick()
             Assert.Equal(target, downloader.TextBoxX2.Text)
             downloader.OK_Button.PerformClick()

@@ -442,7 +442,6 @@ Public Class NewTabTests
             AnswerFile("Save As", copy, "Save")
             MenuClick(first.ToolStripSaveImage)
             Assert.Equal(File.ReadAllBytes(picture), File.ReadAllBytes(copy))
-            File.Delete(copy)
             MenuClick(first.OpenImageInNewTabToolStripMenuItem)
             Assert.Equal(New Uri(picture), Ui.CurrentTab(Main).WebControlMAINLB.Source)
             SelectTab(first)
@@ -452,6 +451,7 @@ Public Class NewTabTests
             Assert.Same(first.SuperTabItem1, first.SuperTabControl1.SelectedTab)
         Finally
             Ui.Finish()
+            File.Delete(Path.Combine(Ui.Files, "copy.png"))
         End Try
     End Sub
 

@@ -108,9 +108,13 @@ Module Ui
     ''' </summary>
     Public Sub Answer(title As String, action As Action(Of Form))
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        Dim seen As Integer = 0
         AddHandler timer.Tick, Sub()
                                    Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Visible AndAlso o.Text = title)
                                    If d Is Nothing Then Return
+                                   ' A file dialog first makes the thumbnails of its folder's pictures.
+                                   seen += 1
+                                   If seen < 6 Then Return
                                    timer.Dispose()
                                    action(d)
                                End Sub
