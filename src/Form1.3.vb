@@ -214,6 +214,7 @@ Partial Public Class Form1
                     SettingsSave3.Close()
                 End If
 
+                SaveBlockList()
                 ' This marks the save as done for this close, so the Else at the end handles any
                 ' further closing event.
                 StartClosingLB = True
@@ -397,6 +398,7 @@ Partial Public Class Form1
 
                         End If
 
+                        SaveBlockList()
                         ' Set only after every file in this branch has been written. A cancelled
                         ' dialog never reaches it.
                         StartClosingLB = True
@@ -572,6 +574,7 @@ Partial Public Class Form1
 
                     End If
 
+                    SaveBlockList()
                     ' This marks the save as done, the same as at the end of the other two
                     ' branches.
                     StartClosingLB = True
@@ -588,5 +591,17 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ' The block list as Load reads it: one entry a line, then the password and its hint. Load
+    ' shows the lock screen when it reads all three, so without a password those two are removed.
+    Private Sub SaveBlockList()
+        File.WriteAllLines(Application.StartupPath + "\LB_BGJUKYh7g9UN.lbrbl", BlockUrls.ListBox1.Items.Cast(Of String)())
+        If BlockUrls.TextBoxX1.Text = "" Then
+            File.Delete(Application.StartupPath + "\LB_Y5E6CVYYDHWJjbjsa88bDS.lbrph")
+            File.Delete(Application.StartupPath + "\LB_79tvb876R867rV8.lbrpw")
+        Else
+            File.WriteAllText(Application.StartupPath + "\LB_Y5E6CVYYDHWJjbjsa88bDS.lbrph", BlockUrls.TextBoxX1.Text)
+            File.WriteAllText(Application.StartupPath + "\LB_79tvb876R867rV8.lbrpw", BlockUrls.TextBoxX2.Text)
+        End If
+    End Sub
 
 End Class

@@ -533,6 +533,7 @@ Partial Public Class Form1
             End If
         Else
             ProgressBarX1.Value = 0
+            My.Computer.FileSystem.DeleteFile(FinalThemeIMAGE)
         End If
     End Sub
     Private Sub DownloadProgressChanged(sender As Object, e As System.Net.DownloadProgressChangedEventArgs)
@@ -706,7 +707,9 @@ Partial Public Class Form1
         StartUpURL.Text = "http://startpage.example/lbnewtab.html"
     End Sub
     Private Sub ButtonX4_Click(sender As Object, e As EventArgs) Handles ButtonX4.Click
-        BlockUrls.Show()
+        ' Modal, as the old window opens it: closing hides the list instead of disposing it.
+        If BlockUrls.PasswordCheck.Checked = True Then BlockUrls.PasswordScreen.Show()
+        BlockUrls.ShowDialog()
     End Sub
     Private Sub ButtonX18_Click(sender As Object, e As EventArgs) Handles ButtonX18.Click
         CanMultiTbCls = False

@@ -443,6 +443,34 @@ Public Class Form1Tests
         End Try
     End Sub
 
+    ' W14: a theme link that answers 404 leaves no file in the Themes folder, so the next start
+    ' opens with the collection as it was.
+    <Fact>
+    Public Sub AddonsPageFailedTheme()
+        Dim server = Serve(Sub(c)
+                               c.Response.StatusCode = 404
+                               c.Response.ContentType = "image/png"
+                           End Sub)
+        Try
+            Dim main = Ui.Start()
+            OpenSettings(main, main.Button12)
+            Dim before = main.ItemPanel2.Items.Count
+            Dim done = False
+            AddHandler main.DownloaderClient.DownloadFileCompleted, Sub() done = True
+            Dim addons = CType(GetType(Form1).GetProperty("WebBrowser1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(main), Awesomium.Windows.Forms.WebControl)
+            addons.Source = New Uri(server.Prefixes.Single() & "Missing_Theme.png")
+            Assert.True(Ui.WaitFor(Function() done))
+            Assert.False(File.Exists(Path.Combine(ThemesFolder, "Missing_Theme.png")))
+            main.Close()
+            main = Relaunch()
+            Assert.True(main.Visible)
+            Assert.Equal(before, main.ItemPanel2.Items.Count)
+        Finally
+            Ui.Finish()
+            server.Close()
+        End Try
+    End Sub
+
     ' W15, W22: the taskbar's buttons open a tab, the settings page (once) and My Collection, which
     ' shows the window's theme.
     <Fact>
@@ -577,40 +605,24 @@ Public Class Form1Tests
     ' W21: every page request carries the program's User-Agent and Referrer (Form1.OnRequest).
     <Fact>
     Public Sub RequestIdentity()
-        Dim listener As New Net.HttpListener
-        Dim port = 20000 + New Random().Next(20000)
-        listener.Prefixes.Add("http://localhost:" & port & "/")
-        listener.Start()
         Dim agent As String = Nothing
         Dim referrer As String = Nothing
-        Dim serve As AsyncCallback = Nothing
-        serve = Sub(r)
-                    Try
-                        Dim c = listener.EndGetContext(r)
-                        listener.BeginGetContext(serve, Nothing)
-                        If c.Request.Url.AbsolutePath = "/" Then
-                            agent = c.Request.UserAgent
-                            referrer = c.Request.Headers("Referer")
-                            Dim body = Text.Encoding.UTF8.GetBytes("<html><head><title>Served</title></head></html>")
-                            c.Response.ContentType = "text/html"
-                            c.Response.OutputStream.Write(body, 0, body.Length)
-                        Else
-                            c.Response.StatusCode = 404
-                        End If
-                        c.Response.Close()
-                    Catch ex As Exception
-                    End Try
-                End Sub
-        listener.BeginGetContext(serve, Nothing)
+        Dim server = Serve(Sub(c)
+                               agent = c.Request.UserAgent
+                               referrer = c.Request.Headers("Referer")
+                               Dim body = Text.Encoding.UTF8.GetBytes("<html><head><title>Served</title></head></html>")
+                               c.Response.ContentType = "text/html"
+                               c.Response.OutputStream.Write(body, 0, body.Length)
+                           End Sub)
         Try
             Dim main = Ui.Start()
-            Ui.CurrentTab(main).WebControlMAINLB.Source = New Uri("http://localhost:" & port & "/")
+            Ui.CurrentTab(main).WebControlMAINLB.Source = New Uri(server.Prefixes.Single())
             Assert.True(Loaded(main, "Served"))
             Assert.EndsWith("MelreRia/3.0.0.0", agent)
             Assert.Equal("http://www.vendor.example", referrer)
         Finally
             Ui.Finish()
-            listener.Close()
+            server.Close()
         End Try
     End Sub
 
@@ -629,8 +641,13 @@ Public Class Form1Tests
             Assert.Equal("http://startpage.example/lbnewtab.html", main.StartUpURL.Text)
             main.ButtonX2.PerformClick()
             Assert.Equal(start, main.StartUpURL.Text)
+            Dim shown = False
+            Ui.WhenShown(Of BlockUrls)(Sub(d)
+                                           shown = True
+                                           d.Close()
+                                       End Sub)
             main.ButtonX4.PerformClick()
-            Assert.True(Global.MelreRia.My.MyProject.Forms.BlockUrls.Visible)
+            Assert.True(shown)
             main.ButtonX7.PerformClick()
             Assert.True({main.CheckBoxX5, main.CheckBoxX6, main.CheckBoxX7, main.CheckBoxX8, main.CheckBoxX9, main.CheckBoxX11}.All(Function(c) c.Checked))
             Dim question As String = Nothing
@@ -659,6 +676,96 @@ Public Class Form1Tests
         End Try
     End Sub
 
+    ' W23: entries added in the block list stay when it is closed and opened again, are blocked in
+    ' a tab and are back after a restart, with no lock screen when no password was set.
+    <Fact>
+    Public Sub BlockListKept()
+        Try
+            Dim main = Ui.Start()
+            OpenSettings(main, main.Button5)
+            BlockList(main, Sub(d)
+                                For Each entry In {"one.example", "two.example"}
+                                    d.TextBoxX4.Text = entry
+                                    Ui.WaitFor(Function() d.GlassButton8.Enabled)
+                                    d.GlassButton8.PerformClick()
+                                Next
+                                d.Close()
+                            End Sub)
+            Dim entries As String() = Nothing
+            BlockList(main, Sub(d)
+                                entries = d.ListBox1.Items.Cast(Of String).ToArray()
+                                d.Close()
+                            End Sub)
+            Assert.Equal({"one.example", "two.example"}, entries)
+            main.Button13.PerformClick()
+            Ui.CurrentTab(main).TextBoxDropDown1.Text = "two.example"
+            Ui.CurrentTab(main).SearchBtn.PerformClick()
+            Assert.True(Ui.CurrentTab(main).BlockedURLpanel.Visible)
+            main.Close()
+            main = Relaunch()
+            OpenSettings(main, main.Button5)
+            Dim locked = True
+            BlockList(main, Sub(d)
+                                entries = d.ListBox1.Items.Cast(Of String).ToArray()
+                                locked = d.PasswordScreen.Visible
+                                d.Close()
+                            End Sub)
+            Assert.Equal({"one.example", "two.example"}, entries)
+            Assert.False(locked)
+        Finally
+            Ui.Finish()
+        End Try
+    End Sub
+
+    ' W23: Get Current, then a password locks the list; a wrong password (OK) shows the hint, the
+    ' right one (Enter) opens it; both are logged in the old window's list, and the lock is back
+    ' after a restart.
+    <Fact>
+    Public Sub BlockListPassword()
+        Try
+            Dim main = Ui.Start()
+            OpenSettings(main, main.Button5)
+            BlockList(main, Sub(d)
+                                d.TextBoxX4.Text = "locked.example"
+                                d.AreonButton2.PerformClick()
+                                Assert.Equal("", d.TextBoxX4.Text)
+                                d.TextBoxX4.Text = "locked.example"
+                                Ui.WaitFor(Function() d.GlassButton8.Enabled)
+                                d.GlassButton8.PerformClick()
+                                Ui.WaitFor(Function() d.AreonButton4.Enabled)
+                                d.TextBoxX1.Text = "secret"
+                                d.TextBoxX2.Text = "a hint"
+                                d.AreonButton4.PerformClick()
+                            End Sub)
+            Dim lockedAtOpen = False
+            Dim hintShown = False
+            BlockList(main, Sub(d)
+                                lockedAtOpen = d.PasswordScreen.Visible
+                                d.TextBoxX3.Text = "wrong"
+                                d.AreonButton5.PerformClick()
+                                hintShown = d.HintLabel.Visible AndAlso d.HintLabel.Text = "a hint"
+                                d.TextBoxX3.Text = "secret"
+                                Ui.Send(d.TextBoxX3, &H100, Keys.Enter, 0)
+                                lockedAtOpen = lockedAtOpen AndAlso Not d.PasswordScreen.Visible
+                                d.AreonButton4.PerformClick()
+                            End Sub)
+            Assert.True(lockedAtOpen)
+            Assert.True(hintShown)
+            Assert.Equal({"Failed attempt to enter Blocked URLs password", "Login to Blocked URLs"}, Global.MelreRia.My.MyProject.Forms.MelreRia.ListBox2.Items.Cast(Of String).ToArray())
+            main.Close()
+            main = Relaunch()
+            OpenSettings(main, main.Button5)
+            Dim lockedAfterRestart = False
+            BlockList(main, Sub(d)
+                                lockedAfterRestart = d.PasswordScreen.Visible AndAlso d.TextBoxX1.Text = "secret"
+                                d.AreonButton6.PerformClick()
+                            End Sub)
+            Assert.True(lockedAfterRestart)
+        Finally
+            Ui.Finish()
+        End Try
+    End Sub
+
 #Region "Helpers"
 
     Private Shared ReadOnly ThemesFolder As String = Path.Combine(Environment.CurrentDirectory, "C:", "MelreRia", "Themes")
@@ -669,6 +776,31 @@ Public Class Form1Tests
         main.Show()
         Ui.WaitFor(Function() Ui.CurrentTab(main) IsNot Nothing AndAlso Ui.CurrentTab(main).WebControlMAINLB.IsDocumentReady)
         Return main
+    End Function
+
+    ' Opens the block list from the Settings page's "Blocked sites..." and uses it while it is shown.
+    Private Shared Sub BlockList(main As Form1, use As Action(Of BlockUrls))
+        Ui.WhenShown(Of BlockUrls)(use)
+        main.ButtonX4.PerformClick()
+    End Sub
+
+    ' Answers each request on localhost as told, until closed; its one prefix is the address.
+    Private Shared Function Serve(respond As Action(Of Net.HttpListenerContext)) As Net.HttpListener
+        Dim listener As New Net.HttpListener
+        listener.Prefixes.Add("http://localhost:" & (20000 + New Random().Next(20000)) & "/")
+        listener.Start()
+        Dim handle As AsyncCallback = Nothing
+        handle = Sub(r)
+                     Try
+                         Dim c = listener.EndGetContext(r)
+                         listener.BeginGetContext(handle, Nothing)
+                         respond(c)
+                         c.Response.Close()
+                     Catch ex As Exception
+                     End Try
+                 End Sub
+        listener.BeginGetContext(handle, Nothing)
+        Return listener
     End Function
 
     Private Shared Function Loaded(main As Form1, title As String) As Boolean

@@ -84,6 +84,8 @@ Module Ui
             f.Dispose()
         Next
         Global.MelreRia.My.MyProject.Forms.Form1 = Nothing
+        Global.MelreRia.My.MyProject.Forms.BlockUrls = Nothing
+        Global.MelreRia.My.MyProject.Forms.MelreRia = Nothing
         Pump(0.1)
     End Sub
 

@@ -569,6 +569,7 @@ Namespace DevComponents.DotNetBar
     ' A column of ExplorerBarGroupItem groups.
     Public Class ExplorerBar
         Inherits FlowLayoutPanel
+        Implements System.ComponentModel.ISupportInitialize
 
         Public ReadOnly Property Groups As SubItemsCollection
         Public ReadOnly Property BackStyle As New ElementStyle
@@ -582,6 +583,12 @@ Namespace DevComponents.DotNetBar
             FlowDirection = FlowDirection.TopDown
             WrapContents = False
             AutoScroll = True
+        End Sub
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
     End Class
 
