@@ -420,7 +420,7 @@ Public Class Form1Tests
         Try
             Dim main = Ui.Start()
             OpenSettings(main, main.Button12)
-            Dim addons = CType(GetType(Form1).GetProperty("WebBrowser1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(main), Awesomium.Windows.Forms.WebControl)
+            Dim addons = AddonsControl(main)
             addons.Source = New Uri(Ui.Page("Store"))
             Assert.True(Ui.WaitFor(Function() addons.Title = "Store"))
             addons.Source = New Uri(Ui.Page("Store Two"))
@@ -457,7 +457,7 @@ Public Class Form1Tests
             Dim before = main.ItemPanel2.Items.Count
             Dim done = False
             AddHandler main.DownloaderClient.DownloadFileCompleted, Sub() done = True
-            Dim addons = CType(GetType(Form1).GetProperty("WebBrowser1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(main), Awesomium.Windows.Forms.WebControl)
+            Dim addons = AddonsControl(main)
             addons.Source = New Uri(server.Prefixes.Single() & "Missing_Theme.png")
             Assert.True(Ui.WaitFor(Function() done))
             Assert.False(File.Exists(Path.Combine(ThemesFolder, "Missing_Theme.png")))
@@ -801,6 +801,11 @@ Public Class Form1Tests
                  End Sub
         listener.BeginGetContext(handle, Nothing)
         Return listener
+    End Function
+
+    ' The add-ons page's web control.
+    Private Shared Function AddonsControl(main As Form1) As Awesomium.Windows.Forms.WebControl
+        Return CType(GetType(Form1).GetProperty("WebBrowser1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(main), Awesomium.Windows.Forms.WebControl)
     End Function
 
     Private Shared Function Loaded(main As Form1, title As String) As Boolean
