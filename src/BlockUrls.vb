@@ -23,9 +23,7 @@ Public Class BlockUrls
     
     Private Sub AreonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AreonButton1.Click
         ListBox1.Items.Remove(ListBox1.SelectedItem)
-        ' Label4 is refreshed only by Timer1_Tick, so this reads the count from the last tick, not
-        ' the count after the removal above.
-        If Label4.Text = "0" Then
+        If ListBox1.Items.Count = 0 Then
             Button1.Visible = True
         Else
             Button1.Visible = False
@@ -33,7 +31,9 @@ Public Class BlockUrls
     End Sub
 
     Private Sub AreonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AreonButton2.Click
-        TextBoxX4.Text = MelreRia.TextBoxX1.Text
+        ' The current page is the one of the last browser tab, as Form1's "Use current page" reads it.
+        Dim LastTab As DevComponents.DotNetBar.SuperTabItem = Form1.SuperTabControl1.Tabs(Form1.SuperTabControl1.Tabs.Count - 1)
+        TextBoxX4.Text = CType(LastTab.AttachedControl.Controls(0), NewTab).WebControlMAINLB.Source.ToString
     End Sub
 
     Private Sub GlassButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassButton8.Click

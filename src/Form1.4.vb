@@ -222,6 +222,7 @@ Partial Public Class Form1
             objReaderBL2.Close()
             Dim objReaderBL3 As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\LB_79tvb876R867rV8.lbrpw")
             BlockUrls.TextBoxX2.Text = objReaderBL3.ReadLine()
+            BlockUrls.HintLabel.Text = BlockUrls.TextBoxX2.Text
             objReaderBL3.Close()
             ' PasswordScreen is shown only when all three block-list files are read without an
             ' exception. Any failure hides it.

@@ -676,13 +676,27 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W23: entries added in the block list stay when it is closed and opened again, are blocked in
-    ' a tab and are back after a restart, with no lock screen when no password was set.
+    ' W23: removing the only entry brings back the close button, which closes the list; entries
+    ' added stay when it is closed and opened again, are blocked in a tab and are back after a
+    ' restart, with no lock screen when no password was set.
     <Fact>
     Public Sub BlockListKept()
         Try
             Dim main = Ui.Start()
             OpenSettings(main, main.Button5)
+            Dim closedByButton = False
+            BlockList(main, Sub(d)
+                                d.TextBoxX4.Text = "solo.example"
+                                Ui.WaitFor(Function() d.GlassButton8.Enabled)
+                                d.GlassButton8.PerformClick()
+                                Ui.WaitFor(Function() d.AreonButton1.Enabled)
+                                d.ListBox1.SelectedItem = "solo.example"
+                                d.AreonButton1.PerformClick()
+                                d.Button1.PerformClick()
+                                closedByButton = Not d.Visible
+                                If d.Visible Then d.Close()
+                            End Sub)
+            Assert.True(closedByButton)
             BlockList(main, Sub(d)
                                 For Each entry In {"one.example", "two.example"}
                                     d.TextBoxX4.Text = entry
@@ -717,18 +731,20 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W23: Get Current, then a password locks the list; a wrong password (OK) shows the hint, the
-    ' right one (Enter) opens it; both are logged in the old window's list, and the lock is back
-    ' after a restart.
+    ' W23: Get Current gives the tab's page, then a password locks the list; a wrong password (OK)
+    ' shows the hint, the right one (Enter) opens it; both are logged in the old window's list, and
+    ' the lock, with its hint, is back after a restart.
     <Fact>
     Public Sub BlockListPassword()
         Try
             Dim main = Ui.Start()
+            Dim page = Ui.CurrentTab(main).WebControlMAINLB.Source.ToString
             OpenSettings(main, main.Button5)
+            Dim current As String = Nothing
             BlockList(main, Sub(d)
                                 d.TextBoxX4.Text = "locked.example"
                                 d.AreonButton2.PerformClick()
-                                Assert.Equal("", d.TextBoxX4.Text)
+                                current = d.TextBoxX4.Text
                                 d.TextBoxX4.Text = "locked.example"
                                 Ui.WaitFor(Function() d.GlassButton8.Enabled)
                                 d.GlassButton8.PerformClick()
@@ -749,6 +765,7 @@ Public Class Form1Tests
                                 lockedAtOpen = lockedAtOpen AndAlso Not d.PasswordScreen.Visible
                                 d.AreonButton4.PerformClick()
                             End Sub)
+            Assert.Equal(page, current)
             Assert.True(lockedAtOpen)
             Assert.True(hintShown)
             Assert.Equal({"Failed attempt to enter Blocked URLs password", "Login to Blocked URLs"}, Global.MelreRia.My.MyProject.Forms.MelreRia.ListBox2.Items.Cast(Of String).ToArray())
@@ -758,9 +775,13 @@ Public Class Form1Tests
             Dim lockedAfterRestart = False
             BlockList(main, Sub(d)
                                 lockedAfterRestart = d.PasswordScreen.Visible AndAlso d.TextBoxX1.Text = "secret"
+                                d.TextBoxX3.Text = "wrong"
+                                d.AreonButton5.PerformClick()
+                                hintShown = d.HintLabel.Visible AndAlso d.HintLabel.Text = "a hint"
                                 d.AreonButton6.PerformClick()
                             End Sub)
             Assert.True(lockedAfterRestart)
+            Assert.True(hintShown)
         Finally
             Ui.Finish()
         End Try
@@ -770,8 +791,10 @@ Public Class Form1Tests
 
     Private Shared ReadOnly ThemesFolder As String = Path.Combine(Environment.CurrentDirectory, "C:", "MelreRia", "Themes")
 
-    ' Starts the program again on the settings files as they are (Ui.Start resets them first).
+    ' Starts the program again on the settings files as they are (Ui.Start resets them first); the
+    ' block list is made anew, as in a new process.
     Private Shared Function Relaunch() As Form1
+        Global.MelreRia.My.MyProject.Forms.BlockUrls = Nothing
         Dim main = Global.MelreRia.My.MyProject.Forms.Form1
         main.Show()
         Ui.WaitFor(Function() Ui.CurrentTab(main) IsNot Nothing AndAlso Ui.CurrentTab(main).WebControlMAINLB.IsDocumentReady)
