@@ -15,9 +15,7 @@ Partial Public Class DesignModeFRM
                 Dim fileSave As New SaveFileDialog
                 fileSave.Filter = "HTML|*.html"
                 If fileSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                    ' This saves FastColoredTextBox1.Html, while the Button9 save writes the plain
-                    ' Text.
-                    File.WriteAllText(fileSave.FileName, FastColoredTextBox1.Html)
+                    File.WriteAllText(fileSave.FileName, FastColoredTextBox1.Text)
                 End If
                 ' cls must be cleared before Me.Close, or the nested FormClosing would ask again.
                 ' If the save dialog is cancelled, the form still closes without writing anything.

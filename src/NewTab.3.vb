@@ -201,8 +201,7 @@ Partial Public Class NewTab
 
         If frm.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
-            ' Writes the contents of RichTextBox1, not the live page, to the chosen file.
-            RichTextBox1.SaveFile(frm.FileName)
+            IO.File.WriteAllText(frm.FileName, FastColoredTextBox1.Text)
 
         End If
     End Sub
@@ -275,8 +274,7 @@ Partial Public Class NewTab
 
         If frm.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
-            ' Same save path as the Save button: RichTextBox1 is written to the chosen file.
-            RichTextBox1.SaveFile(frm.FileName)
+            IO.File.WriteAllText(frm.FileName, FastColoredTextBox1.Text)
 
         End If
     End Sub

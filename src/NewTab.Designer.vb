@@ -58,7 +58,6 @@ Partial Class NewTab
     Friend WithEvents PropertyGrid1 As System.Windows.Forms.PropertyGrid
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents SuperTooltip1 As DevComponents.DotNetBar.SuperTooltip
-    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents ListBoxGetURLS As System.Windows.Forms.ListBox
     Friend WithEvents ButtonItem9 As DevComponents.DotNetBar.ButtonItem
@@ -197,7 +196,6 @@ Partial Class NewTab
         Me.FastColoredTextBox1 = New FastColoredTextBoxNS.FastColoredTextBox()
         Me.ExpandableSplitter2 = New DevComponents.DotNetBar.ExpandableSplitter()
         Me.PropertyGrid1 = New System.Windows.Forms.PropertyGrid()
-        Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Undo = New System.Windows.Forms.Button()
         Me.Redo = New System.Windows.Forms.Button()
@@ -1235,7 +1233,6 @@ Partial Class NewTab
         Me.SuperTabControlPanel1.Controls.Add(Me.FastColoredTextBox1)
         Me.SuperTabControlPanel1.Controls.Add(Me.ExpandableSplitter2)
         Me.SuperTabControlPanel1.Controls.Add(Me.PropertyGrid1)
-        Me.SuperTabControlPanel1.Controls.Add(Me.RichTextBox1)
         Me.SuperTabControlPanel1.Controls.Add(Me.Panel4)
         Me.SuperTabControlPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SuperTabControlPanel1.Name = "SuperTabControlPanel1"
@@ -1265,15 +1262,6 @@ Partial Class NewTab
         Me.PropertyGrid1.Size = New System.Drawing.Size(240, 200)
         Me.PropertyGrid1.TabIndex = 2
         Me.PropertyGrid1.Visible = False
-        '
-        'RichTextBox1
-        '
-        Me.RichTextBox1.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.RichTextBox1.Name = "RichTextBox1"
-        Me.RichTextBox1.Size = New System.Drawing.Size(1000, 44)
-        Me.RichTextBox1.TabIndex = 3
-        Me.RichTextBox1.Text = ""
-        Me.ToolTip1.SetToolTip(Me.RichTextBox1, "Text that Save writes to a file")
         '
         'Panel4
         '

@@ -24,7 +24,7 @@ Public Class EditorTests
         End Try
     End Sub
 
-    ' Exit and the window's close button ask to save: Yes saves the editor's Html, No discards.
+    ' Exit and the window's close button ask to save: Yes saves exactly the editor's page, No discards.
     <Fact>
     Public Sub ExitAsksToSave()
         Try
@@ -34,7 +34,7 @@ Public Class EditorTests
             AnswerFile("Save As", saved, "Save")
             f.Button10.PerformClick()
             Assert.True(f.IsDisposed)
-            Assert.Contains("&lt;p&gt;hello world&lt;/p&gt;", File.ReadAllText(saved))
+            Assert.Equal(Page, File.ReadAllText(saved))
             f = OpenEditor()
             Answer("MelreRia | Save HTML file", Sub(d) Click(d, "No"))
             f.Button6.PerformClick()

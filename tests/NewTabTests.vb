@@ -191,22 +191,23 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T7: Save writes the text box to the chosen file; print to PDF into a chosen folder or beside
-    ' a chosen file, with the print notification.
+    ' T7: Save HTML (the menu's and the Source page's) writes exactly the Source box to the chosen
+    ' file; print to PDF into a chosen folder or beside a chosen file, with the print notification.
     <Fact>
     Public Sub SaveAndPrintToPdf()
         Try
             Open()
             Dim saved = Path.Combine(TempFolder(), "saved.html")
-            Tab.RichTextBox1.Text = "kept words"
+            Dim page = "<html><b>kept words</b></html>"
+            Tab.FastColoredTextBox1.Text = page
             AnswerFile("Save HTML ...", saved, "Save")
             Tab.ButtonItem22.PerformClick()
-            Assert.Contains("kept words", File.ReadAllText(saved))
+            Assert.Equal(page, File.ReadAllText(saved))
             File.Delete(saved)
             Tab.ButtonItem9.PerformClick()
             AnswerFile("Save HTML ...", saved, "Save")
             Tab.Save.PerformClick()
-            Assert.Contains("kept words", File.ReadAllText(saved))
+            Assert.Equal(page, File.ReadAllText(saved))
             Dim folder = TempFolder()
             Answer("Browse For Folder", Sub(d)
                                             CType(d.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d), FolderBrowserDialog).SelectedPath = folder

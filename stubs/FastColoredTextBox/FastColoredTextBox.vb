@@ -1,8 +1,8 @@
 ' Stand-in for FastColoredTextBoxNS (the FastColoredTextBox editor component, not available here):
 ' a multi-line TextBox doing the editing work the project calls for: undo/redo, cut/copy/paste,
 ' insert, find/replace/go-to dialogs, read-only ranges, indent, bookmarks by line, macros of typed
-' keys, folding tag blocks and the text HTML-escaped. It draws no syntax colours: of the look
-' properties only CurrentLineColor shows (over the caret's line); the others are kept as given.
+' keys and folding tag blocks. It draws no syntax colours: of the look properties only
+' CurrentLineColor shows (over the caret's line); the others are kept as given.
 Imports System.ComponentModel
 
 Namespace FastColoredTextBoxNS
@@ -99,13 +99,6 @@ Namespace FastColoredTextBoxNS
         Public ReadOnly Property Selection As Range
             Get
                 Return New Range(Me, SelectionStart, SelectionLength)
-            End Get
-        End Property
-
-        Public ReadOnly Property Html As String
-            Get
-                Dim s As String = Text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;").Replace("""", "&quot;")
-                Return s.Replace(vbCrLf, vbLf).Replace(vbLf, "<br>" & vbCrLf)
             End Get
         End Property
 
