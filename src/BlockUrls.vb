@@ -31,9 +31,7 @@ Public Class BlockUrls
     End Sub
 
     Private Sub AreonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AreonButton2.Click
-        ' The current page is the one of the last browser tab, as Form1's "Use current page" reads it.
-        Dim LastTab As DevComponents.DotNetBar.SuperTabItem = Form1.SuperTabControl1.Tabs(Form1.SuperTabControl1.Tabs.Count - 1)
-        TextBoxX4.Text = CType(LastTab.AttachedControl.Controls(0), NewTab).WebControlMAINLB.Source.ToString
+        TextBoxX4.Text = Form1.CurrentPageAddress()
     End Sub
 
     Private Sub GlassButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassButton8.Click

@@ -699,10 +699,14 @@ Partial Public Class Form1
         StartUpURL.Focus()
         StartUpURL.SelectAll()
     End Sub
-    Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
-        ' The current page is the one of the last browser tab (the settings page is selected).
+    ' The current page is the one of the last browser tab (the settings page is selected); "Use
+    ' current page" and the block list's Get Current read it.
+    Public Function CurrentPageAddress() As String
         Dim LastTab As SuperTabItem = SuperTabControl1.Tabs(SuperTabControl1.Tabs.Count - 1)
-        StartUpURL.Text = CType(LastTab.AttachedControl.Controls(0), NewTab).WebControlMAINLB.Source.ToString
+        Return CType(LastTab.AttachedControl.Controls(0), NewTab).WebControlMAINLB.Source.ToString
+    End Function
+    Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
+        StartUpURL.Text = CurrentPageAddress()
     End Sub
     Private Sub ButtonX3_Click(sender As Object, e As EventArgs) Handles ButtonX3.Click
         StartUpURL.Text = "http://startpage.example/lbnewtab.html"
