@@ -133,8 +133,8 @@ Partial Public Class Form1
         If WebCore.IsRunning = False Then
 
             Dim settings = New WebConfig()
-            ' Remote debugging listens on this local port while the core runs.
-            settings.RemoteDebuggingPort = 9337
+            ' Port 0 keeps remote debugging off, so no local process can inspect or control pages.
+            settings.RemoteDebuggingPort = 0
             WebCore.Initialize(settings)
         End If
         InitializeComponent()
