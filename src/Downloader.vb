@@ -36,6 +36,14 @@ Public Class Downloader
         ElseIf Not Uri.TryCreate(TextBoxX1.Text, UriKind.Absolute, downloadUri) Then
             Label1.Show()
         Else
+            ' A download still running is cancelled first, and has let go of its file before the
+            ' next one starts.
+            If IsDownloading Then
+                DownloaderClient.CancelAsync()
+                Do While DownloaderClient.IsBusy
+                    Application.DoEvents()
+                Loop
+            End If
             Label1.Hide()
             Label2.Hide()
             Label3.Show()
@@ -73,6 +81,7 @@ Public Class Downloader
         Me.Text = "Downloading : " + e.ProgressPercentage.ToString + "%"
     End Sub
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        If IsDownloading Then DownloaderClient.CancelAsync()
         Me.Close()
     End Sub
     Public WithEvents DownloaderClient As System.Net.WebClient

@@ -197,6 +197,7 @@ Public Class DownloadsTests
     <Fact>
     Public Sub Downloader_ShowsTheErrorForABadUrl_SavesAUrlToTheChosenFile()
         Dim server As New Server(300000)
+        Dim slow As New Server(4194304, 100)
         Dim target = Path.Combine(Ui.Folder, "saved.bin")
         File.Delete(target)
         Try
@@ -220,10 +221,22 @@ Public Class DownloadsTests
             Assert.False(downloader.Label1.Visible)
             Assert.Equal(100, downloader.ProgressBarX1.Value)
             Assert.Equal(300000, New FileInfo(target).Length)
+            ' OK again while a download runs cancels it for the new one, and so does Cancel.
+            downloader.TextBoxX1.Text = slow.Prefix & "file.zip"
+            downloader.OK_Button.PerformClick()
+            Dim first = downloader.DownloaderClient
+            downloader.OK_Button.PerformClick()
+            Assert.True(Ui.WaitFor(Function() Not first.IsBusy, 3))
+            Dim second = downloader.DownloaderClient
+            Ui.Pump(0.5)
+            Assert.True(second.IsBusy AndAlso downloader.Label3.Visible)
+            Assert.False(downloader.Label1.Visible)
             downloader.Cancel_Button.PerformClick()
             Assert.True(downloader.IsDisposed)
+            Assert.True(Ui.WaitFor(Function() Not second.IsBusy, 3))
         Finally
             server.Listener.Stop()
+            slow.Listener.Stop()
             File.Delete(target)
             Ui.Finish()
         End Try
