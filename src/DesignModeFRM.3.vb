@@ -16,9 +16,12 @@ Partial Public Class DesignModeFRM
                 fileSave.Filter = "HTML|*.html"
                 If fileSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     File.WriteAllText(fileSave.FileName, FastColoredTextBox1.Text)
+                Else
+                    ' A cancelled save dialog keeps the editor open with its text.
+                    e.Cancel = True
+                    Return
                 End If
                 ' cls must be cleared before Me.Close, or the nested FormClosing would ask again.
-                ' If the save dialog is cancelled, the form still closes without writing anything.
                 cls = False
                 Me.Close()
             ElseIf dlg = vbNo Then
@@ -166,10 +169,11 @@ Partial Public Class DesignModeFRM
             Dim IconAddress As String = "http://" + link.Host + "/favicon.ico"
             Dim RemotePictureRequest As WebRequest = WebRequest.Create(IconAddress)
             ' GetResponse blocks the UI thread until the server answers or the request times out.
-            Dim RemotePictureResponse As HttpWebResponse = RemotePictureRequest.GetResponse
-            Dim RemotePictureStream As Stream = RemotePictureResponse.GetResponseStream
-            Dim RemotePictureBitmap As Image = Image.FromStream(RemotePictureStream)
-            PictureBox1.Image = RemotePictureBitmap
+            Using RemotePictureResponse As HttpWebResponse = RemotePictureRequest.GetResponse
+                Dim RemotePictureStream As Stream = RemotePictureResponse.GetResponseStream
+                Dim RemotePictureBitmap As Image = Image.FromStream(RemotePictureStream)
+                PictureBox1.Image = RemotePictureBitmap
+            End Using
         Catch ex As Exception
             PictureBox1.Image = My.Resources.Page
         End Try

@@ -24,7 +24,8 @@ Public Class EditorTests
         End Try
     End Sub
 
-    ' Exit and the window's close button ask to save: Yes saves exactly the editor's page, No discards.
+    ' Exit and the window's close button ask to save: Yes saves exactly the editor's page (a cancelled
+    ' save keeps the editor open), No discards.
     <Fact>
     Public Sub ExitAsksToSave()
         Try
@@ -35,7 +36,13 @@ Public Class EditorTests
             f.Button10.PerformClick()
             Assert.True(f.IsDisposed)
             Assert.Equal(Page, File.ReadAllText(saved))
+            ' A cancelled save dialog keeps the editor open with its page; No then discards it.
             f = OpenEditor()
+            Answer("MelreRia | Save HTML file", Sub(d) Click(d, "Yes"))
+            Answer("Save As", Sub(d) Click(d, "Cancel"))
+            f.Button10.PerformClick()
+            Assert.False(f.IsDisposed)
+            Assert.Equal(Page, f.FastColoredTextBox1.Text)
             Answer("MelreRia | Save HTML file", Sub(d) Click(d, "No"))
             f.Button6.PerformClick()
             Assert.True(f.IsDisposed)
