@@ -50,7 +50,7 @@ Partial Public Class NewTab
 			PictureBox1.Image = My.Resources.MelreRia_redesigned_logo_blue_small_trusted_page
 			INFOfavicon.Image = My.Resources.MelreRia_redesigned_logo_blue_large_trusted_page
 			Form1.SuperTabControl1.SelectedTab.Image = New Bitmap(My.Resources.MelreRia_redesigned_logo_blue_large_trusted_page, New Size(15, 15))
-		ElseIf IsHostOf(WebControlMAINLB.Source, "northwindsoftware.example") AndAlso WebControlMAINLB.Source.AbsolutePath.StartsWith("/lbtabnew", StringComparison.Ordinal) Then
+		ElseIf IsHostOf(WebControlMAINLB.Source, "northwindsoftware.example") AndAlso WebControlMAINLB.Source.AbsolutePath.StartsWith("/lbnewtab.html", StringComparison.Ordinal) Then
 			PictureBox1.Image = My.Resources.MelreRia_redesigned_logo_blue_small_trusted_page
 			INFOfavicon.Image = My.Resources.MelreRia_redesigned_logo_blue_large_trusted_page
 			Form1.SuperTabControl1.SelectedTab.Image = New Bitmap(My.Resources.MelreRia_redesigned_logo_blue_large_trusted_page, New Size(15, 15))
@@ -67,24 +67,25 @@ Partial Public Class NewTab
 
 				Dim request As WebRequest = WebRequest.Create(ico)
 
-				Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+				Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
-				Dim responseStream As Stream = response.GetResponseStream()
-				Dim img As Image = Image.FromStream(responseStream)
-
-
-				PictureBox1.Image = img
-				INFOfavicon.Image = img
+					Dim responseStream As Stream = response.GetResponseStream()
+					Dim img As Image = Image.FromStream(responseStream)
 
 
-				' The settings and feedback tabs keep their own icons, so only other tabs get the
-				' fetched favicon.
-				If Form1.SettingsTab.IsSelected = True Then
-				ElseIf Form1.FeedbackTab.IsSelected = True Then
-				Else
-					' Tab icons are scaled to 15x15.
-					Form1.SuperTabControl1.SelectedTab.Image = New Bitmap(img, New Size(15, 15))
-				End If
+					PictureBox1.Image = img
+					INFOfavicon.Image = img
+
+
+					' The settings and feedback tabs keep their own icons, so only other tabs get the
+					' fetched favicon.
+					If Form1.SettingsTab.IsSelected = True Then
+					ElseIf Form1.FeedbackTab.IsSelected = True Then
+					Else
+						' Tab icons are scaled to 15x15.
+						Form1.SuperTabControl1.SelectedTab.Image = New Bitmap(img, New Size(15, 15))
+					End If
+				End Using
 			Catch ex As Exception
 				PictureBox1.Image = My.Resources.Page
 				If Form1.SettingsTab.IsSelected = True Then

@@ -38,10 +38,12 @@ Partial Public Class NewTab
                 imageRequest = System.Net.WebRequest.Create(favURL)
                 imageResponse = imageRequest.GetResponse
 
-                Dim responseStream As System.IO.Stream
-                responseStream = imageResponse.GetResponseStream
-                Dim bmp As System.Drawing.Image = System.Drawing.Bitmap.FromStream(responseStream)
-                PictureBox1.Image = bmp
+                Using imageResponse
+                    Dim responseStream As System.IO.Stream
+                    responseStream = imageResponse.GetResponseStream
+                    Dim bmp As System.Drawing.Image = System.Drawing.Bitmap.FromStream(responseStream)
+                    PictureBox1.Image = bmp
+                End Using
                 ' The tab title changes only when the favicon loads. A missing icon, a response
                 ' that is not an image, or no source at all falls to the generic Page icon and
                 ' leaves the title as it was.
@@ -83,8 +85,8 @@ Partial Public Class NewTab
 
    
     Private Sub GeckoWebbrowser1_WindowClose(ByVal sender As Object, ByVal e As Awesomium.Core.WindowCloseEventArgs) Handles WebControlMAINLB.WindowClose
-        ' This closes whichever tab is selected in Form1 at that moment.
-        Form1.SuperTabControl1.SelectedTab.Close()
+        ' This closes the tab that holds this page, whichever tab is selected.
+        CType(Me.Parent, DevComponents.DotNetBar.SuperTabControlPanel).TabItem.Close()
     End Sub
 
     Private Sub ZoomTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomTimer.Tick
