@@ -30,6 +30,15 @@ Public Class BlockUrls
         End If
     End Sub
 
+    ''' <summary>
+    ''' Whether the address is on the list: an entry matches it whatever its scheme, letter case
+    ''' or trailing slash.
+    ''' </summary>
+    Public Function IsBlocked(address As String) As Boolean
+        Dim bare = Function(a As String) System.Text.RegularExpressions.Regex.Replace(a.Trim().ToLowerInvariant(), "^[a-z][a-z0-9+.-]*://", "").TrimEnd("/"c)
+        Return ListBox1.Items.Cast(Of Object)().Any(Function(entry) bare(entry.ToString()) = bare(address))
+    End Function
+
     Private Sub AreonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AreonButton2.Click
         TextBoxX4.Text = Form1.CurrentPageAddress()
     End Sub

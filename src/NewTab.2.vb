@@ -23,10 +23,10 @@ Partial Public Class NewTab
             If key = Keys.Enter Then
 
 
-                If BlockUrls.ListBox1.Items.Contains(TextBoxDropDown1.Text) Then
+                If BlockUrls.IsBlocked(TextBoxDropDown1.Text) Then
                     BlockedURLpanel.Show()
                     PictureBox1.Image = My.Resources.blocked_medium
-                ElseIf TextBoxDropDown1.Text.Contains("about:") Then
+                ElseIf TextBoxDropDown1.Text.StartsWith("about:") Then
                     WebControlMAINLB.Source = New Uri(TextBoxDropDown1.Text)
                 ElseIf TextBoxDropDown1.Text.Contains("file:///") Then
                     WebControlMAINLB.Source = New Uri(TextBoxDropDown1.Text)
@@ -35,11 +35,11 @@ Partial Public Class NewTab
                 ElseIf Form1.SearchEngineSelect.Text = "Google Search" Then
                     If TextBoxDropDown1.Text.Contains(".") Then
                         If TextBoxDropDown1.Text.Contains(" ") Then
-                            ' The typed text is appended with no encoding step here. Each
+                            ' The typed text is appended URL-encoded. Each
                             ' successful branch sets the Awesomium source first, then sends the
                             ' hidden WebbrowserEDITOR to a matching address.
-                            WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" & TextBoxDropDown1.Text)
-                            WebbrowserEDITOR.Navigate("http://www.google.com/#q=" & TextBoxDropDown1.Text)
+                            WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                            WebbrowserEDITOR.Navigate("http://www.google.com/#q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                             ' Suppressing the key press keeps the Enter from reaching the text box
                             ' after navigation has started.
                             e.SuppressKeyPress = True
@@ -68,8 +68,8 @@ Partial Public Class NewTab
                             End If
                         End If
                     Else
-                        WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" & TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("http://www.google.com/#q=" & TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("http://www.google.com/#q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                         e.SuppressKeyPress = True
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
@@ -77,8 +77,8 @@ Partial Public Class NewTab
                 ElseIf Form1.SearchEngineSelect.Text = "Yahoo Search" Then
                     If TextBoxDropDown1.Text.Contains(".") Then
                         If TextBoxDropDown1.Text.Contains(" ") Then
-                            WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" & TextBoxDropDown1.Text)
-                            WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" & TextBoxDropDown1.Text)
+                            WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                            WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                             e.SuppressKeyPress = True
                             TextBoxDropDown1.DeselectAll()
                             DropDownPanel.Hide()
@@ -105,8 +105,8 @@ Partial Public Class NewTab
                             End If
                         End If
                     Else
-                        WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" & TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" & TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                         e.SuppressKeyPress = True
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
@@ -114,8 +114,8 @@ Partial Public Class NewTab
                 ElseIf Form1.SearchEngineSelect.Text = "Bing Search" Then
                     If TextBoxDropDown1.Text.Contains(".") Then
                         If TextBoxDropDown1.Text.Contains(" ") Then
-                            WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" & TextBoxDropDown1.Text)
-                            WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" & TextBoxDropDown1.Text)
+                            WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                            WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                             e.SuppressKeyPress = True
                             TextBoxDropDown1.DeselectAll()
                             DropDownPanel.Hide()
@@ -142,8 +142,8 @@ Partial Public Class NewTab
                             End If
                         End If
                     Else
-                        WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" & TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" & TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                         e.SuppressKeyPress = True
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
@@ -151,8 +151,8 @@ Partial Public Class NewTab
                 ElseIf Form1.SearchEngineSelect.Text = "Ask" Then
                     If TextBoxDropDown1.Text.Contains(".") Then
                         If TextBoxDropDown1.Text.Contains(" ") Then
-                            WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" & TextBoxDropDown1.Text)
-                            WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" & TextBoxDropDown1.Text)
+                            WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                            WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                             e.SuppressKeyPress = True
                             TextBoxDropDown1.DeselectAll()
                             DropDownPanel.Hide()
@@ -179,8 +179,8 @@ Partial Public Class NewTab
                             End If
                         End If
                     Else
-                        WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" & TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" & TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                         e.SuppressKeyPress = True
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
@@ -188,8 +188,8 @@ Partial Public Class NewTab
                 ElseIf Form1.SearchEngineSelect.Text = "Amazon" Then
                     If TextBoxDropDown1.Text.Contains(".") Then
                         If TextBoxDropDown1.Text.Contains(" ") Then
-                            WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & TextBoxDropDown1.Text)
-                            WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & TextBoxDropDown1.Text)
+                            WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                            WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                             e.SuppressKeyPress = True
                             TextBoxDropDown1.DeselectAll()
                             DropDownPanel.Hide()
@@ -215,8 +215,8 @@ Partial Public Class NewTab
                             End If
                         End If
                     Else
-                        WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                         e.SuppressKeyPress = True
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
@@ -224,8 +224,8 @@ Partial Public Class NewTab
                 ElseIf Form1.SearchEngineSelect.Text = "Facebook Search" Then
                     If TextBoxDropDown1.Text.Contains(".") Then
                         If TextBoxDropDown1.Text.Contains(" ") Then
-                            WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" & TextBoxDropDown1.Text)
-                            WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" & TextBoxDropDown1.Text)
+                            WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                            WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                             e.SuppressKeyPress = True
                             TextBoxDropDown1.DeselectAll()
                             DropDownPanel.Hide()
@@ -251,8 +251,8 @@ Partial Public Class NewTab
                             End If
                         End If
                     Else
-                        WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" & TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" & TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                         e.SuppressKeyPress = True
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
@@ -260,8 +260,8 @@ Partial Public Class NewTab
                 ElseIf Form1.SearchEngineSelect.Text = "Twitter Search" Then
                     If TextBoxDropDown1.Text.Contains(".") Then
                         If TextBoxDropDown1.Text.Contains(" ") Then
-                            WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" & TextBoxDropDown1.Text)
-                            WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" & TextBoxDropDown1.Text)
+                            WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                            WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                             e.SuppressKeyPress = True
                             TextBoxDropDown1.DeselectAll()
                             DropDownPanel.Hide()
@@ -287,8 +287,8 @@ Partial Public Class NewTab
                             End If
                         End If
                     Else
-                        WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" & TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" & TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                         e.SuppressKeyPress = True
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
@@ -296,8 +296,8 @@ Partial Public Class NewTab
                 Else
                     If TextBoxDropDown1.Text.Contains(".") Then
                         If TextBoxDropDown1.Text.Contains(" ") Then
-                            WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" & TextBoxDropDown1.Text)
-                            WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" & TextBoxDropDown1.Text)
+                            WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                            WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                             e.SuppressKeyPress = True
                             TextBoxDropDown1.DeselectAll()
                             DropDownPanel.Hide()
@@ -323,8 +323,8 @@ Partial Public Class NewTab
                             End If
                         End If
                     Else
-                        WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" & TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" & TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" & Uri.EscapeDataString(TextBoxDropDown1.Text))
                         e.SuppressKeyPress = True
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()

@@ -18,11 +18,11 @@ Partial Public Class NewTab
 
 
             'CHECK TO SEE IF URL IS BLOCKED
-            If BlockUrls.ListBox1.Items.Contains(TextBoxDropDown1.Text) = True Then
+            If BlockUrls.IsBlocked(TextBoxDropDown1.Text) = True Then
                 BlockedURLpanel.Show()
                 PictureBox1.Image = My.Resources.blocked_medium
 
-            ElseIf TextBoxDropDown1.Text.Contains("about:") = True Then
+            ElseIf TextBoxDropDown1.Text.StartsWith("about:") = True Then
                 ' Only the main control navigates on these three branches. WebbrowserEDITOR and
                 ' the drop-down panel are left as they were.
                 WebControlMAINLB.Source = New Uri(TextBoxDropDown1.Text)
@@ -39,12 +39,12 @@ Partial Public Class NewTab
             ElseIf Form1.SearchEngineSelect.Text = "Google Search" Then
                 If TextBoxDropDown1.Text.Contains(".") = True Then
                     If TextBoxDropDown1.Text.Contains(" ") = True Then
-                        ' The query is appended as typed, with no encoding, so an "&" or "#" in it
-                        ' becomes part of the address structure rather than the search words.
-                        WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" + TextBoxDropDown1.Text)
+                        ' The query is appended URL-encoded, so an "&" or "#" in it stays part of
+                        ' the search words.
+                        WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                         ' Each search or address branch sends the same address to WebbrowserEDITOR
                         ' as to the visible control, so the two stay on the same page.
-                        WebbrowserEDITOR.Navigate("http://www.google.com/#q=" + TextBoxDropDown1.Text)
+                        WebbrowserEDITOR.Navigate("http://www.google.com/#q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
 
                         ' The selection is cleared and the suggestion panel closed only after a
                         ' navigation has been started. The blocked and scheme branches skip this
@@ -70,8 +70,8 @@ Partial Public Class NewTab
                     End If
 
                 Else
-                    WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" + TextBoxDropDown1.Text)
-                    WebbrowserEDITOR.Navigate("http://www.google.com/#q=" + TextBoxDropDown1.Text)
+                    WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                    WebbrowserEDITOR.Navigate("http://www.google.com/#q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
 
                     TextBoxDropDown1.DeselectAll()
                     DropDownPanel.Hide()
@@ -81,8 +81,8 @@ Partial Public Class NewTab
             ElseIf Form1.SearchEngineSelect.Text = "Yahoo Search" Then
                 If TextBoxDropDown1.Text.Contains(".") = True Then
                     If TextBoxDropDown1.Text.Contains(" ") = True Then
-                        WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" + TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" + TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
                     ElseIf TextBoxDropDown1.Text.Contains("http://") = True Then
@@ -102,8 +102,8 @@ Partial Public Class NewTab
                         DropDownPanel.Hide()
                     End If
                 Else
-                    WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" + TextBoxDropDown1.Text)
-                    WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" + TextBoxDropDown1.Text)
+                    WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                    WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                     TextBoxDropDown1.DeselectAll()
                     DropDownPanel.Hide()
 
@@ -112,8 +112,8 @@ Partial Public Class NewTab
             ElseIf Form1.SearchEngineSelect.Text = "Bing Search" Then
                 If TextBoxDropDown1.Text.Contains(".") = True Then
                     If TextBoxDropDown1.Text.Contains(" ") = True Then
-                        WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" + TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" + TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
                     ElseIf TextBoxDropDown1.Text.Contains("http://") = True Then
@@ -133,8 +133,8 @@ Partial Public Class NewTab
                         DropDownPanel.Hide()
                     End If
                 Else
-                    WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" + TextBoxDropDown1.Text)
-                    WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" + TextBoxDropDown1.Text)
+                    WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                    WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                     TextBoxDropDown1.DeselectAll()
                     DropDownPanel.Hide()
                 End If
@@ -142,8 +142,8 @@ Partial Public Class NewTab
             ElseIf Form1.SearchEngineSelect.Text = "Ask" Then
                 If TextBoxDropDown1.Text.Contains(".") = True Then
                     If TextBoxDropDown1.Text.Contains(" ") = True Then
-                        WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" + TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" + TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
                     ElseIf TextBoxDropDown1.Text.Contains("http://") = True Then
@@ -163,8 +163,8 @@ Partial Public Class NewTab
                         DropDownPanel.Hide()
                     End If
                 Else
-                    WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" + TextBoxDropDown1.Text)
-                    WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" + TextBoxDropDown1.Text)
+                    WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                    WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                     TextBoxDropDown1.DeselectAll()
                     DropDownPanel.Hide()
 
@@ -173,8 +173,8 @@ Partial Public Class NewTab
             ElseIf Form1.SearchEngineSelect.Text = "Amazon" Then
                 If TextBoxDropDown1.Text.Contains(".") = True Then
                     If TextBoxDropDown1.Text.Contains(" ") = True Then
-                        WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" + TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" + TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
                     ElseIf TextBoxDropDown1.Text.Contains("http://") = True Then
@@ -194,8 +194,8 @@ Partial Public Class NewTab
                         DropDownPanel.Hide()
                     End If
                 Else
-                    WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" + TextBoxDropDown1.Text)
-                    WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" + TextBoxDropDown1.Text)
+                    WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                    WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                     TextBoxDropDown1.DeselectAll()
                     DropDownPanel.Hide()
 
@@ -204,8 +204,8 @@ Partial Public Class NewTab
             ElseIf Form1.SearchEngineSelect.Text = "Facebook Search" Then
                 If TextBoxDropDown1.Text.Contains(".") = True Then
                     If TextBoxDropDown1.Text.Contains(" ") = True Then
-                        WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" + TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" + TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
                     ElseIf TextBoxDropDown1.Text.Contains("http://") = True Then
@@ -225,8 +225,8 @@ Partial Public Class NewTab
                         DropDownPanel.Hide()
                     End If
                 Else
-                    WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" + TextBoxDropDown1.Text)
-                    WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" + TextBoxDropDown1.Text)
+                    WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                    WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                     TextBoxDropDown1.DeselectAll()
                     DropDownPanel.Hide()
 
@@ -235,8 +235,8 @@ Partial Public Class NewTab
             ElseIf Form1.SearchEngineSelect.Text = "Twitter Search" Then
                 If TextBoxDropDown1.Text.Contains(".") = True Then
                     If TextBoxDropDown1.Text.Contains(" ") = True Then
-                        WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" + TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" + TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
                     ElseIf TextBoxDropDown1.Text.Contains("http://") = True Then
@@ -256,8 +256,8 @@ Partial Public Class NewTab
                         DropDownPanel.Hide()
                     End If
                 Else
-                    WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" + TextBoxDropDown1.Text)
-                    WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" + TextBoxDropDown1.Text)
+                    WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                    WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                     TextBoxDropDown1.DeselectAll()
                     DropDownPanel.Hide()
 
@@ -270,8 +270,8 @@ Partial Public Class NewTab
                         ' This is reached when the engine setting matches none of the names above.
                         ' The comparison is exact and case-sensitive, and an empty setting also
                         ' lands here.
-                        WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" + TextBoxDropDown1.Text)
-                        WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" + TextBoxDropDown1.Text)
+                        WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                        WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                         TextBoxDropDown1.DeselectAll()
                         DropDownPanel.Hide()
                     ElseIf TextBoxDropDown1.Text.Contains("http://") = True Then
@@ -291,8 +291,8 @@ Partial Public Class NewTab
                         DropDownPanel.Hide()
                     End If
                 Else
-                    WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" + TextBoxDropDown1.Text)
-                    WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" + TextBoxDropDown1.Text)
+                    WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
+                    WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" + Uri.EscapeDataString(TextBoxDropDown1.Text))
                     TextBoxDropDown1.DeselectAll()
                     DropDownPanel.Hide()
                 End If
@@ -351,6 +351,8 @@ Partial Public Class NewTab
     End Sub
 
     Private Sub TextBoxDropDown1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxDropDown1.GotFocus
+        ' The history list is one control for all tabs: the drop-down shown takes it.
+        ControlContainerItem1.Control = Form1.ListBoxItem
         DropDownPanel.Show()
     End Sub
     Private Sub TextBoxDropDown1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxDropDown1.Click, TextBoxDropDown1.DoubleClick
@@ -409,6 +411,7 @@ Partial Public Class NewTab
                     PictureBoxGetImage.Image.Save(sfd.FileName, format)
                 End If
             End If
+            sfd.Dispose()
 
         End If
     End Sub

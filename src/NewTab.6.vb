@@ -79,14 +79,14 @@ Partial Public Class NewTab
         ' turned into a Uri and the rest of the handler is abandoned.
         qcexpand.Hide()
         Try
-            If BlockUrls.ListBox1.Items.Contains(WebControlMAINLB.Selection.Text) Then
+            If BlockUrls.IsBlocked(WebControlMAINLB.Selection.Text) Then
                 BlockedURLpanel.Show()
                 PictureBox1.Image = My.Resources.blocked_medium
             Else
-                ' Contains matches anywhere in the text, not only at the start. When one matches,
-                ' the selection is loaded as an address and the search-engine branches below are
-                ' never reached.
-                If WebControlMAINLB.Selection.Text.Contains("about:") Then
+                ' about: is matched at the start and the other two anywhere in the text. When one
+                ' matches, the selection is loaded as an address and the search-engine branches
+                ' below are never reached.
+                If WebControlMAINLB.Selection.Text.StartsWith("about:") Then
                     WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                 Else
                     If WebControlMAINLB.Selection.Text.Contains("file:///") Then
@@ -104,14 +104,14 @@ Partial Public Class NewTab
                                         ' Both browsers are sent to the target. WebControlMAINLB
                                         ' shows the page, and WebbrowserEDITOR loads it so its
                                         ' DocumentCompleted can list the links and images.
-                                        WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" & WebControlMAINLB.Selection.Text)
-                                        WebbrowserEDITOR.Navigate("http://www.google.com/#q=" & WebControlMAINLB.Selection.Text)
+                                        WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                        WebbrowserEDITOR.Navigate("http://www.google.com/#q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                         ' DropDownPanel is hidden only after both navigations. If
                                         ' New Uri throws on malformed text, the catch below skips
                                         ' this line and the panel stays open.
                                         DropDownPanel.Hide()
                                     Else
-                                        If WebControlMAINLB.Selection.Text.Contains("http://") Then
+                                        If WebControlMAINLB.Selection.Text.Contains("http://") OrElse WebControlMAINLB.Selection.Text.Contains("https://") Then
                                             WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                                             WebbrowserEDITOR.Navigate(WebControlMAINLB.Selection.Text)
                                             DropDownPanel.Hide()
@@ -122,19 +122,19 @@ Partial Public Class NewTab
                                         End If
                                     End If
                                 Else
-                                    WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" & WebControlMAINLB.Selection.Text)
-                                    WebbrowserEDITOR.Navigate("http://www.google.com/#q=" & WebControlMAINLB.Selection.Text)
+                                    WebControlMAINLB.Source = New Uri("http://www.google.com/#q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                    WebbrowserEDITOR.Navigate("http://www.google.com/#q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                     DropDownPanel.Hide()
                                 End If
                             Else
                                 If Form1.SearchEngineSelect.Text = "Yahoo Search" Then
                                     If WebControlMAINLB.Selection.Text.Contains(".") Then
                                         If WebControlMAINLB.Selection.Text.Contains(" ") Then
-                                            WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" & WebControlMAINLB.Selection.Text)
-                                            WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" & WebControlMAINLB.Selection.Text)
+                                            WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                            WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                             DropDownPanel.Hide()
                                         Else
-                                            If WebControlMAINLB.Selection.Text.Contains("http://") Then
+                                            If WebControlMAINLB.Selection.Text.Contains("http://") OrElse WebControlMAINLB.Selection.Text.Contains("https://") Then
                                                 WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                                                 WebbrowserEDITOR.Navigate(WebControlMAINLB.Selection.Text)
                                                 DropDownPanel.Hide()
@@ -145,19 +145,19 @@ Partial Public Class NewTab
                                             End If
                                         End If
                                     Else
-                                        WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" & WebControlMAINLB.Selection.Text)
-                                        WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" & WebControlMAINLB.Selection.Text)
+                                        WebControlMAINLB.Source = New Uri("http://search.yahoo.com/search?&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                        WebbrowserEDITOR.Navigate("http://search.yahoo.com/search?&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                         DropDownPanel.Hide()
                                     End If
                                 Else
                                     If Form1.SearchEngineSelect.Text = "Bing Search" Then
                                         If WebControlMAINLB.Selection.Text.Contains(".") Then
                                             If WebControlMAINLB.Selection.Text.Contains(" ") Then
-                                                WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" & WebControlMAINLB.Selection.Text)
-                                                WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" & WebControlMAINLB.Selection.Text)
+                                                WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                                WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                                 DropDownPanel.Hide()
                                             Else
-                                                If WebControlMAINLB.Selection.Text.Contains("http://") Then
+                                                If WebControlMAINLB.Selection.Text.Contains("http://") OrElse WebControlMAINLB.Selection.Text.Contains("https://") Then
                                                     WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                                                     WebbrowserEDITOR.Navigate(WebControlMAINLB.Selection.Text)
                                                     DropDownPanel.Hide()
@@ -168,19 +168,19 @@ Partial Public Class NewTab
                                                 End If
                                             End If
                                         Else
-                                            WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" & WebControlMAINLB.Selection.Text)
-                                            WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" & WebControlMAINLB.Selection.Text)
+                                            WebControlMAINLB.Source = New Uri("http://www.bing.com/search?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                            WebbrowserEDITOR.Navigate("http://www.bing.com/search?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                             DropDownPanel.Hide()
                                         End If
                                     Else
                                         If Form1.SearchEngineSelect.Text = "Ask" Then
                                             If WebControlMAINLB.Selection.Text.Contains(".") Then
                                                 If WebControlMAINLB.Selection.Text.Contains(" ") Then
-                                                    WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" & WebControlMAINLB.Selection.Text)
-                                                    WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" & WebControlMAINLB.Selection.Text)
+                                                    WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                                    WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                                     DropDownPanel.Hide()
                                                 Else
-                                                    If WebControlMAINLB.Selection.Text.Contains("http://") Then
+                                                    If WebControlMAINLB.Selection.Text.Contains("http://") OrElse WebControlMAINLB.Selection.Text.Contains("https://") Then
                                                         WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                                                         WebbrowserEDITOR.Navigate(WebControlMAINLB.Selection.Text)
                                                         DropDownPanel.Hide()
@@ -191,19 +191,19 @@ Partial Public Class NewTab
                                                     End If
                                                 End If
                                             Else
-                                                WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" & WebControlMAINLB.Selection.Text)
-                                                WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" & WebControlMAINLB.Selection.Text)
+                                                WebControlMAINLB.Source = New Uri("http://www.ask.com/web?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                                WebbrowserEDITOR.Navigate("http://www.ask.com/web?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                                 DropDownPanel.Hide()
                                             End If
                                         Else
                                             If Form1.SearchEngineSelect.Text = "Amazon" Then
                                                 If WebControlMAINLB.Selection.Text.Contains(".") Then
                                                     If WebControlMAINLB.Selection.Text.Contains(" ") Then
-                                                        WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & WebControlMAINLB.Selection.Text)
-                                                        WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & WebControlMAINLB.Selection.Text)
+                                                        WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                                        WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                                         DropDownPanel.Hide()
                                                     Else
-                                                        If WebControlMAINLB.Selection.Text.Contains("http://") Then
+                                                        If WebControlMAINLB.Selection.Text.Contains("http://") OrElse WebControlMAINLB.Selection.Text.Contains("https://") Then
                                                             WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                                                             WebbrowserEDITOR.Navigate(WebControlMAINLB.Selection.Text)
                                                             DropDownPanel.Hide()
@@ -214,19 +214,19 @@ Partial Public Class NewTab
                                                         End If
                                                     End If
                                                 Else
-                                                    WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & WebControlMAINLB.Selection.Text)
-                                                    WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & WebControlMAINLB.Selection.Text)
+                                                    WebControlMAINLB.Source = New Uri("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                                    WebbrowserEDITOR.Navigate("http://www.amazon.com/s/ref=nb_sb_noss?url=search-alias%3Daps&field-keywords=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                                     DropDownPanel.Hide()
                                                 End If
                                             Else
                                                 If Form1.SearchEngineSelect.Text = "Facebook Search" Then
                                                     If WebControlMAINLB.Selection.Text.Contains(".") Then
                                                         If WebControlMAINLB.Selection.Text.Contains(" ") Then
-                                                            WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" & WebControlMAINLB.Selection.Text)
-                                                            WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" & WebControlMAINLB.Selection.Text)
+                                                            WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                                            WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                                             DropDownPanel.Hide()
                                                         Else
-                                                            If WebControlMAINLB.Selection.Text.Contains("http://") Then
+                                                            If WebControlMAINLB.Selection.Text.Contains("http://") OrElse WebControlMAINLB.Selection.Text.Contains("https://") Then
                                                                 WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                                                                 WebbrowserEDITOR.Navigate(WebControlMAINLB.Selection.Text)
                                                                 DropDownPanel.Hide()
@@ -237,19 +237,19 @@ Partial Public Class NewTab
                                                             End If
                                                         End If
                                                     Else
-                                                        WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" & WebControlMAINLB.Selection.Text)
-                                                        WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" & WebControlMAINLB.Selection.Text)
+                                                        WebControlMAINLB.Source = New Uri("https://www.facebook.com/search/results.php?init=quick&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                                        WebbrowserEDITOR.Navigate("https://www.facebook.com/search/results.php?init=quick&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                                         DropDownPanel.Hide()
                                                     End If
                                                 Else
                                                     If Form1.SearchEngineSelect.Text = "Twitter Search" Then
                                                         If WebControlMAINLB.Selection.Text.Contains(".") Then
                                                             If WebControlMAINLB.Selection.Text.Contains(" ") Then
-                                                                WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" & WebControlMAINLB.Selection.Text)
-                                                                WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" & WebControlMAINLB.Selection.Text)
+                                                                WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                                                WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                                                 DropDownPanel.Hide()
                                                             Else
-                                                                If WebControlMAINLB.Selection.Text.Contains("http://") Then
+                                                                If WebControlMAINLB.Selection.Text.Contains("http://") OrElse WebControlMAINLB.Selection.Text.Contains("https://") Then
                                                                     WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                                                                     WebbrowserEDITOR.Navigate(WebControlMAINLB.Selection.Text)
                                                                     DropDownPanel.Hide()
@@ -260,18 +260,18 @@ Partial Public Class NewTab
                                                                 End If
                                                             End If
                                                         Else
-                                                            WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" & WebControlMAINLB.Selection.Text)
-                                                            WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" & WebControlMAINLB.Selection.Text)
+                                                            WebControlMAINLB.Source = New Uri("https://twitter.com/search?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                                            WebbrowserEDITOR.Navigate("https://twitter.com/search?q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                                             DropDownPanel.Hide()
                                                         End If
                                                     Else
                                                         If WebControlMAINLB.Selection.Text.Contains(".") Then
                                                             If WebControlMAINLB.Selection.Text.Contains(" ") Then
-                                                                WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" & WebControlMAINLB.Selection.Text)
-                                                                WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" & WebControlMAINLB.Selection.Text)
+                                                                WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                                                WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                                                 DropDownPanel.Hide()
                                                             Else
-                                                                If WebControlMAINLB.Selection.Text.Contains("http://") Then
+                                                                If WebControlMAINLB.Selection.Text.Contains("http://") OrElse WebControlMAINLB.Selection.Text.Contains("https://") Then
                                                                     WebControlMAINLB.Source = New Uri(WebControlMAINLB.Selection.Text)
                                                                     WebbrowserEDITOR.Navigate(WebControlMAINLB.Selection.Text)
                                                                     DropDownPanel.Hide()
@@ -282,8 +282,8 @@ Partial Public Class NewTab
                                                                 End If
                                                             End If
                                                         Else
-                                                            WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" & WebControlMAINLB.Selection.Text)
-                                                            WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" & WebControlMAINLB.Selection.Text)
+                                                            WebControlMAINLB.Source = New Uri("https://www.google.com.au/search?&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
+                                                            WebbrowserEDITOR.Navigate("https://www.google.com.au/search?&q=" & Uri.EscapeDataString(WebControlMAINLB.Selection.Text))
                                                             DropDownPanel.Hide()
                                                         End If
 
