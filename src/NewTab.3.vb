@@ -133,9 +133,11 @@ Partial Public Class NewTab
         FileSelectBadge.Hide()
         ' The view takes focus once loading ends. The address drop-down panel is hidden first.
         WebControlMAINLB.Focus()
-        WebControlMAINLB.CreateGraphics.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
-        WebControlMAINLB.CreateGraphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-        WebControlMAINLB.CreateGraphics.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
+        Using g As Graphics = WebControlMAINLB.CreateGraphics
+            g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
+            g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+            g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
+        End Using
     End Sub
     Private Sub GeckoWebBrowser1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles WebControlMAINLB.DragDrop
         e.Effect = DragDropEffects.Link
@@ -208,13 +210,15 @@ Partial Public Class NewTab
 
     Private Sub ListBoxGetIMAGES_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBoxGetIMAGES.DoubleClick
 
-        ' Assumes an item is selected; SelectedItem is Nothing when the list has no selection.
+        ' A double-click with no item selected opens nothing.
+        If ListBoxGetIMAGES.SelectedItem Is Nothing Then Return
         Form1.NewLinkTab = ListBoxGetIMAGES.SelectedItem.ToString
         Form1.NewLinkTabClick()
     End Sub
 
     Private Sub ListBoxGetIMAGES_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBoxGetIMAGES.SelectedValueChanged
         ' This event also fires when the selection is cleared, and SelectedItem is then Nothing.
+        If ListBoxGetIMAGES.SelectedItem Is Nothing Then Return
         PictureBoxGetImage.ImageLocation = ListBoxGetIMAGES.SelectedItem.ToString()
         LabelGetURL.Text = ListBoxGetIMAGES.SelectedItem.ToString
 
@@ -367,7 +371,8 @@ Partial Public Class NewTab
 
     Private Sub ListBoxGetURLS_DoubleClick(sender As Object, e As EventArgs) Handles ListBoxGetURLS.DoubleClick
         ' The address is stored on Form1 before NewLinkTabClick is called. The image list and the
-        ' about link follow the same order.
+        ' about link follow the same order. A double-click with no item selected opens nothing.
+        If ListBoxGetURLS.SelectedItem Is Nothing Then Return
         Form1.NewLinkTab = ListBoxGetURLS.SelectedItem.ToString
         Form1.NewLinkTabClick()
     End Sub

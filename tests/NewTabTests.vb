@@ -10,7 +10,7 @@ Public Class NewTabTests
     Private Main As Form1
     Private Tab As NewTab
 
-    ' T1: Enter and SearchBtn search words with the chosen engine and open addresses (https kept).
+    ' T1: Enter and SearchBtn search words (encoded) with the chosen engine and open addresses (https kept).
     <Fact>
     Public Sub NavigateSearchesWithEachEngineAndOpensAddresses()
         Try
@@ -27,6 +27,8 @@ Public Class NewTabTests
                     Main.SearchEngineSelect.Text = engines(i)
                     Assert.Equal(New Uri(engines(i + 1) & "cats").ToString(), Go("cats", byButton))
                     Assert.Equal(New Uri(engines(i + 1) & "cat.example today").ToString(), Go("cat.example today", byButton))
+                    Go("cats & dogs #1", byButton)
+                    Assert.EndsWith("cats%20%26%20dogs%20%231", Tab.WebControlMAINLB.Source.AbsoluteUri)
                     Assert.Equal("http://cat.example/", Go("cat.example", byButton))
                     Assert.Equal("http://cat.example/a", Go("http://cat.example/a", byButton))
                     Assert.Equal("https://cat.example/a", Go("https://cat.example/a", byButton))
@@ -38,7 +40,8 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T1: a block list entry shows the blocked page (T17: which closes); about:, file: and javascript:
+    ' T1: a block list entry shows the blocked page, whatever the scheme, case or trailing slash typed
+    ' (T17: which closes); about:, file: and javascript:
     ' pass through unsearched.
     <Fact>
     Public Sub NavigateBlocksListedEntriesAndPassesSchemesThrough()
@@ -48,6 +51,9 @@ Public Class NewTabTests
             Dim start = Tab.WebControlMAINLB.Source.ToString()
             For Each byButton In {False, True}
                 Assert.Equal(start, Go("blocked.example", byButton))
+                Assert.True(Tab.BlockedURLpanel.Visible)
+                Raise(Tab.PanelEx6, "OnClick", EventArgs.Empty)
+                Assert.Equal(start, Go("HTTP://Blocked.example/", byButton))
                 Assert.True(Tab.BlockedURLpanel.Visible)
                 Raise(Tab.PanelEx6, "OnClick", EventArgs.Empty)
                 Assert.False(Tab.BlockedURLpanel.Visible)
@@ -300,6 +306,10 @@ Public Class NewTabTests
             Assert.Empty(Tab.ListBox1.Items)
             Tab.ButtonItem18.PerformClick()
             Assert.False(Tab.DeveloperTools.Visible OrElse Tab.ExpandableSplitter1.Visible)
+            ' A double-click on the lists with no item selected opens nothing.
+            Raise(Tab.ListBoxGetIMAGES, "OnDoubleClick", EventArgs.Empty)
+            Raise(Tab.ListBoxGetURLS, "OnDoubleClick", EventArgs.Empty)
+            Assert.Same(Tab, Ui.CurrentTab(Main))
         Finally
             Ui.Finish()
         End Try
@@ -341,7 +351,8 @@ Public Class NewTabTests
         Dim voice = TempFolder()
         Dim oldPath = Environment.GetEnvironmentVariable("PATH")
         Try
-            Main = Ui.Start(Ui.Page("Words", "Cats and dogs"))
+            Dim words = Ui.Page("Words", "Cats and dogs at https://cat.example/a")
+            Main = Ui.Start(words)
             Tab = Ui.CurrentTab(Main)
             Assert.True(Loaded("Words"))
             Dim view = CType(Tab.WebControlMAINLB.Controls(0), TextBox)
@@ -364,11 +375,21 @@ Public Class NewTabTests
             Tab.SearchSelectText.PerformClick()
             Assert.False(Tab.qcexpand.Visible)
             Assert.Equal("http://www.google.com/#q=Cats", Tab.WebControlMAINLB.Source.ToString())
+            ' A secure address in the text opens as it is.
+            WebCore.ResourceInterceptor = New NoNetwork()
+            Tab.WebControlMAINLB.Source = New Uri(words)
+            Assert.True(Loaded("Words"))
+            view.Select(view.Text.IndexOf("https"), "https://cat.example/a".Length)
+            Raise(view, "OnKeyUp", New KeyEventArgs(Keys.ShiftKey))
+            Raise(Tab.QCpanel, "OnClick", EventArgs.Empty)
+            Tab.SearchSelectText.PerformClick()
+            Assert.Equal("https://cat.example/a", Tab.WebControlMAINLB.Source.ToString())
             view.Select(0, 0)
             Raise(view, "OnKeyUp", New KeyEventArgs(Keys.ShiftKey))
             Assert.False(Tab.QCpanel.Visible OrElse Tab.CopySelectText.Visible)
         Finally
             Environment.SetEnvironmentVariable("PATH", oldPath)
+            WebCore.ResourceInterceptor = Main
             Ui.Finish()
         End Try
     End Sub
@@ -457,7 +478,7 @@ Public Class NewTabTests
     End Sub
 
     ' T15: a link that opens a new window opens a new tab; a login request and a file request show
-    ' their badges.
+    ' their badges. W6: a page's window.close closes its own tab.
     <Fact>
     Public Sub PopUpsAndBadges()
         Using site As New Server(Http("401 Unauthorized", "<html><head><title>Members</title></head></html>"))
@@ -475,6 +496,13 @@ Public Class NewTabTests
                 Assert.True(Ui.WaitFor(Function() Tab.LoginBadge.Visible))
                 RaiseWebEvent("SelectLocalFiles", New FileDialogEventArgs())
                 Assert.True(Tab.FileSelectBadge.Visible)
+                ' A page that closes its window closes its own tab, not the one on show.
+                Dim shown = Tab
+                Dim firstItem = CType(first.Parent, DevComponents.DotNetBar.SuperTabControlPanel).TabItem
+                Tab = first
+                RaiseWebEvent("WindowClose", New WindowCloseEventArgs())
+                Assert.DoesNotContain(firstItem, Main.SuperTabControl1.Tabs.Cast(Of Object))
+                Assert.Same(shown, Ui.CurrentTab(Main))
             Finally
                 Ui.Finish()
             End Try
