@@ -61,6 +61,11 @@ Public Class Downloads_Manager
         downloadCollectionBindingSource.ResetBindings(True)
     End Sub
 
+    Private Sub Downloads_Manager_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' The collection outlives this window, so the handler Load bound goes with it.
+        RemoveHandler CType(Awesomium.Core.WebCore.Downloads, System.Collections.Specialized.INotifyCollectionChanged).CollectionChanged, AddressOf Me.OnSourceCollectionChanged
+    End Sub
+
     Private Sub downloadCollectionDataGridView_CellContentDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) _
         Handles downloadCollectionDataGridView.CellDoubleClick
         ' Mono's grid raises CellDoubleClick for a double-click, never CellContentDoubleClick.

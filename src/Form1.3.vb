@@ -86,14 +86,12 @@ Partial Public Class Form1
                 Settings = New StreamWriter(Application.StartupPath + "\MelreRia3_SettingsSTARTwinstate.lbrst")
                 If CheckBoxX2.Checked = True Then
                     Settings.WriteLine("normal")
-                    Settings.Close()
                 ElseIf CheckBoxX1.Checked = True Then
                     Settings.WriteLine("max")
-                    Settings.Close()
                 ElseIf CheckBoxX10.Checked = True Then
                     Settings.WriteLine("min")
-                    Settings.Close()
                 End If
+                Settings.Close()
                 ' Settings2 and Settings3 record CheckBoxX17 and CheckBoxX3 as "YES" or "NO".
                 If CheckBoxX17.Checked = True Then
                     Dim SettingsSave As StreamWriter
@@ -182,7 +180,7 @@ Partial Public Class Form1
 
                     Dim SettingsSave0 As StreamWriter
                     SettingsSave0 = New StreamWriter(Application.StartupPath + "\MelreRia3_Settings6p1.lbrst")
-                    SettingsSave0.WriteLine("Segeo UI")
+                    SettingsSave0.WriteLine("Segoe UI")
                     SettingsSave0.Close()
 
                     Dim SettingsSavep2 As StreamWriter
@@ -277,14 +275,12 @@ Partial Public Class Form1
                         Settings = New StreamWriter(Application.StartupPath + "\MelreRia3_SettingsSTARTwinstate.lbrst")
                         If CheckBoxX2.Checked = True Then
                             Settings.WriteLine("normal")
-                            Settings.Close()
                         ElseIf CheckBoxX1.Checked = True Then
                             Settings.WriteLine("max")
-                            Settings.Close()
                         ElseIf CheckBoxX10.Checked = True Then
                             Settings.WriteLine("min")
-                            Settings.Close()
                         End If
+                        Settings.Close()
                         If CheckBoxX17.Checked = True Then
                             Dim SettingsSave As StreamWriter
                             SettingsSave = New StreamWriter(Application.StartupPath + "\MelreRia3_Settings2.lbrst")
@@ -367,7 +363,7 @@ Partial Public Class Form1
 
                             Dim SettingsSave0 As StreamWriter
                             SettingsSave0 = New StreamWriter(Application.StartupPath + "\MelreRia3_Settings6p1.lbrst")
-                            SettingsSave0.WriteLine("Segeo UI")
+                            SettingsSave0.WriteLine("Segoe UI")
                             SettingsSave0.Close()
 
                             Dim SettingsSavep2 As StreamWriter
@@ -456,14 +452,12 @@ Partial Public Class Form1
                     Settings = New StreamWriter(Application.StartupPath + "\MelreRia3_SettingsSTARTwinstate.lbrst")
                     If CheckBoxX2.Checked = True Then
                         Settings.WriteLine("normal")
-                        Settings.Close()
                     ElseIf CheckBoxX1.Checked = True Then
                         Settings.WriteLine("max")
-                        Settings.Close()
                     ElseIf CheckBoxX10.Checked = True Then
                         Settings.WriteLine("min")
-                        Settings.Close()
                     End If
+                    Settings.Close()
                     If CheckBoxX17.Checked = True Then
                         Dim SettingsSave As StreamWriter
                         SettingsSave = New StreamWriter(Application.StartupPath + "\MelreRia3_Settings2.lbrst")
@@ -543,7 +537,7 @@ Partial Public Class Form1
 
                         Dim SettingsSave0 As StreamWriter
                         SettingsSave0 = New StreamWriter(Application.StartupPath + "\MelreRia3_Settings6p1.lbrst")
-                        SettingsSave0.WriteLine("Segeo UI")
+                        SettingsSave0.WriteLine("Segoe UI")
                         SettingsSave0.Close()
 
                         Dim SettingsSavep2 As StreamWriter

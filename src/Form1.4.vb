@@ -16,16 +16,14 @@ Partial Public Class Form1
         If c.Contains("normal") Then
             CheckBoxX2.Checked = True
             Me.WindowState = FormWindowState.Normal
-            b.Close()
         ElseIf c.Contains("max") Then
             CheckBoxX1.Checked = True
             Me.WindowState = FormWindowState.Maximized
-            b.Close()
         ElseIf c.Contains("min") Then
             CheckBoxX10.Checked = True
             Me.WindowState = FormWindowState.Minimized
-            b.Close()
         End If
+        b.Close()
 
 
         'Test for directory
@@ -91,6 +89,7 @@ Partial Public Class Form1
         End If
         Dim objReaderX2 As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\MelreRia3_Settings5p2.lbrst")
         Dim model As String = objReaderX2.ReadLine
+        objReaderX2.Close()
         'ADD THEMES (inst) HERE
         Dim ff1 As New DirectoryInfo("C:\MelreRia\Themes")
         Dim files() As FileInfo = ff1.GetFiles("*.*")
@@ -107,7 +106,6 @@ Partial Public Class Form1
             BackImage = Nothing
             BStyleI.Checked = False
             BStyleG.Checked = True
-            objReaderX2.Close()
         ElseIf model.Contains("Image") Then
             Dim objReaderX3 As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\MelreRia3_Settings5.lbrst")
             Dim settings5data As String = objReaderX3.ReadLine
@@ -147,7 +145,6 @@ Partial Public Class Form1
                 Me.ThemePictureBox.BackgroundImage = Me.BackImage
                 Me.IsBackImage = True
             End If
-            objReaderX2.Close()
         End If
         Dim objReaderX7 As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\MelreRia3_Settings6p3.lbrst")
         Dim settings6p3data As String = objReaderX7.ReadLine
