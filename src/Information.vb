@@ -94,10 +94,11 @@ Public Class Information
                 Dim FaviconUri2 As New Uri(MelreRia.TextBoxX1.Text)
                 Dim FaviconPath2 As String = "http://" & FaviconUri2.Host & "/favicon.ico"
                 Dim request2 As System.Net.WebRequest = System.Net.WebRequest.Create(FaviconPath2)
-                Dim response2 As System.Net.HttpWebResponse = request2.GetResponse
-                Dim stream2 As System.IO.Stream = response2.GetResponseStream
-                Dim Favicon2 As Image = Image.FromStream(stream2)
-                MelreRia.TabControl1.SelectedTab.Image = Favicon2
+                Using response2 As System.Net.HttpWebResponse = request2.GetResponse
+                    Dim stream2 As System.IO.Stream = response2.GetResponseStream
+                    Dim Favicon2 As Image = Image.FromStream(stream2)
+                    MelreRia.TabControl1.SelectedTab.Image = Favicon2
+                End Using
             Catch ex As Exception
                 MelreRia.TabControl1.SelectedTab.Image = My.Resources.page_world_icon
             End Try
@@ -124,10 +125,11 @@ Public Class Information
                 ' instead.
                 Dim FaviconPath As String = "http://" & FaviconUri.Host & "/favicon.ico"
                 Dim request As System.Net.WebRequest = System.Net.WebRequest.Create(FaviconPath)
-                Dim response As System.Net.HttpWebResponse = request.GetResponse
-                Dim stream As System.IO.Stream = response.GetResponseStream
-                Dim Favicon As Image = Image.FromStream(stream)
-                MelreRia.TabControl1.SelectedTab.Image = Favicon
+                Using response As System.Net.HttpWebResponse = request.GetResponse
+                    Dim stream As System.IO.Stream = response.GetResponseStream
+                    Dim Favicon As Image = Image.FromStream(stream)
+                    MelreRia.TabControl1.SelectedTab.Image = Favicon
+                End Using
             Catch ex As Exception
                 MelreRia.TabControl1.SelectedTab.Image = My.Resources.page_world_icon
             End Try
@@ -222,10 +224,11 @@ Public Class Information
                 Dim FaviconUri2 As New Uri(MelreRia.TextBoxX1.Text)
                 Dim FaviconPath2 As String = "http://" & FaviconUri2.Host & "/favicon.ico"
                 Dim request2 As System.Net.WebRequest = System.Net.WebRequest.Create(FaviconPath2)
-                Dim response2 As System.Net.HttpWebResponse = request2.GetResponse
-                Dim stream2 As System.IO.Stream = response2.GetResponseStream
-                Dim Favicon2 As Image = Image.FromStream(stream2)
-                MelreRia.TabControl1.SelectedTab.Image = Favicon2
+                Using response2 As System.Net.HttpWebResponse = request2.GetResponse
+                    Dim stream2 As System.IO.Stream = response2.GetResponseStream
+                    Dim Favicon2 As Image = Image.FromStream(stream2)
+                    MelreRia.TabControl1.SelectedTab.Image = Favicon2
+                End Using
             Catch ex As Exception
                 MelreRia.TabControl1.SelectedTab.Image = My.Resources.page_world_icon
             End Try

@@ -130,15 +130,15 @@ Partial Public Class MelreRia
                 Dim url1 As String = "http://" & URL.Host & "/favicon.ico"
                 Dim wr As System.Net.WebRequest
                 wr = System.Net.WebRequest.Create(url1)
-                Dim response As System.Net.HttpWebResponse
                 ' GetResponse blocks the UI thread until the server answers or the request times
                 ' out.
-                response = DirectCast(wr.GetResponse(), System.Net.HttpWebResponse)
-                Dim responseStream As System.IO.Stream
-                responseStream = response.GetResponseStream()
-                Dim img As Image
-                img = Image.FromStream(responseStream)
-                TabControl1.SelectedTab.Image = img
+                Using response As System.Net.HttpWebResponse = DirectCast(wr.GetResponse(), System.Net.HttpWebResponse)
+                    Dim responseStream As System.IO.Stream
+                    responseStream = response.GetResponseStream()
+                    Dim img As Image
+                    img = Image.FromStream(responseStream)
+                    TabControl1.SelectedTab.Image = img
+                End Using
 
             Catch ex As Exception
                 TabControl1.SelectedTab.Image = My.Resources.Resources.page_world_icon
@@ -258,13 +258,13 @@ Partial Public Class MelreRia
             Dim url1 As String = "http://" & URL.Host & "/favicon.ico"
             Dim wr As System.Net.WebRequest
             wr = System.Net.WebRequest.Create(url1)
-            Dim response As System.Net.HttpWebResponse
-            response = DirectCast(wr.GetResponse(), System.Net.HttpWebResponse)
-            Dim responseStream As System.IO.Stream
-            responseStream = response.GetResponseStream()
-            Dim img As Image
-            img = Image.FromStream(responseStream)
-            TabControl1.SelectedTab.Image = img
+            Using response As System.Net.HttpWebResponse = DirectCast(wr.GetResponse(), System.Net.HttpWebResponse)
+                Dim responseStream As System.IO.Stream
+                responseStream = response.GetResponseStream()
+                Dim img As Image
+                img = Image.FromStream(responseStream)
+                TabControl1.SelectedTab.Image = img
+            End Using
 
         Catch ex As Exception
             TabControl1.SelectedTab.Image = My.Resources.Resources.page_world_icon
@@ -346,14 +346,14 @@ Partial Public Class MelreRia
                 Dim url1 As String = "http://" & URL.Host & "/favicon.ico"
                 Dim wr As System.Net.WebRequest
                 wr = System.Net.WebRequest.Create(url1)
-                Dim response As System.Net.HttpWebResponse
-                response = DirectCast(wr.GetResponse(), System.Net.HttpWebResponse)
-                Dim responseStream As System.IO.Stream
-                responseStream = response.GetResponseStream()
-                Dim img As Image
-                img = Image.FromStream(responseStream)
+                Using response As System.Net.HttpWebResponse = DirectCast(wr.GetResponse(), System.Net.HttpWebResponse)
+                    Dim responseStream As System.IO.Stream
+                    responseStream = response.GetResponseStream()
+                    Dim img As Image
+                    img = Image.FromStream(responseStream)
 
-                TabControl1.SelectedTab.Image = img
+                    TabControl1.SelectedTab.Image = img
+                End Using
             Catch ex As Exception
 
                 TabControl1.SelectedTab.Image = My.Resources.Resources.page_world_icon
@@ -389,13 +389,13 @@ Partial Public Class MelreRia
                 Dim url1 As String = "http://" & URL.Host & "/favicon.ico"
                 Dim wr As System.Net.WebRequest
                 wr = System.Net.WebRequest.Create(url1)
-                Dim response As System.Net.HttpWebResponse
-                response = DirectCast(wr.GetResponse(), System.Net.HttpWebResponse)
-                Dim responseStream As System.IO.Stream
-                responseStream = response.GetResponseStream()
-                Dim img As Image
-                img = Image.FromStream(responseStream)
-                TabControl1.SelectedTab.Image = img
+                Using response As System.Net.HttpWebResponse = DirectCast(wr.GetResponse(), System.Net.HttpWebResponse)
+                    Dim responseStream As System.IO.Stream
+                    responseStream = response.GetResponseStream()
+                    Dim img As Image
+                    img = Image.FromStream(responseStream)
+                    TabControl1.SelectedTab.Image = img
+                End Using
             Catch ex As Exception
 
                 TabControl1.SelectedTab.Image = My.Resources.Resources.page_world_icon

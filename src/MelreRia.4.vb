@@ -238,10 +238,11 @@ Partial Public Class MelreRia
                 Dim request As WebRequest = System.Net.WebRequest.Create(imageUrl)
                 ' GetResponse throws on error status codes, and FromStream throws on data that is
                 ' not an image. Both end in the Catch, which shows the default globe icon.
-                Dim response As HttpWebResponse = request.GetResponse()
-                Dim stream As IO.Stream = response.GetResponseStream()
-                Dim image As Image = Image.FromStream(stream)
-                TabControl1.SelectedTab.Image = image
+                Using response As HttpWebResponse = request.GetResponse()
+                    Dim stream As IO.Stream = response.GetResponseStream()
+                    Dim image As Image = Image.FromStream(stream)
+                    TabControl1.SelectedTab.Image = image
+                End Using
             Catch ex As Exception
 
                 TabControl1.SelectedTab.Image = My.Resources.page_world_icon
@@ -435,11 +436,12 @@ Partial Public Class MelreRia
             Dim url As New Uri(TextBoxX1.Text)
             Dim imageUrl As String = "http://" + url.Host + "/favicon.ico"
             Dim request As WebRequest = System.Net.WebRequest.Create(imageUrl)
-            Dim response As HttpWebResponse = request.GetResponse()
+            Using response As HttpWebResponse = request.GetResponse()
 
-            Dim stream As IO.Stream = response.GetResponseStream()
-            Dim image As Image = Image.FromStream(stream)
-            TabControl1.SelectedTab.Image = image
+                Dim stream As IO.Stream = response.GetResponseStream()
+                Dim image As Image = Image.FromStream(stream)
+                TabControl1.SelectedTab.Image = image
+            End Using
 
         Catch ex As Exception
 
@@ -482,10 +484,11 @@ Partial Public Class MelreRia
                 Dim url As New Uri(TextBoxX1.Text)
                 Dim imageUrl As String = "http://" + url.Host + "/favicon.ico"
                 Dim request As WebRequest = System.Net.WebRequest.Create(imageUrl)
-                Dim response As HttpWebResponse = request.GetResponse()
-                Dim stream As IO.Stream = response.GetResponseStream()
-                Dim image As Image = Image.FromStream(stream)
-                TabControl1.SelectedTab.Image = image
+                Using response As HttpWebResponse = request.GetResponse()
+                    Dim stream As IO.Stream = response.GetResponseStream()
+                    Dim image As Image = Image.FromStream(stream)
+                    TabControl1.SelectedTab.Image = image
+                End Using
             Catch ex As Exception
 
                 TabControl1.SelectedTab.Image = My.Resources.page_world_icon

@@ -97,15 +97,15 @@ Partial Public Class MelreRia
                 Dim strRequest As String = "http://" & pageUri.Host & "/favicon.ico"
                 Dim requestPic As WebRequest
                 requestPic = WebRequest.Create(strRequest)
-                Dim responsePic As HttpWebResponse
                 ' GetResponse is synchronous, so the UI thread waits until the server answers or
                 ' the request times out.
-                responsePic = DirectCast(requestPic.GetResponse(), HttpWebResponse)
-                Dim streamResponse As Stream
-                streamResponse = responsePic.GetResponseStream()
-                Dim streamBitmap As Image
-                streamBitmap = Image.FromStream(streamResponse)
-                TabControl1.SelectedTab.Image = streamBitmap
+                Using responsePic As HttpWebResponse = DirectCast(requestPic.GetResponse(), HttpWebResponse)
+                    Dim streamResponse As Stream
+                    streamResponse = responsePic.GetResponseStream()
+                    Dim streamBitmap As Image
+                    streamBitmap = Image.FromStream(streamResponse)
+                    TabControl1.SelectedTab.Image = streamBitmap
+                End Using
             Catch ex As Exception
                 TabControl1.SelectedTab.Image = My.Resources.page_world_icon
             End Try
