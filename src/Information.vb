@@ -66,10 +66,9 @@ Public Class Information
 
     Private Sub ListBox1_dblClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
         Dim newtab As New WebBrowserEx
-        MelreRia.TabControl1.CreateTab("New Tab")
-        ' This assumes the new tab sits right after the current one. Controls(0) further down is
-        ' then the browser added to that new tab's panel.
-        MelreRia.TabControl1.SelectNextTab()
+        Dim tab = MelreRia.TabControl1.CreateTab("New Tab")
+        ' The new tab is selected, so Controls(0) further down is the browser added to its panel.
+        MelreRia.TabControl1.SelectedTab = tab
         newtab.Name = "Browser"
         newtab.Anchor = AnchorStyles.Right Or AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Bottom
         newtab.Location = New Point(1, 39)
@@ -199,8 +198,8 @@ Public Class Information
 
     Private Sub ListBox2_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.DoubleClick
         Dim newtab As New WebBrowserEx
-        MelreRia.TabControl1.CreateTab("New Tab")
-        MelreRia.TabControl1.SelectNextTab()
+        Dim tab = MelreRia.TabControl1.CreateTab("New Tab")
+        MelreRia.TabControl1.SelectedTab = tab
         newtab.Name = "Browser"
         newtab.Anchor = AnchorStyles.Right Or AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Bottom
         newtab.Location = New Point(1, 39)

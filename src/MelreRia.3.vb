@@ -309,10 +309,9 @@ Partial Public Class MelreRia
         Dim Browser1 As WebBrowserEx
         Browser1 = New WebBrowserEx
         Me.BackColor = Color.Black
-        ' The browser goes into whichever tab is selected after SelectNextTab, so the new tab must
-        ' come right after the current one.
-        TabControl1.CreateTab("New Tab")
-        TabControl1.SelectNextTab()
+        ' The new tab is selected, so the browser goes into it.
+        Dim tab = TabControl1.CreateTab("New Tab")
+        TabControl1.SelectedTab = tab
         ' Every tab's browser gets the same name; code finds it as Controls(0) of the tab panel,
         ' so it must stay the panel's first control.
         Browser1.Name = "Browser"

@@ -192,11 +192,10 @@ Partial Public Class MelreRia
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim SHIT As New WebBrowserEx
         Me.BackColor = Color.Black
-        TabControl1.CreateTab("New Tab")
+        Dim tab = TabControl1.CreateTab("New Tab")
 
-        ' The rest of this method works on whichever tab SelectNextTab selects, which is expected
-        ' to be the tab just created.
-        TabControl1.SelectNextTab()
+        ' The rest of this method works on the selected tab, which is the tab just created.
+        TabControl1.SelectedTab = tab
         SHIT.Name = "Browser"
         SHIT.Anchor = (CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                                 Or System.Windows.Forms.AnchorStyles.Left) _
@@ -453,8 +452,8 @@ Partial Public Class MelreRia
     ''' placed in it.
     ''' </summary>
     Private Sub WebBrowser1_NewWindow2(sender As Object, e As Priletix.Controls.WebBrowserNewWindow2EventArgs) Handles WebBrowserEx1.NewWindow2
-        TabControl1.CreateTab("New Tab")
-        TabControl1.SelectNextTab()
+        Dim tab = TabControl1.CreateTab("New Tab")
+        TabControl1.SelectedTab = tab
         Browser.Name = "Browser"
         Browser.Anchor = (CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                                 Or System.Windows.Forms.AnchorStyles.Left) _

@@ -46,9 +46,9 @@ Partial Public Class MelreRia
     End Structure
 
     Public Sub browser_NewWindow2(sender As Object, e As WebBrowserNewWindow2EventArgs) Handles Browser.NewWindow2
-        TabControl1.CreateTab("New Tab")
+        Dim tab = TabControl1.CreateTab("New Tab")
 
-        TabControl1.SelectNextTab()
+        TabControl1.SelectedTab = tab
 
         Browser.Name = "NWBrowser"
         Browser.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right
