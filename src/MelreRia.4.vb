@@ -184,7 +184,7 @@ Partial Public Class MelreRia
     ''' This handler is attached to every tab's browser. It writes to the selected tab, not to the
     ''' sender.
     ''' </summary>
-    Sub Browser_NavigateError(sender As System.Object, e As Priletix.Controls.WebBrowserNavigateErrorEventArgs) Handles Browser.NavigateError
+    Sub Browser_NavigateError(sender As System.Object, e As Priletix.Controls.WebBrowserNavigateErrorEventArgs)
         CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).DocumentText = My.Resources.ErrorPage
         TextBoxX1.Text = "MelreRia://Error"
     End Sub
@@ -448,10 +448,11 @@ Partial Public Class MelreRia
         End Try
     End Sub
     ''' <summary>
-    ''' Opens a popup request as a new tab. The designer-declared Browser field is the control
-    ''' placed in it.
+    ''' Opens a popup request as a new tab. The Browser field takes a fresh control for it, so
+    ''' earlier popup tabs keep theirs.
     ''' </summary>
     Private Sub WebBrowser1_NewWindow2(sender As Object, e As Priletix.Controls.WebBrowserNewWindow2EventArgs) Handles WebBrowserEx1.NewWindow2
+        Browser = New WebBrowserEx
         Dim tab = TabControl1.CreateTab("New Tab")
         TabControl1.SelectedTab = tab
         Browser.Name = "Browser"

@@ -45,7 +45,8 @@ Partial Public Class MelreRia
         Public cyBottomHeight As Integer
     End Structure
 
-    Public Sub browser_NewWindow2(sender As Object, e As WebBrowserNewWindow2EventArgs) Handles Browser.NewWindow2
+    Public Sub browser_NewWindow2(sender As Object, e As WebBrowserNewWindow2EventArgs)
+        Browser = New WebBrowserEx
         Dim tab = TabControl1.CreateTab("New Tab")
 
         TabControl1.SelectedTab = tab

@@ -22,9 +22,9 @@ Partial Public Class MelreRia
     ''' <summary>
     ''' Field initializers run when the object is constructed, before the body of New. This control
     ''' therefore already exists when InitializeComponent runs, and it is a separate instance from
-    ''' WebBrowserEx1 and WebBrowserEx2. Because it is declared WithEvents, any Handles Browser
-    ''' clause moves to whatever instance is assigned to this field later. After a reassignment, the
-    ''' old instance no longer raises those handlers.
+    ''' WebBrowserEx1 and WebBrowserEx2. Each popup assigns a fresh control to this field and adds
+    ''' its handlers with AddHandler, so no handler says Handles Browser: such a clause would move
+    ''' to each new instance and run twice there, and the earlier popups would lose it.
     ''' </summary>
     Friend WithEvents Browser As New Priletix.Controls.WebBrowserEx
 
