@@ -108,17 +108,20 @@ Public Class Information
     End Sub
 
     ''' <summary>
-    ''' This reads the selected tab, not sender. If the user has moved to another tab by the time a
-    ''' page completes, the title, address, favicon and history updates go to that other tab.
+    ''' The sender's own tab takes its title and favicon, and the history entry is the sender's
+    ''' address, even if the user has moved to another tab by the time its page completes; the
+    ''' window's title and address box follow the selected tab.
     ''' </summary>
     Private Sub Done(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs)
         Try
+            Dim page As WebBrowserEx = CType(sender, WebBrowserEx)
+            Dim tab As DevComponents.DotNetBar.TabItem = CType(page.Parent, DevComponents.DotNetBar.TabControlPanel).TabItem
             MelreRia.Text = CType(MelreRia.TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).DocumentTitle + " - MelreRia"
             MelreRia.TextBoxX1.Text = CType(MelreRia.TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Url.ToString
-            MelreRia.TabControl1.SelectedTab.Text = CType(MelreRia.TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).DocumentTitle
+            tab.Text = page.DocumentTitle
             Try
                 MelreRia.TextBoxX1.Text = CType(MelreRia.TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Url.ToString
-                Dim FaviconUri As New Uri(MelreRia.TextBoxX1.Text)
+                Dim FaviconUri As New Uri(page.Url.ToString)
                 ' The favicon is always fetched over http from the host root, even for https
                 ' pages. If the request or image decode fails, the tab gets page_world_icon
                 ' instead.
@@ -127,15 +130,15 @@ Public Class Information
                 Using response As System.Net.HttpWebResponse = request.GetResponse
                     Dim stream As System.IO.Stream = response.GetResponseStream
                     Dim Favicon As Image = Image.FromStream(stream)
-                    MelreRia.TabControl1.SelectedTab.Image = Favicon
+                    tab.Image = Favicon
                 End Using
             Catch ex As Exception
-                MelreRia.TabControl1.SelectedTab.Image = My.Resources.page_world_icon
+                tab.Image = My.Resources.page_world_icon
             End Try
             ' This resets the progress bar and adds the completed address to the browser's history
             ' list. The custom button on the address box is shown only for https addresses.
             MelreRia.ProgressBarX1.Value = 0
-            MelreRia.ListBox2.Items.Add(CType(MelreRia.TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Url.ToString)
+            MelreRia.ListBox2.Items.Add(page.Url.ToString)
             If MelreRia.TextBoxX1.Text.Contains("https://") Then
                 MelreRia.TextBoxX1.ButtonCustom.Visible = True
             Else

@@ -367,12 +367,14 @@ Partial Public Class MelreRia
 
     End Sub
     ''' <summary>
-    ''' Runs for the browser of every tab but always reads the selected tab, not sender, so a
-    ''' background tab finishing updates the visible tab's title, icon and history.
-    ''' DocumentCompleted also fires once per frame, giving one history line per frame.
+    ''' Runs for the browser of every tab. The sender's own tab takes its title and icon, and the
+    ''' history line is the sender's page; the window's title and address box follow the selected
+    ''' tab. DocumentCompleted also fires once per frame, giving one history line per frame.
     ''' </summary>
     Sub Done(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs)
         Try
+            Dim page As WebBrowserEx = CType(sender, WebBrowserEx)
+            Dim tab As DevComponents.DotNetBar.TabItem = CType(page.Parent, DevComponents.DotNetBar.TabControlPanel).TabItem
             If FullScreenModeToolStripMenuItem.Text = "Exit FullScreen" Then
                 Me.Text = ""
             Else
@@ -380,11 +382,11 @@ Partial Public Class MelreRia
             End If
 
             TextBoxX1.Text = CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Url.ToString()
-            TabControl1.SelectedTab.Text = CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).DocumentTitle
+            tab.Text = page.DocumentTitle
 
             Try
                 TextBoxX1.Text = CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Url.ToString()
-                Dim URL As New Uri(TextBoxX1.Text())
+                Dim URL As New Uri(page.Url.ToString())
                 Dim url1 As String = "http://" & URL.Host & "/favicon.ico"
                 Dim wr As System.Net.WebRequest
                 wr = System.Net.WebRequest.Create(url1)
@@ -393,15 +395,15 @@ Partial Public Class MelreRia
                     responseStream = response.GetResponseStream()
                     Dim img As Image
                     img = Image.FromStream(responseStream)
-                    TabControl1.SelectedTab.Image = img
+                    tab.Image = img
                 End Using
             Catch ex As Exception
 
-                TabControl1.SelectedTab.Image = My.Resources.Resources.page_world_icon
+                tab.Image = My.Resources.Resources.page_world_icon
             End Try
             ProgressBarX1.Value = 0
             ' TimeOfDay.TimeOfDay yields a TimeSpan, so the entry starts like "14:05:09".
-            ListBox2.Items.Add(TimeOfDay.TimeOfDay.ToString() & "   " & CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).DocumentTitle & " - " & CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Url.ToString())
+            ListBox2.Items.Add(TimeOfDay.TimeOfDay.ToString() & "   " & page.DocumentTitle & " - " & page.Url.ToString())
             If TextBoxX1.Text.Contains("https://") Then
                 TextBoxX1.ButtonCustom.Visible = True
             Else

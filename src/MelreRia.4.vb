@@ -173,19 +173,19 @@ Partial Public Class MelreRia
     End Sub
 
     ''' <summary>
-    ''' A failed load replaces the selected tab's document with the built-in error page, and the
-    ''' address box shows a fixed pseudo-address.
+    ''' A failed load replaces the failing browser's document with the built-in error page, and
+    ''' the address box shows a fixed pseudo-address.
     ''' </summary>
     Private Sub WebBrowser1_NavigateError(sender As System.Object, e As Priletix.Controls.WebBrowserNavigateErrorEventArgs) Handles WebBrowserEx1.NavigateError
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).DocumentText = My.Resources.ErrorPage
+        CType(sender, WebBrowserEx).DocumentText = My.Resources.ErrorPage
         TextBoxX1.Text = "MelreRia://Error"
     End Sub
     ''' <summary>
-    ''' This handler is attached to every tab's browser. It writes to the selected tab, not to the
-    ''' sender.
+    ''' This handler is attached to every tab's browser. The error page goes into the sender, the
+    ''' browser whose load failed.
     ''' </summary>
     Sub Browser_NavigateError(sender As System.Object, e As Priletix.Controls.WebBrowserNavigateErrorEventArgs)
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).DocumentText = My.Resources.ErrorPage
+        CType(sender, WebBrowserEx).DocumentText = My.Resources.ErrorPage
         TextBoxX1.Text = "MelreRia://Error"
     End Sub
 
@@ -401,8 +401,8 @@ Partial Public Class MelreRia
 
 
     ''' <summary>
-    ''' This runs for the designer-placed browser and updates the buttons and icon from the selected
-    ''' tab, which is the same page only when that tab is selected.
+    ''' This runs for the designer-placed browser and updates the buttons from the selected tab,
+    ''' and the icon of the browser's own tab from its page.
     ''' </summary>
     Private Sub WebBrowser1_DocumentCompleted(sender As System.Object, e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowserEx1.DocumentCompleted
         If CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).CanGoBack = False Then
@@ -424,6 +424,7 @@ Partial Public Class MelreRia
         Else
             Button8.Image = My.Resources.Refresh_Icon
         End If
+        Dim tab As DevComponents.DotNetBar.TabItem = CType(CType(sender, WebBrowserEx).Parent, DevComponents.DotNetBar.TabControlPanel).TabItem
         Try
             If FullScreenModeToolStripMenuItem.Text = "Exit FullScreen" Then
                 Me.Text = ""
@@ -432,19 +433,19 @@ Partial Public Class MelreRia
             End If
             TextBoxX1.Text = CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Url.ToString
 
-            Dim url As New Uri(TextBoxX1.Text)
+            Dim url As New Uri(CType(sender, WebBrowserEx).Url.ToString)
             Dim imageUrl As String = "http://" + url.Host + "/favicon.ico"
             Dim request As WebRequest = System.Net.WebRequest.Create(imageUrl)
             Using response As HttpWebResponse = request.GetResponse()
 
                 Dim stream As IO.Stream = response.GetResponseStream()
                 Dim image As Image = Image.FromStream(stream)
-                TabControl1.SelectedTab.Image = image
+                tab.Image = image
             End Using
 
         Catch ex As Exception
 
-            TabControl1.SelectedTab.Image = My.Resources.page_world_icon
+            tab.Image = My.Resources.page_world_icon
         End Try
     End Sub
     ''' <summary>
