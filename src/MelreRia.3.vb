@@ -37,6 +37,7 @@ Partial Public Class MelreRia
         ' Only a bare Enter matches; Shift+Enter or Ctrl+Enter gives a different KeyData and is
         ' ignored.
         If e.KeyData = Keys.Enter Then
+            Dim typedText As String = TextBoxX1.Text
             ' A dot anywhere in the text makes it an address, so "v1.2" is opened as a site and
             ' "localhost" is sent to the search engine.
             If TextBoxX1.Text.Contains(".") Then
@@ -67,38 +68,38 @@ Partial Public Class MelreRia
                     ' The first checked engine in this order wins. If none is checked, nothing is
                     ' opened and the text stays in the box.
                     If FlowSearchToolStripMenuItem.Checked Then
-                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://search-portal.example/flowsearched.html?q=" & TextBoxX1.Text)
+                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://search-portal.example/flowsearched.html?q=" & Uri.EscapeDataString(TextBoxX1.Text))
                         e.SuppressKeyPress = True
                         TextBoxX1.Clear()
                     ElseIf GoogleSearchToolStripMenuItem.Checked Then
-                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("https://www.google.com.au/search?q=" & TextBoxX1.Text)
+                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("https://www.google.com.au/search?q=" & Uri.EscapeDataString(TextBoxX1.Text))
                         e.SuppressKeyPress = True
                         TextBoxX1.Clear()
                     ElseIf YahooSearchToolStripMenuItem.Checked Then
-                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://au.search.yahoo.com/search?p=" & TextBoxX1.Text)
+                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://au.search.yahoo.com/search?p=" & Uri.EscapeDataString(TextBoxX1.Text))
                         e.SuppressKeyPress = True
                         TextBoxX1.Clear()
                     ElseIf AskSearchToolStripMenuItem.Checked Then
-                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://au.ask.com/web?q=" & TextBoxX1.Text)
+                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://au.ask.com/web?q=" & Uri.EscapeDataString(TextBoxX1.Text))
                         e.SuppressKeyPress = True
                         TextBoxX1.Clear()
                     ElseIf AOLSearchToolStripMenuItem.Checked Then
-                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://search.aol.com/aol/search?&q=" & TextBoxX1.Text)
+                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://search.aol.com/aol/search?&q=" & Uri.EscapeDataString(TextBoxX1.Text))
                         e.SuppressKeyPress = True
                         TextBoxX1.Clear()
 
                     ElseIf HotBotToolStripMenuItem.Checked Then
-                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://www.hotbot.com/search/web?q=" & TextBoxX1.Text)
+                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://www.hotbot.com/search/web?q=" & Uri.EscapeDataString(TextBoxX1.Text))
                         e.SuppressKeyPress = True
                         TextBoxX1.Clear()
 
                     ElseIf BingSearchToolStripMenuItem.Checked Then
-                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://www.bing.com/search?q=" & TextBoxX1.Text)
+                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://www.bing.com/search?q=" & Uri.EscapeDataString(TextBoxX1.Text))
                         e.SuppressKeyPress = True
                         TextBoxX1.Clear()
 
                     ElseIf LycosSearchToolStripMenuItem.Checked Then
-                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://search.lycos.com/web?q=" & TextBoxX1.Text)
+                        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate("http://search.lycos.com/web?q=" & Uri.EscapeDataString(TextBoxX1.Text))
                         e.SuppressKeyPress = True
                         TextBoxX1.Clear()
                     End If
@@ -107,9 +108,8 @@ Partial Public Class MelreRia
                 End If
 
             End If
-            ' This runs after the navigating branches have cleared the box, so it adds whatever
-            ' text is left at this point.
-            TextBoxX1.AutoCompleteCustomSource.Add(TextBoxX1.Text)
+            ' The text as typed is added, also when a navigating branch has cleared the box.
+            TextBoxX1.AutoCompleteCustomSource.Add(typedText)
 
             ' Any failure below, such as a missing Url, a failed request or a body that is not an
             ' image, falls back to the generic page icon in the catch.
