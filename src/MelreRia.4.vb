@@ -282,13 +282,13 @@ Partial Public Class MelreRia
         ' stored twice.
         If ListBox1.Items.Contains(TextBoxX1.Text) = True Then
             ListBox1.Items.Remove(TextBoxX1.Text)
-            Button2.Image = My.Resources.bookmark_icon_selected
+            Button2.Image = My.Resources.bookmark_icon
         Else
             ' After this branch runs, Timer2 resets the icon from the list contents on its next
             ' tick.
             ListBox1.Items.Add(TextBoxX1.Text)
 
-            Button2.Image = My.Resources.bookmark_icon
+            Button2.Image = My.Resources.bookmark_icon_selected
             WarningBox1.Show()
 
         End If
