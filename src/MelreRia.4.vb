@@ -374,9 +374,9 @@ Partial Public Class MelreRia
 
     Private Sub GlassButton3_Click(sender As System.Object, e As System.EventArgs) Handles GlassButton3.Click
         With ReflectionImage1
-            ' This guard compares each side with MINMAX times itself. It holds for any positive
-            ' size when MINMAX is above 1. With MINMAX at 1 or 0, the preview never grows.
-            If .Width < MINMAX * .Width AndAlso .Height < MINMAX * .Height Then
+            ' Growing stops once either side is at or above 500 * MINMAX, for example 2500 when
+            ' MINMAX is 5, as shrinking stops at 500 / MINMAX.
+            If .Width < MINMAX * 500 AndAlso .Height < MINMAX * 500 Then
                 ' Each click multiplies the size by ZOOMFACTOR. With 1.25, a width of 400 becomes
                 ' 500. Convert.ToInt32 rounds halves to even, so 2.5 becomes 2.
                 .Width = Convert.ToInt32(.Width * ZOOMFACTOR)
