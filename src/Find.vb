@@ -48,8 +48,9 @@ Public Class Find
 
             While nextIndex < text.Length
                 ' The head section is copied unchanged, so matches in the title or scripts are
-                ' never wrapped in spans. This test is case-sensitive.
-                If String.CompareOrdinal(text, nextIndex, "<head>", 0, 6) = 0 Then
+                ' never wrapped in spans. This test is case-sensitive, and a head with no
+                ' "</head>" after it is scanned like the rest of the page.
+                If String.CompareOrdinal(text, nextIndex, "<head>", 0, 6) = 0 AndAlso text.IndexOf("</head>", nextIndex) <> -1 Then
                     newBody += text.Substring(nextIndex, (text.IndexOf("</head>", nextIndex) - nextIndex) + 7)
                     nextIndex = text.IndexOf("</head>", nextIndex) + 7
                 ElseIf text.Substring(nextIndex, 1) = "<" Then
