@@ -88,7 +88,7 @@ Public Class Find
         Else
             newBody = text
         End If
-        CType(MelreRia.TabControl1.SelectedTab.AttachedControl.Controls(0), Priletix.Controls.WebBrowserEx).Document.Body.InnerHtml = newBody
+        CType(MelreRia.TabControl1.SelectedTab.AttachedControl.Controls(0), Priletix.Controls.WebBrowserEx).Document.OpenNew(True).Write(newBody)
     End Sub
 
     Private Sub AreonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AreonButton2.Click
