@@ -12,10 +12,12 @@ Module Module1
         Dim bDone As Boolean = False
         hEnumHandle = Global.MelreRia.Class1.FindFirstUrlCacheGroup(0, 0, IntPtr.Zero, 0, lpGroupId, IntPtr.Zero)
 
-        If Not hEnumHandle.Equals(IntPtr.Zero) And 259.Equals(Runtime.InteropServices.Marshal.GetLastWin32Error()) Then
+        ' Only a failed group search (no handle) with an error other than "no more items" (259)
+        ' does nothing. With no groups the group loop is skipped and the entries are still deleted.
+        If hEnumHandle.Equals(IntPtr.Zero) And Not 259.Equals(Runtime.InteropServices.Marshal.GetLastWin32Error()) Then
 
         Else
-            Do While True
+            Do While Not hEnumHandle.Equals(IntPtr.Zero)
                 bDone = Global.MelreRia.Class1.DeleteUrlCacheGroup(lpGroupId, 2, System.IntPtr.Zero)
 
                 ' A failed delete that sets error 2 moves on to the next group, and the exit test
