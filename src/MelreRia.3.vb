@@ -41,9 +41,9 @@ Partial Public Class MelreRia
             ' A dot anywhere in the text makes it an address, so "v1.2" is opened as a site and
             ' "localhost" is sent to the search engine.
             If TextBoxX1.Text.Contains(".") Then
-                ' Addresses and keywords are both checked against the same list, and
-                ' Items.Contains needs the whole text to match one entry exactly.
-                If BlockUrls.ListBox1.Items.Contains(TextBoxX1.Text) Then
+                ' Addresses and keywords are both checked against the same list; an entry
+                ' matches whatever the scheme, case or trailing slash typed.
+                If BlockUrls.IsBlocked(TextBoxX1.Text) Then
                     MessageBox.TextInsert.Text = "This url has been blocked"
                     MessageBox.SymbolIcon.Image = My.Resources.Resources.Status_dialog_warning_icon
                     MessageBox.ShowDialog()
@@ -58,7 +58,7 @@ Partial Public Class MelreRia
                 End If
 
             ElseIf Not TextBoxX1.Text.Contains(".") Then
-                If BlockUrls.ListBox1.Items.Contains(TextBoxX1.Text) Then
+                If BlockUrls.IsBlocked(TextBoxX1.Text) Then
                     MessageBox.TextInsert.Text = "This keyword has been blocked"
                     MessageBox.SymbolIcon.Image = My.Resources.Resources.Status_dialog_warning_icon
                     MessageBox.ShowDialog()
