@@ -278,11 +278,16 @@ Public Class Information
                     ElseIf (saveImageDlg.FileName.ToString.ToUpper.EndsWith("GIF")) Then
                         theFormat = System.Drawing.Imaging.ImageFormat.Gif
                     ElseIf (saveImageDlg.FileName.ToString.ToUpper.EndsWith("ICO")) Then
-                        theFormat = System.Drawing.Imaging.ImageFormat.Icon
+                        ' There is no icon encoder, so the picture is written as PNG data behind a
+                        ' one-image icon header, where a side of 256 pixels or more is stored as 0.
+                        Dim picture As Image = Me.PictureBox2.Image, png As New System.IO.MemoryStream()
+                        picture.Save(png, System.Drawing.Imaging.ImageFormat.Png)
+                        System.IO.File.WriteAllBytes(saveImageDlg.FileName, New Byte() {0, 0, 1, 0, 1, 0, CByte(Math.Min(picture.Width, 256) Mod 256), CByte(Math.Min(picture.Height, 256) Mod 256), 0, 0, 1, 0, 32, 0}.Concat(BitConverter.GetBytes(CInt(png.Length))).Concat(BitConverter.GetBytes(22)).Concat(png.ToArray()).ToArray())
+                        theFormat = Nothing
                     End If
 
                     ' Save the image
-                    Me.PictureBox2.Image.Save(saveImageDlg.FileName, theFormat)
+                    If theFormat IsNot Nothing Then Me.PictureBox2.Image.Save(saveImageDlg.FileName, theFormat)
                 End If
             End If
         End If

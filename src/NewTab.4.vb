@@ -406,9 +406,14 @@ Partial Public Class NewTab
                     ElseIf sfd.FileName.ToString().ToUpper().EndsWith("GIF") Then
                         format = ImageFormat.Gif
                     ElseIf sfd.FileName.ToString().ToUpper().EndsWith("ICO") Then
-                        format = ImageFormat.Icon
+                        ' There is no icon encoder, so the picture is written as PNG data behind a
+                        ' one-image icon header, where a side of 256 pixels or more is stored as 0.
+                        Dim picture As Image = PictureBoxGetImage.Image, png As New MemoryStream()
+                        picture.Save(png, ImageFormat.Png)
+                        File.WriteAllBytes(sfd.FileName, New Byte() {0, 0, 1, 0, 1, 0, CByte(Math.Min(picture.Width, 256) Mod 256), CByte(Math.Min(picture.Height, 256) Mod 256), 0, 0, 1, 0, 32, 0}.Concat(BitConverter.GetBytes(CInt(png.Length))).Concat(BitConverter.GetBytes(22)).Concat(png.ToArray()).ToArray())
+                        format = Nothing
                     End If
-                    PictureBoxGetImage.Image.Save(sfd.FileName, format)
+                    If format IsNot Nothing Then PictureBoxGetImage.Image.Save(sfd.FileName, format)
                 End If
             End If
             sfd.Dispose()
