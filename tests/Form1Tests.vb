@@ -4,13 +4,13 @@ Imports DevComponents.DotNetBar.Metro
 Imports Microsoft.WindowsAPICodePack.Taskbar
 Imports MelreRia
 
-' The browser window's jobs (W1-W23) through Form1 as the program creates it: Ui.Start shows the
+' The browser window's jobs through Form1 as the program creates it: Ui.Start shows the
 ' default Form1 with a local start page; controls are clicked as a user clicks them.
 Public Class Form1Tests
 
     Private Const Bookmarks As String = "MelreRia3_Bookmarks.lbrb"
 
-    ' W1: "+" (Button2), the tab menu's New tab and the taskbar's Add Tab each open a tab with the
+    ' "+" (Button2), the tab menu's New tab and the taskbar's Add Tab each open a tab with the
     ' start page; the "+" moves 190 px right per tab.
     <Fact>
     Public Sub NewTab()
@@ -29,7 +29,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W2: a link opens in a new tab; an address that is not one shows the preview page.
+    ' A link opens in a new tab; an address that is not one shows the preview page.
     <Fact>
     Public Sub LinkInNewTab()
         Try
@@ -46,7 +46,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W3: a link dropped on the tab strip opens in a new tab (the dropped text, not a type name).
+    ' A link dropped on the tab strip opens in a new tab (the dropped text, not a type name).
     <Fact>
     Public Sub DropLinkOnTabStrip()
         Try
@@ -60,7 +60,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W4: Duplicate tab opens the current tab's page in a new tab.
+    ' Duplicate tab opens the current tab's page in a new tab.
     <Fact>
     Public Sub DuplicateTab()
         Try
@@ -76,7 +76,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W5: New window opens a second browser window with the start page; a window opened for a
+    ' New window opens a second browser window with the start page; a window opened for a
     ' link (NewWindowURL, NewWindowCreated) opens that link instead.
     <Fact>
     Public Sub NewWindow()
@@ -96,7 +96,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W6: with tab gestures on (CheckBoxX3) a middle-click or a double-click closes a tab, never the
+    ' With tab gestures on (CheckBoxX3) a middle-click or a double-click closes a tab, never the
     ' settings page; the tab menu's Close tab closes the selected tab. Each close moves "+" back.
     <Fact>
     Public Sub CloseTab()
@@ -125,7 +125,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W7: closing saves every setting in each branch: one tab; several tabs with the warning off;
+    ' Closing saves every setting in each branch: one tab; several tabs with the warning off;
     ' several tabs with the warning on (ButtonX19), where LBMessageBox's Cancel keeps the window
     ' and OK saves and closes.
     <Fact>
@@ -163,7 +163,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W7: ButtonX18 and ButtonX19 switch the warning off and on, one enabled at a time.
+    ' ButtonX18 and ButtonX19 switch the warning off and on, one enabled at a time.
     <Fact>
     Public Sub WarningSwitch()
         Try
@@ -181,7 +181,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W8: the settings page opens from the tab's menu; the sidebar switches its pages; Close
+    ' The settings page opens from the tab's menu; the sidebar switches its pages; Close
     ' settings hides it and moves "+" back.
     <Fact>
     Public Sub SettingsPages()
@@ -205,7 +205,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W9: the Settings page's start page, window state, search engine, tab gestures and remember
+    ' The Settings page's start page, window state, search engine, tab gestures and remember
     ' tabs are kept across starts; the next start opens the new start page.
     <Fact>
     Public Sub SettingsKeptAcrossStarts()
@@ -268,7 +268,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W10: the star opens the add panel with the page's address; Add puts it in the bookmarks and
+    ' The star opens the add panel with the page's address; Add puts it in the bookmarks and
     ' the tabs' list, checks the star (CanBookmark, kept by Timer1 for the selected page) and is
     ' saved; a double-click opens it in a new tab; the panel's Remove and the menu's Delete remove one.
     <Fact>
@@ -310,7 +310,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W11: each page title adds a history entry (time - title); a double-click opens it in a new tab.
+    ' Each page title adds a history entry (time - title); a double-click opens it in a new tab.
     <Fact>
     Public Sub History()
         Try
@@ -331,7 +331,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W12: the pictures of the Themes folder are listed; choosing one sets the background, is
+    ' The pictures of the Themes folder are listed; choosing one sets the background, is
     ' saved as the installed theme and comes back at the next start.
     <Fact>
     Public Sub ThemeFromCollection()
@@ -356,7 +356,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W12 restore cases: glass by default; the user's own picture (ButtonX8 browses for it) is kept
+    ' Glass by default; the user's own picture (ButtonX8 browses for it) is kept
     ' as an image background.
     <Fact>
     Public Sub OwnPictureBackground()
@@ -385,7 +385,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W13: Apply font sets the selected tab's font as a custom font, kept across starts.
+    ' Apply font sets the selected tab's font as a custom font, kept across starts.
     <Fact>
     Public Sub TabFont()
         Try
@@ -409,7 +409,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W14: the add-ons page goes back and forward; a picture downloaded there goes into the Themes
+    ' The add-ons page goes back and forward; a picture downloaded there goes into the Themes
     ' folder with its progress and joins the collection.
     <Fact>
     Public Sub AddonsPage()
@@ -443,7 +443,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W14: a theme link that answers 404 leaves no file in the Themes folder, so the next start
+    ' A theme link that answers 404 leaves no file in the Themes folder, so the next start
     ' opens with the collection as it was.
     <Fact>
     Public Sub AddonsPageFailedTheme()
@@ -471,7 +471,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W15, W22: the taskbar's buttons open a tab, the settings page (once) and My Collection, which
+    ' The taskbar's buttons open a tab, the settings page (once) and My Collection, which
     ' shows the window's theme.
     <Fact>
     Public Sub TaskbarButtons()
@@ -494,7 +494,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W16: the tab's Full screen switches the window to full screen and back.
+    ' The tab's Full screen switches the window to full screen and back.
     <Fact>
     Public Sub FullScreen()
         Try
@@ -512,7 +512,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W17: private mode shows its label in the tab strip and keeps no history.
+    ' Private mode shows its label in the tab strip and keeps no history.
     <Fact>
     Public Sub PrivateMode()
         Try
@@ -532,7 +532,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W18: Send opens the feedback page in a new tab with the message and hides the feedback page;
+    ' Send opens the feedback page in a new tab with the message and hides the feedback page;
     ' Cancel hides it.
     <Fact>
     Public Sub Feedback()
@@ -557,7 +557,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W19: Clear browsing data lists the choices in ClearDataDialog; Clear empties history and
+    ' Clear browsing data lists the choices in ClearDataDialog; Clear empties history and
     ' bookmarks and flags the themes for the close; Cancel clears nothing.
     <Fact>
     Public Sub ClearBrowsingData()
@@ -587,7 +587,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W20: dragging the empty strip beside the tabs moves the window.
+    ' Dragging the empty strip beside the tabs moves the window.
     <Fact>
     Public Sub DragWindow()
         Try
@@ -602,7 +602,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W21: every page request carries the program's User-Agent and Referrer (Form1.OnRequest).
+    ' Every page request carries the program's User-Agent and Referrer (Form1.OnRequest).
     <Fact>
     Public Sub RequestIdentity()
         Dim agent As String = Nothing
@@ -626,7 +626,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W23: the Settings page's start page buttons, block list, warning question and data choices;
+    ' The Settings page's start page buttons, block list, warning question and data choices;
     ' the quick access slots; the add-ons page's home; the bookmark list in a tab's drop-down and
     ' the bookmark menu's Open.
     <Fact>
@@ -676,7 +676,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W23: removing the only entry brings back the close button, which closes the list; entries
+    ' Removing the only entry brings back the close button, which closes the list; entries
     ' added stay when it is closed and opened again, are blocked in a tab and are back after a
     ' restart, with no lock screen when no password was set.
     <Fact>
@@ -731,7 +731,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ' W23: Get Current gives the tab's page, then a password locks the list; a wrong password (OK)
+    ' Get Current gives the tab's page, then a password locks the list; a wrong password (OK)
     ' shows the hint, the right one (Enter) opens it; both are logged in the old window's list, and
     ' the lock, with its hint, is back after a restart.
     <Fact>

@@ -4,13 +4,13 @@ Imports System.Reflection
 Imports Awesomium.Core
 Imports MelreRia
 
-' The browser tab's jobs (T1-T17) through the NewTab that the running program makes in Form1.
+' The browser tab's jobs through the NewTab that the running program makes in Form1.
 Public Class NewTabTests
 
     Private Main As Form1
     Private Tab As NewTab
 
-    ' T1: Enter and SearchBtn search words (encoded) with the chosen engine and open addresses (https kept).
+    ' Enter and SearchBtn search words (encoded) with the chosen engine and open addresses (https kept).
     <Fact>
     Public Sub NavigateSearchesWithEachEngineAndOpensAddresses()
         Try
@@ -40,8 +40,8 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T1: a block list entry shows the blocked page, whatever the scheme, case or trailing slash typed
-    ' (T17: which closes); about:, file: and javascript:
+    ' A block list entry shows the blocked page, whatever the scheme, case or trailing slash typed
+    ' (which closes); about:, file: and javascript:
     ' pass through unsearched.
     <Fact>
     Public Sub NavigateBlocksListedEntriesAndPassesSchemesThrough()
@@ -69,7 +69,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T2: back, forward, stop while loading, reload and home.
+    ' Back, forward, stop while loading, reload and home.
     <Fact>
     Public Sub BackForwardStopReloadHome()
         Try
@@ -96,7 +96,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T3: the address box shows the address (https in green), its drop-down lists the tab's history,
+    ' The address box shows the address (https in green), its drop-down lists the tab's history,
     ' a click selects the address and PanelEx4 clears it.
     <Fact>
     Public Sub AddressBoxShowsAddressHistoryAndSelection()
@@ -123,7 +123,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T4: while a page loads the tab shows the loading icon and the page commands wait; then the
+    ' While a page loads the tab shows the loading icon and the page commands wait; then the
     ' page icon and the reload icon; a failed load puts the error icon on the tab.
     <Fact>
     Public Sub LoadingFeedbackOnTheTab()
@@ -150,7 +150,7 @@ Public Class NewTabTests
         End Using
     End Sub
 
-    ' T5: zoom in, out and reset from the tab's menu.
+    ' Zoom in, out and reset from the tab's menu.
     <Fact>
     Public Sub ZoomInOutReset()
         Try
@@ -169,7 +169,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T6: the page info panel opens from the menu, the page icon and the security badge, and closes.
+    ' The page info panel opens from the menu, the page icon and the security badge, and closes.
     <Fact>
     Public Sub PageInfoPanel()
         Try
@@ -197,7 +197,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T7: Save HTML (the menu's and the Source page's) writes exactly the Source box to the chosen
+    ' Save HTML (the menu's and the Source page's) writes exactly the Source box to the chosen
     ' file; print to PDF into a chosen folder or beside a chosen file, with the print notification.
     <Fact>
     Public Sub SaveAndPrintToPdf()
@@ -231,7 +231,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T8: a download shows the downloads bar with its count; the Downloader and the downloads
+    ' A download shows the downloads bar with its count; the Downloader and the downloads
     ' manager open from the tab; the bar closes.
     <Fact>
     Public Sub DownloadsBarAndWindows()
@@ -263,7 +263,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T9: the developer tools' pages, live HTML editing, the console, the editor buttons and close.
+    ' The developer tools' pages, live HTML editing, the console, the editor buttons and close.
     <Fact>
     Public Sub DeveloperTools()
         Try
@@ -315,7 +315,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T10: the mini browser's page in the developer tools: back, forward, reload, open in a tab.
+    ' The mini browser's page in the developer tools: back, forward, reload, open in a tab.
     <Fact>
     Public Sub MiniBrowser()
         Try
@@ -345,7 +345,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T11: selected text shows the quick cuts; copy, speak and search it (with the chosen engine).
+    ' Selected text shows the quick cuts; copy, speak and search it (with the chosen engine).
     <Fact>
     Public Sub SelectedTextQuickCuts()
         Dim voice = TempFolder()
@@ -394,7 +394,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T12: a site whose secure connection fails shows the certificate error panel, with its hover note.
+    ' A site whose secure connection fails shows the certificate error panel, with its hover note.
     <Fact>
     Public Sub CertificateErrorPanel()
         Using site As New Server(Http("200 OK", "<html><head><title>Plain</title></head></html>"))
@@ -414,7 +414,7 @@ Public Class NewTabTests
         End Using
     End Sub
 
-    ' T13: a crashed page shows the crash dialog with its cause.
+    ' A crashed page shows the crash dialog with its cause.
     <Fact>
     Public Sub CrashDialogShowsTheCause()
         Try
@@ -431,7 +431,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T14: the page's context menu on a link (new tab, new window) and on an image (save, open in a
+    ' The page's context menu on a link (new tab, new window) and on an image (save, open in a
     ' new tab), and the page source.
     <Fact>
     Public Sub PageContextMenu()
@@ -477,8 +477,8 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T15: a link that opens a new window opens a new tab; a login request and a file request show
-    ' their badges. W6: a page's window.close closes its own tab.
+    ' A link that opens a new window opens a new tab; a login request and a file request show
+    ' their badges. A page's window.close closes its own tab.
     <Fact>
     Public Sub PopUpsAndBadges()
         Using site As New Server(Http("401 Unauthorized", "<html><head><title>Members</title></head></html>"))
@@ -509,7 +509,7 @@ Public Class NewTabTests
         End Using
     End Sub
 
-    ' T16: the tab's menu opens Form1's pages, the about panel, a new tab and window, the HTML
+    ' The tab's menu opens Form1's pages, the about panel, a new tab and window, the HTML
     ' editor and My Collection, and exits.
     <Fact>
     Public Sub TabMenu()
@@ -558,7 +558,7 @@ Public Class NewTabTests
         End Try
     End Sub
 
-    ' T17: a vendor new tab page shows the trusted page bar, which closes.
+    ' A vendor new tab page shows the trusted page bar, which closes.
     <Fact>
     Public Sub TrustedPageBarCloses()
         Try

@@ -1,7 +1,7 @@
 Imports DevComponents.DotNetBar
 Imports MelreRia
 
-' S1: the program starts as its start command does: the default Form1 is shown, Load restores the
+' The program starts as its start command does: the default Form1 is shown, Load restores the
 ' shipped settings and Shown opens one tab that loads the start page.
 Public Class StartTests
 
