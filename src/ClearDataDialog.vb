@@ -28,18 +28,18 @@ Public Class ClearDataDialog
         Me.Close()
     End Sub
 
-    Private Sub Downloads_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim v As ClearDataDialog.MARGINS
+    Private Sub ClearDataDialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim pMargin As ClearDataDialog.MARGINS
 
-        v = New ClearDataDialog.MARGINS()
-        v.cxLeftWidth = 0
-        v.cxRightWidth = 0
-        v.cyTopHeight = 0
+        pMargin = New ClearDataDialog.MARGINS()
+        pMargin.cxLeftWidth = 0
+        pMargin.cxRightWidth = 0
+        pMargin.cyTopHeight = 0
         ' 177 client height minus Panel1's 142 gives 35, so the glass covers just the button
         ' strip, where the black back colour shows as glass.
-        v.cyBottomHeight = 35
-        Dim vv As IntPtr = Me.Handle
-        Dim r As Integer
-        r = ClearDataDialog.DwmExtendFrameIntoClientArea(vv, v)
+        pMargin.cyBottomHeight = 35
+        Dim hwnd As IntPtr = Me.Handle
+        Dim result As Integer
+        result = ClearDataDialog.DwmExtendFrameIntoClientArea(hwnd, pMargin)
     End Sub
 End Class
