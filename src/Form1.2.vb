@@ -28,16 +28,13 @@ Partial Public Class Form1
             ' The layout shift runs only while the settings tab is hidden, so repeated clicks do
             ' not keep moving the controls.
             If SettingsTab.Visible = False Then
-                Dim newx As Integer = Button2.Location.X + 190
-                Button2.Location = New Point(newx, Button2.Location.Y)
+                Button2.Location = New Point(Button2.Location.X + 190, Button2.Location.Y)
 
                 ' PictureBox12 shrinks by 190 and moves right by 190, so its right edge stays put.
                 ' For example, X 100 and width 500 become X 290 and width 310, still ending at
                 ' 600.
-                Dim newwidth As Integer = PictureBox12.Size.Width - 190
-                PictureBox12.Size = New Size(newwidth, PictureBox12.Size.Height)
-                Dim newx2 As Integer = PictureBox12.Location.X + 190
-                PictureBox12.Location = New Point(newx2, PictureBox12.Location.Y)
+                PictureBox12.Size = New Size(PictureBox12.Size.Width - 190, PictureBox12.Size.Height)
+                PictureBox12.Location = New Point(PictureBox12.Location.X + 190, PictureBox12.Location.Y)
 
                 SettingsTab.Visible = True
                 ' Both tab controls are switched so the two stay on the settings page together.
