@@ -11,19 +11,19 @@ Partial Public Class Form1
         RefreshThemes()
         ' The first line is matched by substring, tested in the order normal, max, min. The
         ' matching checkbox mirrors the restored state.
-        Dim b As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\MelreRia3_SettingsSTARTwinstate.lbrst")
-        Dim c As String = b.ReadLine.ToString
-        If c.Contains("normal") Then
+        Dim WinStateReader As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\MelreRia3_SettingsSTARTwinstate.lbrst")
+        Dim WinState As String = WinStateReader.ReadLine.ToString
+        If WinState.Contains("normal") Then
             CheckBoxX2.Checked = True
             Me.WindowState = FormWindowState.Normal
-        ElseIf c.Contains("max") Then
+        ElseIf WinState.Contains("max") Then
             CheckBoxX1.Checked = True
             Me.WindowState = FormWindowState.Maximized
-        ElseIf c.Contains("min") Then
+        ElseIf WinState.Contains("min") Then
             CheckBoxX10.Checked = True
             Me.WindowState = FormWindowState.Minimized
         End If
-        b.Close()
+        WinStateReader.Close()
 
 
         'Test for directory
@@ -73,12 +73,12 @@ Partial Public Class Form1
         StartUpURL.Text = objReader.ReadLine()
         objReader.Close()
         Dim objReader10 As New System.IO.StreamReader(System.Windows.Forms.Application.StartupPath + "\MelreRia3_fnctVC.lbrst")
-        Dim m1 As String
-        m1 = objReader10.ReadLine()
+        Dim MultiTabCloseData As String
+        MultiTabCloseData = objReader10.ReadLine()
         objReader10.Close()
         ' Only the exact lowercase "yes" enables CanMultiTbCls. Either way, exactly one of
         ' ButtonX18 and ButtonX19 ends up enabled.
-        If m1 = "yes" Then
+        If MultiTabCloseData = "yes" Then
             CanMultiTbCls = True
             ButtonX19.Enabled = False
             ButtonX18.Enabled = True
@@ -91,12 +91,12 @@ Partial Public Class Form1
         Dim model As String = objReaderX2.ReadLine
         objReaderX2.Close()
         'ADD THEMES (inst) HERE
-        Dim ff1 As New DirectoryInfo("C:\MelreRia\Themes")
-        Dim files() As FileInfo = ff1.GetFiles("*.*")
+        Dim ThemesFolder As New DirectoryInfo("C:\MelreRia\Themes")
+        Dim files() As FileInfo = ThemesFolder.GetFiles("*.*")
         Dim filedl As FileInfo
         For Each filedl In files
             If filedl.Extension = ".png" Then
-                Me.AddTheme_ToCollection(filedl.Name.ToString, filedl.FullName.ToString)
+                Me.AddTheme_ToCollection(filedl.Name, filedl.FullName)
             End If
         Next
         ' "Glass" is tested before "Image". A line containing neither leaves the background
