@@ -8,7 +8,7 @@ Partial Public Class NewTab
     ''' exact fragment addresses open Form1 panels. Any other spelling, case or trailing text only
     ''' updates the box.
     ''' </summary>
-    Private Sub GeckoWebbrowser1_AddressChanged(sender As Object, e As UrlEventArgs) Handles WebControlMAINLB.AddressChanged
+    Private Sub WebControlMAINLB_AddressChanged(sender As Object, e As UrlEventArgs) Handles WebControlMAINLB.AddressChanged
         TextBoxDropDown1.Text = WebControlMAINLB.Source.ToString
         WebControlMAINLB.RequestPageInfo()
         If WebControlMAINLB.Source.ToString = "http://vendor.example/lbnewtab.html#AddOnsShow" Then
@@ -77,19 +77,19 @@ Partial Public Class NewTab
         End If
 
     End Sub
-    Private Sub GeckoWebbrowser1_CertificateError(sender As Object, e As CertificateErrorEventArgs) Handles WebControlMAINLB.CertificateError
+    Private Sub WebControlMAINLB_CertificateError(sender As Object, e As CertificateErrorEventArgs) Handles WebControlMAINLB.CertificateError
         ' The certificate error page is replaced with the bundled preview HTML before the error
         ' panel is shown over it.
         WebControlMAINLB.LoadHTML(My.Resources.preview)
         CertificateErrorPanel.Show()
     End Sub
-    Private Sub GeckoWebbrowser1_ConsoleMessage(sender As Object, e As ConsoleMessageEventArgs) Handles WebControlMAINLB.ConsoleMessage
+    Private Sub WebControlMAINLB_ConsoleMessage(sender As Object, e As ConsoleMessageEventArgs) Handles WebControlMAINLB.ConsoleMessage
         ' The line number comes from the page script's message and is marked in
         ' FastColoredTextBox2. The message text itself goes to ListBox1.
         FastColoredTextBox2.BookmarkLine(e.LineNumber)
         ListBox1.Items.Add(e.Message)
     End Sub
-    Private Sub GeckoWebbrowser1_Crashed(sender As Object, e As CrashedEventArgs) Handles WebControlMAINLB.Crashed
+    Private Sub WebControlMAINLB_Crashed(sender As Object, e As CrashedEventArgs) Handles WebControlMAINLB.Crashed
         CrashDialog.CrashCauseLabel.Text = CStr(e.EventType)
         CrashDialog.CrashStatusLabel.Text = CType(e.Status, TerminationStatus)
         ' ShowDialog is modal, so this handler does not return until the crash dialog closes.
@@ -100,7 +100,7 @@ Partial Public Class NewTab
     ''' Runs when a page finishes loading. When CanBookmark is True, the page is not yet bookmarked,
     ''' so the empty star shows. False shows the checked star.
     ''' </summary>
-    Private Sub GeckoWebbrowser1_DocumentReady(sender As Object, e As UrlEventArgs) Handles WebControlMAINLB.DocumentReady
+    Private Sub WebControlMAINLB_DocumentReady(sender As Object, e As UrlEventArgs) Handles WebControlMAINLB.DocumentReady
         StopBool = True
         If Form1.CanBookmark = True Then
             Form1.BookmarkImageStatus.Image = My.Resources.Bookmarks_TOP_none
@@ -139,12 +139,12 @@ Partial Public Class NewTab
             g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
         End Using
     End Sub
-    Private Sub GeckoWebBrowser1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles WebControlMAINLB.DragDrop
+    Private Sub WebControlMAINLB_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles WebControlMAINLB.DragDrop
         e.Effect = DragDropEffects.Link
         Form1.NewDraggedLink = CStr(e.Data.GetData(DataFormats.Text))
         Form1.NewDraggedLinkClick()
     End Sub
-    Private Sub GeckoWebBrowser1_GotFocus(sender As Object, e As EventArgs) Handles WebControlMAINLB.GotFocus
+    Private Sub WebControlMAINLB_GotFocus(sender As Object, e As EventArgs) Handles WebControlMAINLB.GotFocus
         ' Focusing the view hides the address drop-down panel.
         DropDownPanel.Hide()
 

@@ -12,7 +12,7 @@ Partial Public Class NewTab
 
 
 
-	Private Sub GeckoWebbrowser1_LoadingFrame(sender As Object, e As Awesomium.Core.LoadingFrameEventArgs) Handles WebControlMAINLB.LoadingFrame
+	Private Sub WebControlMAINLB_LoadingFrame(sender As Object, e As Awesomium.Core.LoadingFrameEventArgs) Handles WebControlMAINLB.LoadingFrame
 		Form1.SuperTabControl1.SelectedTab.EnableImageAnimation = True
 		Form1.SuperTabControl1.SelectedTab.Image = My.Resources.transparent_loading
 		' The editor view is sent to the same address on every frame load, keeping the developer
@@ -33,7 +33,7 @@ Partial Public Class NewTab
 	End Sub
 
 
-	Private Sub GeckoWebbrowser1_LoadingFrameComplete(sender As Object, e As Awesomium.Core.FrameEventArgs) Handles WebControlMAINLB.LoadingFrameComplete
+	Private Sub WebControlMAINLB_LoadingFrameComplete(sender As Object, e As Awesomium.Core.FrameEventArgs) Handles WebControlMAINLB.LoadingFrameComplete
 
 		ButtonItem4.Enabled = True
 		ButtonItem22.Enabled = True
@@ -110,7 +110,7 @@ Partial Public Class NewTab
 		Form1.SuperTabControl1.SelectedTab.Image = New Bitmap(My.Resources.Error_Logo, New Size(15, 15))
 	End Sub
 
-	Private Sub GeckoWebbrowser1_LoginRequest(sender As Object, e As Awesomium.Core.LoginRequestEventArgs) Handles WebControlMAINLB.LoginRequest
+	Private Sub WebControlMAINLB_LoginRequest(sender As Object, e As Awesomium.Core.LoginRequestEventArgs) Handles WebControlMAINLB.LoginRequest
 		' A cancelled request hides the badge instead of showing it.
 		If e.Cancel Then
 			Animator1.Hide(LoginBadge)
@@ -121,24 +121,24 @@ Partial Public Class NewTab
 	End Sub
 
 
-	Private Sub GeckoWebbrowser1_PrintComplete(sender As Object, e As Awesomium.Core.PrintCompleteEventArgs) Handles WebControlMAINLB.PrintComplete
+	Private Sub WebControlMAINLB_PrintComplete(sender As Object, e As Awesomium.Core.PrintCompleteEventArgs) Handles WebControlMAINLB.PrintComplete
 		PrintNotificationPic.Image = My.Resources.Print_Notification
 		Animator1.Show(PrintNotificationPic)
 		My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Beep)
 	End Sub
 
-	Private Sub GeckoWebbrowser1_PrintFailed(sender As Object, e As Awesomium.Core.PrintOperationEventArgs) Handles WebControlMAINLB.PrintFailed
+	Private Sub WebControlMAINLB_PrintFailed(sender As Object, e As Awesomium.Core.PrintOperationEventArgs) Handles WebControlMAINLB.PrintFailed
 		PrintNotificationPic.Image = My.Resources.Print_Fail_Notification
 		Animator1.Show(PrintNotificationPic)
 	End Sub
 
 
-	Private Sub GeckoWebbrowser1_Printing(sender As Object, e As Awesomium.Core.PrintOperationEventArgs) Handles WebControlMAINLB.Printing
+	Private Sub WebControlMAINLB_Printing(sender As Object, e As Awesomium.Core.PrintOperationEventArgs) Handles WebControlMAINLB.Printing
 		PrintNotificationPic.Image = My.Resources.Print_Success_Notification
 		Animator1.Show(PrintNotificationPic)
 	End Sub
 
-	Private Sub GeckoWebbrowser1_SelectionChanged(sender As Object, e As Awesomium.Core.WebSelectionEventArgs) Handles WebControlMAINLB.SelectionChanged
+	Private Sub WebControlMAINLB_SelectionChanged(sender As Object, e As Awesomium.Core.WebSelectionEventArgs) Handles WebControlMAINLB.SelectionChanged
 		If Form1.QuickCutsEnabled = True Then
 			' An empty selection hides the quick-cut controls, including qcexpand, which is not
 			' shown again when text is selected.
@@ -156,11 +156,11 @@ Partial Public Class NewTab
 			End If
 		End If
 	End Sub
-	Private Sub GeckoWebbrowser1_SelectLocalFiles(sender As Object, e As Awesomium.Core.FileDialogEventArgs) Handles WebControlMAINLB.SelectLocalFiles
+	Private Sub WebControlMAINLB_SelectLocalFiles(sender As Object, e As Awesomium.Core.FileDialogEventArgs) Handles WebControlMAINLB.SelectLocalFiles
 		Animator1.Show(FileSelectBadge)
 	End Sub
 
-	Private Sub WEBBROWSER_ShowContextMenu(sender As Object, e As Awesomium.Core.ContextMenuEventArgs) Handles WebControlMAINLB.ShowContextMenu
+	Private Sub WebControlMAINLB_ShowContextMenu(sender As Object, e As Awesomium.Core.ContextMenuEventArgs) Handles WebControlMAINLB.ShowContextMenu
 		' Prevent the view from displaying its default context menu
 		e.Handled = True
 		' Images and files both store their source in ImageSaveURL. For other media types
@@ -211,14 +211,14 @@ Partial Public Class NewTab
 	''' <summary>
 	''' Pages that open a new view are routed to a new tab through Form1.
 	''' </summary>
-	Private Sub GeckoWebbrowser1_ShowCreatedWebView(sender As Object, e As Awesomium.Core.ShowCreatedWebViewEventArgs) Handles WebControlMAINLB.ShowCreatedWebView
+	Private Sub WebControlMAINLB_ShowCreatedWebView(sender As Object, e As Awesomium.Core.ShowCreatedWebViewEventArgs) Handles WebControlMAINLB.ShowCreatedWebView
 		Form1.NewLinkTab = e.TargetURL.ToString
 		Form1.NewLinkTabClick()
 	End Sub
 
 
 
-	Private Sub GeckoWebbrowser1_ShowPageInfo(sender As Object, e As Awesomium.Core.PageInfoEventArgs) Handles WebControlMAINLB.ShowPageInfo
+	Private Sub WebControlMAINLB_ShowPageInfo(sender As Object, e As Awesomium.Core.PageInfoEventArgs) Handles WebControlMAINLB.ShowPageInfo
 
 		' Branch order matters. This branch also needs the path, so other pages on these hosts
 		' fall through to the later checks. "isearch." is not a subdomain of "search." because the
@@ -344,7 +344,7 @@ Partial Public Class NewTab
 	End Sub
 
 
-	Private Sub GeckoWebbrowser1_TargetURLChanged(sender As Object, e As Awesomium.Core.UrlEventArgs) Handles WebControlMAINLB.TargetURLChanged
+	Private Sub WebControlMAINLB_TargetURLChanged(sender As Object, e As Awesomium.Core.UrlEventArgs) Handles WebControlMAINLB.TargetURLChanged
 
 		' On a certificate error the page content is replaced with the CertificateError resource
 		' HTML.
@@ -482,7 +482,7 @@ Partial Public Class NewTab
 	''' <summary>
 	''' Each title change is recorded in both this tab's history and the main form's history.
 	''' </summary>
-	Private Sub GeckoWebbrowser1_TitleChanged(sender As Object, e As Awesomium.Core.TitleChangedEventArgs) Handles WebControlMAINLB.TitleChanged
+	Private Sub WebControlMAINLB_TitleChanged(sender As Object, e As Awesomium.Core.TitleChangedEventArgs) Handles WebControlMAINLB.TitleChanged
 		HistoryClick()
 		Form1.HistoryClick()
 	End Sub

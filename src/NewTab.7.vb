@@ -84,7 +84,7 @@ Partial Public Class NewTab
     End Sub
 
    
-    Private Sub GeckoWebbrowser1_WindowClose(ByVal sender As Object, ByVal e As Awesomium.Core.WindowCloseEventArgs) Handles WebControlMAINLB.WindowClose
+    Private Sub WebControlMAINLB_WindowClose(ByVal sender As Object, ByVal e As Awesomium.Core.WindowCloseEventArgs) Handles WebControlMAINLB.WindowClose
         ' This closes the tab that holds this page, whichever tab is selected.
         CType(Me.Parent, DevComponents.DotNetBar.SuperTabControlPanel).TabItem.Close()
     End Sub
