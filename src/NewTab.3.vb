@@ -163,7 +163,7 @@ Partial Public Class NewTab
 
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PropertiesWin.Click
+    Private Sub PropertiesWin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PropertiesWin.Click
         ' The button's back color is the toggle state: WhiteSmoke means closed and Gainsboro means
         ' open. With any other color, a click does nothing.
         If PropertiesWin.BackColor = Color.WhiteSmoke Then
@@ -181,17 +181,17 @@ Partial Public Class NewTab
         End If
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Undo.Click
+    Private Sub Undo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Undo.Click
 
         FastColoredTextBox1.Undo()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Redo.Click
+    Private Sub Redo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Redo.Click
 
         FastColoredTextBox1.Redo()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Save.Click
+    Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Save.Click
         Dim frm As SaveFileDialog = New SaveFileDialog
         'Then add the filters:
 
@@ -321,7 +321,7 @@ Partial Public Class NewTab
         ButtonX2.Enabled = WebControlMAINLB.CanGoForward
     End Sub
 
-    Private Sub Button9_Click_1(sender As Object, e As EventArgs) Handles Button9.Click
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Dim sfd As New SaveFileDialog
         sfd.Title = "Print To PDF ..."
         ' An empty name keeps the dialog from proposing a file name of its own.
@@ -381,7 +381,7 @@ Partial Public Class NewTab
         AboutPanel.Hide()
     End Sub
 
-    Private Sub ButtonItem17_Click_1(sender As Object, e As EventArgs) Handles ButtonItem17.Click
+    Private Sub ButtonItem17_Click(sender As Object, e As EventArgs) Handles ButtonItem17.Click
         ' Colors are reset on every open, so changes made elsewhere do not carry into the about
         ' panel.
         LicenseTextBox.ForeColor = Color.DimGray

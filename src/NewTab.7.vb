@@ -5,7 +5,7 @@ Partial Public Class NewTab
 
     Private WithEvents WebControl1 As Awesomium.Windows.Forms.WebControl
 
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeakSelectText.Click
+    Private Sub SpeakSelectText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeakSelectText.Click
         ' The voice is late bound through COM. Speak with no flags is synchronous, so the UI waits
         ' until the reading ends.
         Dim S = CreateObject("SAPI.spvoice")
@@ -123,7 +123,7 @@ Partial Public Class NewTab
         WebControlMAINLB.Focus()
     End Sub
 
-    Private Sub FastColoredTextBox1_TextAreaKeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles FastColoredTextBox1.KeyPress
+    Private Sub FastColoredTextBox1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles FastColoredTextBox1.KeyPress
         If Me.CanEditHTML = True Then
             Try
                 WebControlMAINLB.Stop()
@@ -139,7 +139,7 @@ Partial Public Class NewTab
     End Sub
 
 
-    Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         FastColoredTextBox1.ShowFindDialog()
     End Sub
 
@@ -250,7 +250,7 @@ Partial Public Class NewTab
         WebControl1.Reload(True)
     End Sub
 
-    Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Form1.NewLinkTab = WebControl1.Source.ToString
         Form1.NewLinkTabClick()
     End Sub
