@@ -350,7 +350,7 @@ Partial Public Class NewTab
         ' are its only visible effect.
         WebbrowserEDITOR.Visible = False
         AddHandler WebbrowserEDITOR.DocumentCompleted, AddressOf Me.WebBrowserEDITOR_DocumentCompleted
-        AddHandler WebbrowserEDITOR.Navigated, AddressOf Me.WebHTML_Done
+        AddHandler WebbrowserEDITOR.Navigated, AddressOf Me.WebBrowserEDITOR_Navigated
         ' WebCore is shared across all tabs. Every tab that loads adds its own handler to the same
         ' DownloadBegin event, and nothing here removes it.
         AddHandler WebCore.DownloadBegin, AddressOf Me.OnDownloadBegin

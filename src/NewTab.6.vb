@@ -48,7 +48,7 @@ Partial Public Class NewTab
             StopBool = False
         End If
     End Sub
-    Private Sub WebHTML_Done(sender As System.Object, e As System.Windows.Forms.WebBrowserNavigatedEventArgs)
+    Private Sub WebBrowserEDITOR_Navigated(sender As System.Object, e As System.Windows.Forms.WebBrowserNavigatedEventArgs)
     End Sub
 
     Private Sub ListBox1_SelectedValueChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedValueChanged
