@@ -359,7 +359,7 @@ Partial Public Class NewTab
         WebbrowserEDITOR.IsWebBrowserContextMenuEnabled = False
         ' CoInternetSetFeatureEnabled changes settings of the Internet Explorer engine that the
         ' WinForms WebBrowser uses. It does not affect the Awesomium control.
-        CoInternetSetFeatureEnabled(DISABLE_SOUNDS, 2, True)
+        CoInternetSetFeatureEnabled(DISABLE_SOUNDS, SET_FEATURE_ON_PROCESS, True)
         Dim w As New WebPreferences()
         w.Plugins = True
         ' The check mark copies the private mode flag only once, at load. A later change to
