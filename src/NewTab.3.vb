@@ -90,8 +90,8 @@ Partial Public Class NewTab
         ListBox1.Items.Add(e.Message)
     End Sub
     Private Sub WebControlMAINLB_Crashed(sender As Object, e As CrashedEventArgs) Handles WebControlMAINLB.Crashed
-        CrashDialog.CrashCauseLabel.Text = CStr(e.EventType)
-        CrashDialog.CrashStatusLabel.Text = CType(e.Status, TerminationStatus)
+        CrashDialog.CrashCauseLabel.Text = e.EventType
+        CrashDialog.CrashStatusLabel.Text = e.Status
         ' ShowDialog is modal, so this handler does not return until the crash dialog closes.
         CrashDialog.ShowDialog()
 
@@ -300,14 +300,14 @@ Partial Public Class NewTab
         ' The count is read again for each label, so the labels can differ if a download finishes
         ' mid-tick. With zero, the toolbar item shows "(none)" while both labels show 0. The
         ' leading spaces pad the toolbar text.
-        If WebControlMAINLB.WebSession.ActiveDownloads.Count().ToString = "0" Then
+        If WebControlMAINLB.WebSession.ActiveDownloads.Count() = 0 Then
             LabelItem4.Text = "           Active Downloads: (none)"
             DownloadsCount.Text = "Active Downloads: 0"
             ' This writes into the Downloads_Manager form on every tick, whether or not it is
             ' open.
             Downloads_Manager.DownloadsCount.Text = "Active Downloads: 0"
         Else
-            If Not WebControlMAINLB.WebSession.ActiveDownloads.Count().ToString = "0" Then
+            If Not WebControlMAINLB.WebSession.ActiveDownloads.Count() = 0 Then
                 LabelItem4.Text = "           Active Downloads: " + WebControlMAINLB.WebSession.ActiveDownloads.Count().ToString
                 DownloadsCount.Text = "Active Downloads: " + WebControlMAINLB.WebSession.ActiveDownloads.Count().ToString
                 Downloads_Manager.DownloadsCount.Text = "Active Downloads: " + WebControlMAINLB.WebSession.ActiveDownloads.Count().ToString

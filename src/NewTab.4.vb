@@ -397,15 +397,15 @@ Partial Public Class NewTab
                     Dim format As ImageFormat = ImageFormat.Jpeg
                     ' The ending is checked without the dot and in upper case. "a.jpg" and "A.JPG"
                     ' both match, and so does a name like "photojpg".
-                    If sfd.FileName.ToString().ToUpper().EndsWith("JPG") Then
+                    If sfd.FileName.ToUpper().EndsWith("JPG") Then
                         format = ImageFormat.Jpeg
-                    ElseIf sfd.FileName.ToString().ToUpper().EndsWith("BMP") Then
+                    ElseIf sfd.FileName.ToUpper().EndsWith("BMP") Then
                         format = ImageFormat.Bmp
-                    ElseIf sfd.FileName.ToString().ToUpper().EndsWith("PNG") Then
+                    ElseIf sfd.FileName.ToUpper().EndsWith("PNG") Then
                         format = ImageFormat.Png
-                    ElseIf sfd.FileName.ToString().ToUpper().EndsWith("GIF") Then
+                    ElseIf sfd.FileName.ToUpper().EndsWith("GIF") Then
                         format = ImageFormat.Gif
-                    ElseIf sfd.FileName.ToString().ToUpper().EndsWith("ICO") Then
+                    ElseIf sfd.FileName.ToUpper().EndsWith("ICO") Then
                         ' There is no icon encoder, so the picture is written as PNG data behind a
                         ' one-image icon header, where a side of 256 pixels or more is stored as 0.
                         Dim picture As Image = PictureBoxGetImage.Image, png As New MemoryStream()

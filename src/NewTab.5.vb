@@ -233,7 +233,7 @@ Partial Public Class NewTab
 
 
 			INFOverified.Text = "Secure MelreRia Page"
-			INFOurl.Text = e.Info.PageURL.Authority.ToString
+			INFOurl.Text = e.Info.PageURL.Authority
 			INFOlinks.Text = ListBoxGetURLS.Items.Count.ToString
 			Label25.Text = "New Tab Page"
 			Animator1.Show(TrustedBrowserPage)
@@ -248,7 +248,7 @@ Partial Public Class NewTab
 			INFOcontentstatus.Text = "Normal"
 
 			INFOverified.Text = "Secure MelreRia Page"
-			INFOurl.Text = e.Info.PageURL.Authority.ToString
+			INFOurl.Text = e.Info.PageURL.Authority
 			INFOlinks.Text = ListBoxGetURLS.Items.Count.ToString
 			Label25.Text = "http://search.northwindsoftware.example"
 			Animator1.Show(TrustedBrowserPage)
@@ -264,7 +264,7 @@ Partial Public Class NewTab
 			INFOcontentstatus.Text = "Normal"
 
 			INFOverified.Text = "Secure MelreRia Page"
-			INFOurl.Text = e.Info.PageURL.Authority.ToString
+			INFOurl.Text = e.Info.PageURL.Authority
 			INFOlinks.Text = ListBoxGetURLS.Items.Count.ToString
 			Label25.Text = "http://isearch.northwindsoftware.example"
 			Animator1.Show(TrustedBrowserPage)
@@ -279,7 +279,7 @@ Partial Public Class NewTab
 			INFOcontentstatus.Text = "Normal"
 			INFOverified.Text = "Northwind Software"
 
-			INFOurl.Text = e.Info.PageURL.Authority.ToString
+			INFOurl.Text = e.Info.PageURL.Authority
 			INFOlinks.Text = ListBoxGetURLS.Items.Count.ToString
 			Animator1.Hide(TrustedBrowserPage)
 		Else
@@ -330,10 +330,10 @@ Partial Public Class NewTab
 			If e.Info.CertIssuer = "" Then
 				INFOverified.Text = "(Not Available)"
 			Else
-				INFOverified.Text = e.Info.CertIssuer.ToString
+				INFOverified.Text = e.Info.CertIssuer
 			End If
 
-			INFOurl.Text = e.Info.PageURL.Authority.ToString
+			INFOurl.Text = e.Info.PageURL.Authority
 			INFOlinks.Text = ListBoxGetURLS.Items.Count.ToString
 		End If
 		If TextBoxDropDown1.Text.Contains("https://") Then
