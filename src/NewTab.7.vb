@@ -8,8 +8,8 @@ Partial Public Class NewTab
     Private Sub SpeakSelectText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeakSelectText.Click
         ' The voice is late bound through COM. Speak with no flags is synchronous, so the UI waits
         ' until the reading ends.
-        Dim S = CreateObject("SAPI.spvoice")
-        S.speak(WebControlMAINLB.Selection.Text.ToString())
+        Dim voice = CreateObject("SAPI.spvoice")
+        voice.speak(WebControlMAINLB.Selection.Text.ToString())
     End Sub
 
     Private Sub PanelEx5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelEx5.Click
