@@ -19,8 +19,7 @@ Partial Public Class NewTab
         ' failure after Source is set leaves the visible page changed and WebbrowserEDITOR
         ' unchanged.
         Try
-            Dim key As Keys = e.KeyCode
-            If key = Keys.Enter Then
+            If e.KeyCode = Keys.Enter Then
 
 
                 If BlockUrls.IsBlocked(TextBoxDropDown1.Text) Then

@@ -381,15 +381,13 @@ Partial Public Class NewTab
     Private Sub ButtonItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem28.Click
         ' With no picture captured there is nothing to save, so no dialog is shown.
         If PictureBoxGetImage.Image IsNot Nothing Then
-            Dim dr As DialogResult
             Dim sfd As New SaveFileDialog()
             sfd.Title = "Save Image ..."
             sfd.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyPictures
             ' The chosen filter entry is never read. The format comes only from the file name's
             ' ending, checked below.
             sfd.Filter = "JPEG files (*.jpg)|*.jpg|BITMAP files (*.bmp)|*.bmp|PNG files (*.png)|*.png|GIF files (*.gif)|*.gif|ICON files (*.ico)|*.ico"
-            dr = sfd.ShowDialog()
-            If dr = Windows.Forms.DialogResult.OK Then
+            If sfd.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' An empty name would give Save nothing to write to, so it is skipped.
                 If sfd.FileName <> String.Empty Then
                     ' JPEG is the fallback when the name ends in none of the listed extensions.

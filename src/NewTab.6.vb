@@ -18,9 +18,8 @@ Partial Public Class NewTab
             Me.ListBoxGetURLS.Items.Clear()
             FastColoredTextBox1.Text = WebbrowserEDITOR.DocumentText
             Try
-                For Each url As HtmlElement In WebbrowserEDITOR.Document.Links
-                    Dim link As String = url.GetAttribute("href")
-                    ListBoxGetURLS.Items.Add(link)
+                For Each link As HtmlElement In WebbrowserEDITOR.Document.Links
+                    ListBoxGetURLS.Items.Add(link.GetAttribute("href"))
                 Next
                 ' Document.All visits every element, so anything whose src contains a dot is
                 ' listed as an image, including scripts and frames. GetAttribute returns an empty
@@ -28,8 +27,7 @@ Partial Public Class NewTab
                 ' instead of throwing.
                 For Each Item As HtmlElement In WebbrowserEDITOR.Document.All
                     If Item.GetAttribute("src").ToLower().Contains(".") Then
-                        Dim ImageURL As String = Item.GetAttribute("src")
-                        ListBoxGetIMAGES.Items.Add(ImageURL)
+                        ListBoxGetIMAGES.Items.Add(Item.GetAttribute("src"))
                     End If
                 Next
             Catch ex As Exception

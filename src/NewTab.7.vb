@@ -192,8 +192,7 @@ Partial Public Class NewTab
 
         ' The name is the text after the last slash, with any query string kept. A URL ending in a
         ' slash gives an empty name.
-        Dim FName As String = ImageSaveURL.Substring(ImageSaveURL.LastIndexOf("/") + 1)
-        SaveFileDialog2.FileName = FName
+        SaveFileDialog2.FileName = ImageSaveURL.Substring(ImageSaveURL.LastIndexOf("/") + 1)
         ' With no extension in the name, the first filter becomes "*" and matches every file.
         SaveFileDialog2.Filter = "Current file type|*" & Path.GetExtension(SaveFileDialog2.FileName) & _
                                  "|All files|*.*"
