@@ -32,7 +32,7 @@ Partial Public Class DesignModeFRM
         End If
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DesignModeFRM_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Yellow is the default line highlight used by ButtonItem16.
         ColorPickerDropDown1.SelectedColor = Color.Yellow
         WebBrowser1.DocumentText = FastColoredTextBox1.Text
@@ -40,22 +40,22 @@ Partial Public Class DesignModeFRM
 
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         WebBrowser1.GoBack()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         WebBrowser1.GoForward()
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         WebBrowser1.DocumentText = FastColoredTextBox1.Text
         ' The javascript URL runs against the loaded document. It turns on contentEditable and
         ' designMode so the preview can be typed into.
         WebBrowser1.Navigate("javascript:document.body.contentEditable='true';document.designMode='on';void0")
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         'save
         Dim fileSave As New SaveFileDialog
         fileSave.Filter = "HTML|*.html"
@@ -65,7 +65,7 @@ Partial Public Class DesignModeFRM
         End If
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         'open
         Dim fileOpen As New OpenFileDialog
         fileOpen.Filter = "HTML|*.html"
@@ -182,13 +182,13 @@ Partial Public Class DesignModeFRM
         WebBrowser1.Navigate("javascript:document.body.contentEditable='true';document.designMode='on';void0")
     End Sub
 
-    Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         'save and close design mode
         cls = True
         Me.Close()
     End Sub
 
-    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         'reset design mode
         FastColoredTextBox1.Clear() 'FastColoredTextBox1 = clears text
         WebBrowser1.DocumentText = "" 'webbrowser
@@ -423,25 +423,25 @@ Partial Public Class DesignModeFRM
         End If
 
     End Sub
-    Private Sub Panel_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel2.MouseDown
+    Private Sub Panel2_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel2.MouseDown
         ' a and b hold the grab point inside Panel2. Because the panel moves with the form, later
         ' mouse positions stay relative to that same point.
         a = e.X
         b = e.Y
         capt = 1
     End Sub
-    Private Sub Panel_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel2.MouseMove
+    Private Sub Panel2_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel2.MouseMove
         If capt = 1 Then
             ' For example, a grab at (10,5) and a move to (30,8) shift the form by (20,3).
             Me.Location = New Point(Location.X + (e.X - a), Location.Y + (e.Y - b))
         End If
     End Sub
-    Private Sub Panel_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel2.MouseUp
+    Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel2.MouseUp
         ' The final offset is applied once more on release, then dragging stops.
         Me.Location = New Point(Location.X + (e.X - a), Location.Y + (e.Y - b))
         capt = 0
     End Sub
-    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         cls = True
         Me.Close()
     End Sub
