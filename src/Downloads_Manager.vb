@@ -11,7 +11,7 @@ Public Class Downloads_Manager
     Public Shared Function DwmExtendFrameIntoClientArea(ByVal hWnd As IntPtr, ByRef pMarinset As MARGINS) As Integer
     End Function
 
-    Private Sub Downloader_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Downloads_Manager_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim frameMargins As New MARGINS()
         frameMargins.cxLeftWidth = 0
         frameMargins.cxRightWidth = 0
@@ -66,7 +66,7 @@ Public Class Downloads_Manager
         RemoveHandler CType(Awesomium.Core.WebCore.Downloads, System.Collections.Specialized.INotifyCollectionChanged).CollectionChanged, AddressOf Me.OnSourceCollectionChanged
     End Sub
 
-    Private Sub downloadCollectionDataGridView_CellContentDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) _
+    Private Sub downloadCollectionDataGridView_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) _
         Handles downloadCollectionDataGridView.CellDoubleClick
         ' Mono's grid raises CellDoubleClick for a double-click, never CellContentDoubleClick.
         ' Column 1 is File Name, counted in the order the columns are added. Reordering them
@@ -81,7 +81,7 @@ Public Class Downloads_Manager
         End If
     End Sub
 
-    Private Sub downloadCollectionDataGridView_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) _
+    Private Sub downloadCollectionDataGridView_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) _
         Handles downloadCollectionDataGridView.CellClick
         ' Mono's grid raises CellContentClick only for a cell of the current row, so a first
         ' click on another download's button would only select it.
@@ -117,7 +117,7 @@ Public Class Downloads_Manager
         CancelSelectedDownload()
     End Sub
 
-    Private Sub clearToolStripButton_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX2.Click
+    Private Sub ButtonX2_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX2.Click
         If WebCore.Downloads.Count = 0 Then
             Return
         End If
