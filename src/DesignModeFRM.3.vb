@@ -329,8 +329,7 @@ Partial Public Class DesignModeFRM
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Dim clrClass = ColorPickerButton1.SelectedColor
         Dim stringClass = clrClass.ToArgb() _
-            .ToString("X") _
-            .ToString()
+            .ToString("X")
 
         Dim convert As String
         convert = stringClass
@@ -348,8 +347,7 @@ Partial Public Class DesignModeFRM
         'color
         Dim clrClass = ColorPickerButton2.SelectedColor
         Dim stringClass = clrClass.ToArgb() _
-            .ToString("X") _
-            .ToString()
+            .ToString("X")
 
         Dim convert As String
         convert = stringClass
@@ -357,7 +355,7 @@ Partial Public Class DesignModeFRM
         convert = (clrClass.ToArgb() And &HFFFFFF).ToString("X6")
 
         ' Font.Size goes out with a px suffix unchanged, so a 12 pt choice becomes font-size:12px.
-        FastColoredTextBox1.InsertText("<font style=" + Chr(34) + "font-size:" + FntDlg2.Font.Size.ToString + "px" + Chr(34) + "color=" + Chr(34) & convert & Chr(34) + "face=" + Chr(34) + FntDlg2.Font.FontFamily.Name.ToString + Chr(34) + ">" & "<b>" & TextBoxX2.Text & "</b>" & "</font>")
+        FastColoredTextBox1.InsertText("<font style=" + Chr(34) + "font-size:" + FntDlg2.Font.Size.ToString + "px" + Chr(34) + "color=" + Chr(34) & convert & Chr(34) + "face=" + Chr(34) + FntDlg2.Font.FontFamily.Name + Chr(34) + ">" & "<b>" & TextBoxX2.Text & "</b>" & "</font>")
     End Sub
 
     Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
@@ -382,8 +380,7 @@ Partial Public Class DesignModeFRM
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Dim clrClass = ColorPickerButton3.SelectedColor
         Dim stringClass = clrClass.ToArgb() _
-            .ToString("X") _
-            .ToString()
+            .ToString("X")
 
         Dim convert As String
         convert = stringClass
@@ -391,7 +388,7 @@ Partial Public Class DesignModeFRM
         convert = (clrClass.ToArgb() And &HFFFFFF).ToString("X6")
 
         ' TextBoxX10 is the link target and TextBoxX9 is the visible link text.
-        FastColoredTextBox1.InsertText("<font style=" + Chr(34) + "font-size:" + FntDlg3.Font.Size.ToString + "px" + Chr(34) + " color=" + Chr(34) + "#" & convert & Chr(34) + " face=" + Chr(34) + FntDlg3.Font.FontFamily.Name.ToString + Chr(34) + ">" & "<a href=" + Chr(34) + TextBoxX10.Text + Chr(34) + ">" + TextBoxX9.Text + "</a>" + "</font>")
+        FastColoredTextBox1.InsertText("<font style=" + Chr(34) + "font-size:" + FntDlg3.Font.Size.ToString + "px" + Chr(34) + " color=" + Chr(34) + "#" & convert & Chr(34) + " face=" + Chr(34) + FntDlg3.Font.FontFamily.Name + Chr(34) + ">" & "<a href=" + Chr(34) + TextBoxX10.Text + Chr(34) + ">" + TextBoxX9.Text + "</a>" + "</font>")
     End Sub
 
     Private Sub TabControl3_SelectedTabChanged(ByVal sender As System.Object, ByVal e As DevComponents.DotNetBar.TabStripTabChangedEventArgs) Handles TabControl3.SelectedTabChanged
