@@ -171,8 +171,7 @@ Partial Public Class DesignModeFRM
             ' GetResponse blocks the UI thread until the server answers or the request times out.
             Using RemotePictureResponse As HttpWebResponse = RemotePictureRequest.GetResponse
                 Dim RemotePictureStream As Stream = RemotePictureResponse.GetResponseStream
-                Dim RemotePictureBitmap As Image = Image.FromStream(RemotePictureStream)
-                PictureBox1.Image = RemotePictureBitmap
+                PictureBox1.Image = Image.FromStream(RemotePictureStream)
             End Using
         Catch ex As Exception
             PictureBox1.Image = My.Resources.Page

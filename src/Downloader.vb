@@ -9,15 +9,13 @@ Public Class Downloader
     End Function
     Private Sub Downloader_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim margins As New MARGINS
-        Dim m_hwnd As IntPtr
         margins.cxLeftWidth = 0
         margins.cxRightWidth = 0
         margins.cyTopHeight = 0
         ' Only the bottom 34 pixels become frame, behind the button row (client height 177,
         ' buttons start at 147); the black form background lets that strip show the frame.
         margins.cyBottomHeight = 34
-        m_hwnd = Me.Handle()
-        DwmExtendFrameIntoClientArea(m_hwnd, margins)
+        DwmExtendFrameIntoClientArea(Me.Handle, margins)
     End Sub
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         save.FileName = TextBoxX1.Text
