@@ -1,5 +1,5 @@
-' WinINet cache functions that Module1 calls to clear the IE cache (missing from the first
-' commit). wininet.dll is a Windows DLL: these are declarations only.
+' WinINet cache functions that Module1 calls to clear the IE cache. wininet.dll is a Windows
+' DLL: these are declarations only.
 Imports System.Runtime.InteropServices
 
 Public Class Class1

@@ -1,4 +1,4 @@
-' Screen capture used by the old window's print preview (missing from the first commit).
+' Screen capture used by the old window's print preview.
 Namespace ScreenShot
 
     Public Class ScreenCapture

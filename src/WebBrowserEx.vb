@@ -1,4 +1,4 @@
-' The old window's browser control (missing from the first commit): a WebBrowser with the events
+' The old window's browser control: a WebBrowser with the events
 ' NewWindow2 and NavigateError and the properties Application and RegisterAsBrowser of the IE
 ' control. Mono has no IE engine: NewWindow2 is raised from the WebBrowser's NewWindow event, and
 ' NavigateError, which a plain WebBrowser cannot detect, is declared but not raised.
