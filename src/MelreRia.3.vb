@@ -195,7 +195,7 @@ Partial Public Class MelreRia
     ''' The menu and navigation buttons are disabled while Bookmarks is open; this handler does not
     ''' re-enable them.
     ''' </summary>
-    Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HideBookmarksBarToolStripMenuItem.Click
+    Private Sub HideBookmarksBarToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HideBookmarksBarToolStripMenuItem.Click
         Bookmarks.Show()
         CustomizableMenuStrip1.Enabled = False
         Button4.Enabled = False
@@ -214,12 +214,12 @@ Partial Public Class MelreRia
         result = SystemParametersInfo(SPI_SETFONTSMOOTHING, 1, pvParam, 1)
 
     End Sub
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub MelreRia_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         My.Settings.Save()
 
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MelreRia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Only the first tab's browser exists at load; it opens the address held in TextBoxX2.
         CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Navigate(TextBoxX2.Text)

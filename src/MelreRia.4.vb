@@ -176,7 +176,7 @@ Partial Public Class MelreRia
     ''' A failed load replaces the failing browser's document with the built-in error page, and
     ''' the address box shows a fixed pseudo-address.
     ''' </summary>
-    Private Sub WebBrowser1_NavigateError(sender As System.Object, e As Priletix.Controls.WebBrowserNavigateErrorEventArgs) Handles WebBrowserEx1.NavigateError
+    Private Sub WebBrowserEx1_NavigateError(sender As System.Object, e As Priletix.Controls.WebBrowserNavigateErrorEventArgs) Handles WebBrowserEx1.NavigateError
         CType(sender, WebBrowserEx).DocumentText = My.Resources.ErrorPage
         TextBoxX1.Text = "MelreRia://Error"
     End Sub
@@ -360,7 +360,7 @@ Partial Public Class MelreRia
 
     End Sub
 
-    Private Sub FindToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FindToolStripMenuItem1.Click
+    Private Sub FindToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles FindToolStripMenuItem1.Click
         Find.Show()
     End Sub
 
@@ -404,7 +404,7 @@ Partial Public Class MelreRia
     ''' This runs for the designer-placed browser and updates the buttons from the selected tab,
     ''' and the icon of the browser's own tab from its page.
     ''' </summary>
-    Private Sub WebBrowser1_DocumentCompleted(sender As System.Object, e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowserEx1.DocumentCompleted
+    Private Sub WebBrowserEx1_DocumentCompleted(sender As System.Object, e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowserEx1.DocumentCompleted
         If CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).CanGoBack = False Then
             Button4.Enabled = False
             BackToolStripMenuItem.Enabled = False
@@ -452,7 +452,7 @@ Partial Public Class MelreRia
     ''' Opens a popup request as a new tab. The Browser field takes a fresh control for it, so
     ''' earlier popup tabs keep theirs.
     ''' </summary>
-    Private Sub WebBrowser1_NewWindow2(sender As Object, e As Priletix.Controls.WebBrowserNewWindow2EventArgs) Handles WebBrowserEx1.NewWindow2
+    Private Sub WebBrowserEx1_NewWindow2(sender As Object, e As Priletix.Controls.WebBrowserNewWindow2EventArgs) Handles WebBrowserEx1.NewWindow2
         Browser = New WebBrowserEx
         Dim tab = TabControl1.CreateTab("New Tab")
         TabControl1.SelectedTab = tab
