@@ -64,7 +64,7 @@ Public Class Information
         Next
     End Sub
 
-    Private Sub ListBox1_dblClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
+    Private Sub ListBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
         Dim newtab As New WebBrowserEx
         Dim tab = MelreRia.TabControl1.CreateTab("New Tab")
         ' The new tab is selected, so Controls(0) further down is the browser added to its panel.
