@@ -15,9 +15,9 @@ Partial Public Class MelreRia
     ''' while the bookmarks panel was shown.
     ''' </summary>
     Private Sub ListBox1_DoubleClick(sender As Object, e As System.EventArgs) Handles ListBox1.DoubleClick
-        Dim X As WebBrowserEx
-        X = TabControl1.SelectedTab.AttachedControl.Controls.Item(0)
-        X.Navigate(ListBox1.SelectedItem)
+        Dim page As WebBrowserEx
+        page = TabControl1.SelectedTab.AttachedControl.Controls.Item(0)
+        page.Navigate(ListBox1.SelectedItem)
         TextBoxX1.Text = ListBox1.SelectedItem
         Bookmarks.Hide()
 
@@ -92,10 +92,10 @@ Partial Public Class MelreRia
     End Sub
 
     Private Sub ButtonToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles ButtonToolStripMenuItem4.Click
-        Dim X As MelreRia
+        Dim newWindow As MelreRia
         ' Opens a separate window with its own tabs, bookmarks and timers.
-        X = New MelreRia
-        X.Show()
+        newWindow = New MelreRia
+        newWindow.Show()
 
     End Sub
 
@@ -190,32 +190,32 @@ Partial Public Class MelreRia
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        Dim SHIT As New WebBrowserEx
+        Dim newBrowser As New WebBrowserEx
         Me.BackColor = Color.Black
         Dim tab = TabControl1.CreateTab("New Tab")
 
         ' The rest of this method works on the selected tab, which is the tab just created.
         TabControl1.SelectedTab = tab
-        SHIT.Name = "Browser"
-        SHIT.Anchor = (CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        newBrowser.Name = "Browser"
+        newBrowser.Anchor = (CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                                 Or System.Windows.Forms.AnchorStyles.Left) _
                                 Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles))
-        SHIT.Location = New System.Drawing.Point(1, 39)
-        SHIT.MinimumSize = New System.Drawing.Size(997, 592)
-        SHIT.Size = TabControl1.SelectedPanel.Size
+        newBrowser.Location = New System.Drawing.Point(1, 39)
+        newBrowser.MinimumSize = New System.Drawing.Size(997, 592)
+        newBrowser.Size = TabControl1.SelectedPanel.Size
         ' Script error dialogs are suppressed for every page in this tab.
-        SHIT.ScriptErrorsSuppressed = True
+        newBrowser.ScriptErrorsSuppressed = True
         ' The browser is the first control added to the tab panel, and every handler finds a tab's
         ' page through Controls(0). Adding anything to the panel before it would break all of
         ' them.
-        TabControl1.SelectedTab.AttachedControl.Controls.Add(SHIT)
-        AddHandler SHIT.DocumentCompleted, AddressOf Done
-        AddHandler SHIT.ProgressChanged, AddressOf Loading
-        SHIT.Navigate(TextBoxX5.Text)
+        TabControl1.SelectedTab.AttachedControl.Controls.Add(newBrowser)
+        AddHandler newBrowser.DocumentCompleted, AddressOf Done
+        AddHandler newBrowser.ProgressChanged, AddressOf Loading
+        newBrowser.Navigate(TextBoxX5.Text)
         ' The built-in context menu is turned off so that CustomizableContextMenuStrip1, set on
         ' the next line, is shown instead.
-        SHIT.IsWebBrowserContextMenuEnabled = False
-        SHIT.ContextMenuStrip = CustomizableContextMenuStrip1
+        newBrowser.IsWebBrowserContextMenuEnabled = False
+        newBrowser.ContextMenuStrip = CustomizableContextMenuStrip1
         Try
             If FullScreenModeToolStripMenuItem.Text = "Exit FullScreen" Then
                 Me.Text = ""
@@ -250,8 +250,8 @@ Partial Public Class MelreRia
         Catch ex As Exception
 
         End Try
-        AddHandler SHIT.NavigateError, AddressOf Browser_NavigateError
-        AddHandler SHIT.NewWindow2, AddressOf browser_NewWindow2
+        AddHandler newBrowser.NavigateError, AddressOf Browser_NavigateError
+        AddHandler newBrowser.NewWindow2, AddressOf browser_NewWindow2
 
     End Sub
 
