@@ -127,8 +127,8 @@ Partial Public Class MelreRia
         ' Back navigates only when the history allows it. Otherwise it just disables the back
         ' controls. Button4 and Button5 follow the back and forward items in both this handler and
         ' the forward one.
-        Dim backimageenabled As Boolean = Not DirectCast(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).CanGoBack
-        If backimageenabled = True Then
+        Dim cannotGoBack As Boolean = Not DirectCast(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).CanGoBack
+        If cannotGoBack = True Then
             Button4.Enabled = False
             BackToolStripMenuItem.Enabled = False
         Else
@@ -136,10 +136,10 @@ Partial Public Class MelreRia
             BackToolStripMenuItem.Enabled = True
             DirectCast(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).GoBack()
         End If
-        Dim fwdimageenabled As Boolean = Not DirectCast(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).CanGoForward
+        Dim cannotGoForward As Boolean = Not DirectCast(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).CanGoForward
 
 
-        If fwdimageenabled = True Then
+        If cannotGoForward = True Then
             Button5.Enabled = False
             ForwardToolStripMenuItem.Enabled = False
         Else
@@ -177,17 +177,17 @@ Partial Public Class MelreRia
 
     Private Sub ForwardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ForwardToolStripMenuItem.Click
         ' This mirrors the back handler. Here GoForward runs only when CanGoForward is true.
-        Dim backimageenabled As Boolean = Not DirectCast(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).CanGoBack
-        If backimageenabled = True Then
+        Dim cannotGoBack As Boolean = Not DirectCast(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).CanGoBack
+        If cannotGoBack = True Then
             Button4.Enabled = False
             BackToolStripMenuItem.Enabled = False
         Else
             Button4.Enabled = True
             BackToolStripMenuItem.Enabled = True
         End If
-        Dim fwdimageenabled As Boolean = Not DirectCast(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).CanGoForward
+        Dim cannotGoForward As Boolean = Not DirectCast(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).CanGoForward
 
-        If fwdimageenabled = True Then
+        If cannotGoForward = True Then
             Button5.Enabled = False
             ForwardToolStripMenuItem.Enabled = False
         Else
