@@ -35,8 +35,8 @@ Public Class Find
         Dim newBody As String = String.Empty
         Dim srcText As String = String.Empty
         Dim text As String = String.Empty
-        Dim pageSrc As String = String.Empty
-        pageSrc = TextBoxX3.Text
+        Dim searchText As String = String.Empty
+        searchText = TextBoxX3.Text
         srcText = PageSource.RichTextBox1.Text
         ' Source view text is preferred, and an empty one falls back to the tab's page.
         If srcText = "" Then
@@ -44,7 +44,7 @@ Public Class Find
         End If
 
         text = srcText
-        If pageSrc <> String.Empty Then
+        If searchText <> String.Empty Then
 
             While nextIndex < text.Length
                 ' The head section is copied unchanged, so matches in the title or scripts are
@@ -66,18 +66,18 @@ Public Class Find
                     End If
                     nextIndex = nextIndex + temp.Length
                     While temp <> String.Empty
-                        If temp.ToLower().IndexOf(pageSrc.ToLower()) > -1 Then
-                            srcIndex = temp.ToLower().IndexOf(pageSrc.ToLower())
+                        If temp.ToLower().IndexOf(searchText.ToLower()) > -1 Then
+                            srcIndex = temp.ToLower().IndexOf(searchText.ToLower())
                             ' The index comes from lowercased copies but the slice comes from the
                             ' original text, so the page keeps its case. "ab" in "xAby" gives
                             ' index 1, wraps "Ab", and leaves "y".
                             newBody += temp.Substring(0, srcIndex) + _
                                 "<span style=""background-color:#44F; color:#FFF"">" + _
-                                temp.Substring(srcIndex, pageSrc.Length) + _
+                                temp.Substring(srcIndex, searchText.Length) + _
                                 "</span>"
                             ' Scanning resumes after each match, so every non-overlapping
                             ' occurrence is wrapped.
-                            temp = temp.Substring(srcIndex + pageSrc.Length)
+                            temp = temp.Substring(srcIndex + searchText.Length)
                         Else
                             newBody += temp
                             temp = String.Empty
