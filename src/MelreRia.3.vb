@@ -208,10 +208,10 @@ Partial Public Class MelreRia
     Public Sub EnableFontSmoothing()
         Dim result As Boolean
         Dim pvParam As Integer
-        ' SPI_SETFONTSMOOTHING with 1 turns smoothing on, and the last argument of 1 writes it to
-        ' the user profile, so it changes the setting for all programs, not only this window. The
-        ' result is ignored.
-        result = SystemParametersInfo(SPI_SETFONTSMOOTHING, 1, pvParam, 1)
+        ' SPI_SETFONTSMOOTHING with 1 turns smoothing on, and SPIF_UPDATEINIFILE as the last
+        ' argument writes it to the user profile, so it changes the setting for all programs, not
+        ' only this window. The result is ignored.
+        result = SystemParametersInfo(SPI_SETFONTSMOOTHING, 1, pvParam, SPIF_UPDATEINIFILE)
 
     End Sub
     Private Sub MelreRia_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
