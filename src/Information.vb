@@ -34,8 +34,7 @@ Public Class Information
         Timer1.Start()
 
         For Each doclinks As HtmlElement In CType(MelreRia.TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Document.Links
-            Dim myURLs As String = doclinks.GetAttribute("href")
-            ListBox1.Items.Add(myURLs)
+            ListBox1.Items.Add(doclinks.GetAttribute("href"))
         Next
 
         ' Each of the four extension checks runs on its own, so a src containing two of them, such
@@ -43,23 +42,19 @@ Public Class Information
         ' "PIC.JPG?w=1" counts as a jpg.
         For Each doclinks1 As HtmlElement In CType(MelreRia.TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowserEx).Document.All
             If doclinks1.GetAttribute("src").ToLower.Contains(".jpg") Then
-                Dim myURLs1 As String = doclinks1.GetAttribute("src")
-                ListBox2.Items.Add(myURLs1)
+                ListBox2.Items.Add(doclinks1.GetAttribute("src"))
             End If
 
             If doclinks1.GetAttribute("src").ToLower.Contains(".png") Then
-                Dim myURLs1 As String = doclinks1.GetAttribute("src")
-                ListBox2.Items.Add(myURLs1)
+                ListBox2.Items.Add(doclinks1.GetAttribute("src"))
             End If
 
             If doclinks1.GetAttribute("src").ToLower.Contains(".gif") Then
-                Dim myURLs1 As String = doclinks1.GetAttribute("src")
-                ListBox2.Items.Add(myURLs1)
+                ListBox2.Items.Add(doclinks1.GetAttribute("src"))
             End If
 
             If doclinks1.GetAttribute("src").ToLower.Contains(".bmp") Then
-                Dim myURLs1 As String = doclinks1.GetAttribute("src")
-                ListBox2.Items.Add(myURLs1)
+                ListBox2.Items.Add(doclinks1.GetAttribute("src"))
             End If
         Next
     End Sub
@@ -269,15 +264,15 @@ Public Class Information
                     ' is saved as Png and "cat.tiff" as Jpeg.
                     Dim theFormat As System.Drawing.Imaging.ImageFormat = System.Drawing.Imaging.ImageFormat.Jpeg
                     ' Get selected format
-                    If (saveImageDlg.FileName.ToString.ToUpper.EndsWith("JPG")) Then
+                    If (saveImageDlg.FileName.ToUpper.EndsWith("JPG")) Then
                         theFormat = System.Drawing.Imaging.ImageFormat.Jpeg
-                    ElseIf (saveImageDlg.FileName.ToString.ToUpper.EndsWith("BMP")) Then
+                    ElseIf (saveImageDlg.FileName.ToUpper.EndsWith("BMP")) Then
                         theFormat = System.Drawing.Imaging.ImageFormat.Bmp
-                    ElseIf (saveImageDlg.FileName.ToString.ToUpper.EndsWith("PNG")) Then
+                    ElseIf (saveImageDlg.FileName.ToUpper.EndsWith("PNG")) Then
                         theFormat = System.Drawing.Imaging.ImageFormat.Png
-                    ElseIf (saveImageDlg.FileName.ToString.ToUpper.EndsWith("GIF")) Then
+                    ElseIf (saveImageDlg.FileName.ToUpper.EndsWith("GIF")) Then
                         theFormat = System.Drawing.Imaging.ImageFormat.Gif
-                    ElseIf (saveImageDlg.FileName.ToString.ToUpper.EndsWith("ICO")) Then
+                    ElseIf (saveImageDlg.FileName.ToUpper.EndsWith("ICO")) Then
                         ' There is no icon encoder, so the picture is written as PNG data behind a
                         ' one-image icon header, where a side of 256 pixels or more is stored as 0.
                         Dim picture As Image = Me.PictureBox2.Image, png As New System.IO.MemoryStream()
