@@ -1,24 +1,24 @@
 Public Class BlockUrls
-    Public capt = 0
-    Public a
-    Public b
+    Public Dragging = 0
+    Public GrabX
+    Public GrabY
     Private Sub PictureBox3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseDown
         ' Grab point inside PictureBox3. Grabbing at (10,5) and moving to (14,5) shifts the form 4
         ' pixels right.
-        a = e.X()
-        b = e.Y()
-        capt = 1
+        GrabX = e.X()
+        GrabY = e.Y()
+        Dragging = 1
     End Sub
 
     Private Sub PictureBox3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseMove
-        If capt = 1 Then
-            Me.Location = New Point(Me.Location.X + (e.X - a), Me.Location.Y + (e.Y - b))
+        If Dragging = 1 Then
+            Me.Location = New Point(Me.Location.X + (e.X - GrabX), Me.Location.Y + (e.Y - GrabY))
         End If
     End Sub
 
     Private Sub PictureBox3_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseUp
-        Me.Location = New Point(Me.Location.X + (e.X - a), Me.Location.Y + (e.Y - b))
-        capt = 0
+        Me.Location = New Point(Me.Location.X + (e.X - GrabX), Me.Location.Y + (e.Y - GrabY))
+        Dragging = 0
     End Sub
     
     Private Sub AreonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AreonButton1.Click

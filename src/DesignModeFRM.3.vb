@@ -420,22 +420,22 @@ Partial Public Class DesignModeFRM
 
     End Sub
     Private Sub Panel2_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel2.MouseDown
-        ' a and b hold the grab point inside Panel2. Because the panel moves with the form, later
+        ' GrabX and GrabY hold the grab point inside Panel2. Because the panel moves with the form, later
         ' mouse positions stay relative to that same point.
-        a = e.X
-        b = e.Y
-        capt = 1
+        GrabX = e.X
+        GrabY = e.Y
+        Dragging = 1
     End Sub
     Private Sub Panel2_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel2.MouseMove
-        If capt = 1 Then
+        If Dragging = 1 Then
             ' For example, a grab at (10,5) and a move to (30,8) shift the form by (20,3).
-            Me.Location = New Point(Location.X + (e.X - a), Location.Y + (e.Y - b))
+            Me.Location = New Point(Location.X + (e.X - GrabX), Location.Y + (e.Y - GrabY))
         End If
     End Sub
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel2.MouseUp
         ' The final offset is applied once more on release, then dragging stops.
-        Me.Location = New Point(Location.X + (e.X - a), Location.Y + (e.Y - b))
-        capt = 0
+        Me.Location = New Point(Location.X + (e.X - GrabX), Location.Y + (e.Y - GrabY))
+        Dragging = 0
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         cls = True

@@ -62,12 +62,12 @@ Partial Public Class DesignModeFRM
     Dim FntDlg2 As New FontDialog()
     Dim FntDlg3 As New FontDialog()
     ''' <summary>
-    ''' These fields have no As clause, and type inference does not apply to fields, so capt, a and
-    ''' b are all Object. capt starts as a boxed Integer 0 while a and b start as Nothing. Any
-    ''' arithmetic or comparison on them is late bound, which needs Option Strict Off in this file.
-    ''' An Object that is still Nothing takes part in arithmetic as zero.
+    ''' These fields have no As clause, and type inference does not apply to fields, so Dragging,
+    ''' GrabX and GrabY are all Object. Dragging starts as a boxed Integer 0 while GrabX and GrabY
+    ''' start as Nothing. Any arithmetic or comparison on them is late bound, which needs Option
+    ''' Strict Off in this file. An Object that is still Nothing takes part in arithmetic as zero.
     ''' </summary>
-    Public capt = 0, a, b
+    Public Dragging = 0, GrabX, GrabY
 #End Region
 
     ''' <summary>

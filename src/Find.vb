@@ -1,31 +1,31 @@
 Public Class Find
 
-    Public capt = 0
-    Public a
-    Public b
+    Public Dragging = 0
+    Public GrabX
+    Public GrabY
 
     Private Sub PictureBox3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseDown
-        'memorize coordinates of the point on the form where user had pressed the mouse pointer and set capt variable to 1
-        a = e.X
-        b = e.Y
-        capt = 1
+        'memorize coordinates of the point on the form where user had pressed the mouse pointer and set Dragging to 1
+        GrabX = e.X
+        GrabY = e.Y
+        Dragging = 1
     End Sub
 
     Private Sub PictureBox3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseMove
         'change the top and left properties of the form
         ' according to the mouse's position to show
         ' the form in its proper location
-        If capt = 1 Then
+        If Dragging = 1 Then
             ' The event coordinates are relative to the moving form, so the offset from the press
             ' point moves it. A press at (10,5) and a move to (14,7) shift it 4 right and 2 down.
-            Me.Location = New Point(Me.Location.X + (e.X - a), Me.Location.Y + (e.Y - b))
+            Me.Location = New Point(Me.Location.X + (e.X - GrabX), Me.Location.Y + (e.Y - GrabY))
         End If
     End Sub
 
     Private Sub PictureBox3_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseUp
-        'on mouse up, if user releases the mouse button, set the capt to 0
-        Me.Location = New Point(Me.Location.X + (e.X - a), Me.Location.Y + (e.Y - b))
-        capt = 0
+        'on mouse up, if user releases the mouse button, set Dragging to 0
+        Me.Location = New Point(Me.Location.X + (e.X - GrabX), Me.Location.Y + (e.Y - GrabY))
+        Dragging = 0
     End Sub
 
     Sub HighlightSearch()

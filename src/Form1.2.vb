@@ -78,7 +78,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Public capt = 0
+    Public Dragging = 0
     Public ClearCacheCheck As Boolean = False
     Public ClearCookiesCheck As Boolean = False
     Public PrivateModeEnabled As Boolean = False

@@ -807,18 +807,18 @@ Partial Public Class Form1
 
     'Window drag by the empty strip beside the tabs (as BlockUrls does)
     Private Sub PictureBox12_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox12.MouseDown
-        a = e.X()
-        b = e.Y()
-        capt = 1
+        GrabX = e.X()
+        GrabY = e.Y()
+        Dragging = 1
     End Sub
     Private Sub PictureBox12_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox12.MouseMove
-        If capt = 1 Then
-            Me.Location = New Point(Me.Location.X + (e.X - a), Me.Location.Y + (e.Y - b))
+        If Dragging = 1 Then
+            Me.Location = New Point(Me.Location.X + (e.X - GrabX), Me.Location.Y + (e.Y - GrabY))
         End If
     End Sub
     Private Sub PictureBox12_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox12.MouseUp
-        Me.Location = New Point(Me.Location.X + (e.X - a), Me.Location.Y + (e.Y - b))
-        capt = 0
+        Me.Location = New Point(Me.Location.X + (e.X - GrabX), Me.Location.Y + (e.Y - GrabY))
+        Dragging = 0
     End Sub
 #End Region
 

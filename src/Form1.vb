@@ -111,8 +111,8 @@ Partial Public Class Form1
     ''' Without WithEvents, Handles clauses can't bind to this item, so its events need AddHandler.
     ''' </summary>
     Private HistoryItem As MetroTileItem
-    Public a As Object
-    Public b As Object
+    Public GrabX As Object
+    Public GrabY As Object
 
 
     Public ThemeName As String

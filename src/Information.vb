@@ -3,10 +3,10 @@ Imports MelreRia.Priletix.Controls
 Public Class Information
 
     ''' <summary>
-    ''' capt is 1 while the title bar is being dragged and 0 otherwise.
+    ''' Dragging is 1 while the title bar is being dragged and 0 otherwise.
     ''' </summary>
-    Public capt = 0
-    Public a, b
+    Public Dragging = 0
+    Public GrabX, GrabY
 
     Public Sub New()
         InitializeComponent()
@@ -154,21 +154,21 @@ Public Class Information
     End Sub
 
     Private Sub PictureBox3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseDown
-        ' a and b hold the grab point inside PictureBox3. Grabbing at (10,5) and moving to (14,8)
-        ' shifts the form by (4,3).
-        a = e.X
-        b = e.Y
-        capt = 1
+        ' GrabX and GrabY hold the grab point inside PictureBox3. Grabbing at (10,5) and moving to
+        ' (14,8) shifts the form by (4,3).
+        GrabX = e.X
+        GrabY = e.Y
+        Dragging = 1
     End Sub
 
     Private Sub PictureBox3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseMove
-        If capt = 1 Then Me.Location = New Point(Me.Location.X + e.X - a, Me.Location.Y + e.Y - b)
+        If Dragging = 1 Then Me.Location = New Point(Me.Location.X + e.X - GrabX, Me.Location.Y + e.Y - GrabY)
     End Sub
 
     Private Sub PictureBox3_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseUp
-        ' Applies one last shift on release, even if no MouseDown set a and b.
-        Me.Location = New Point(Me.Location.X + e.X - a, Me.Location.Y + e.Y - b)
-        capt = 0
+        ' Applies one last shift on release, even if no MouseDown set GrabX and GrabY.
+        Me.Location = New Point(Me.Location.X + e.X - GrabX, Me.Location.Y + e.Y - GrabY)
+        Dragging = 0
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
