@@ -20,12 +20,9 @@ Partial Public Class NewTab
                 ' Each panel address moves Form1.Button2 right by 190, and shifts PictureBox12
                 ' right by 190 while shrinking it by 190. The right edge of PictureBox12 stays
                 ' put: width 600 at X 100 becomes width 410 at X 290, and both end at 700.
-                Dim X As Integer = (Form1.Button2.Location.X + 190)
-                Form1.Button2.Location = New System.Drawing.Point(X, Form1.Button2.Location.Y)
-                Dim XBMP1 As Integer = (Form1.PictureBox12.Size.Width - 190)
-                Form1.PictureBox12.Size = New System.Drawing.Size(XBMP1, Form1.PictureBox12.Size.Height)
-                Dim XBMP As Integer = (Form1.PictureBox12.Location.X + 190)
-                Form1.PictureBox12.Location = New System.Drawing.Point(XBMP, Form1.PictureBox12.Location.Y)
+                Form1.Button2.Location = New System.Drawing.Point(Form1.Button2.Location.X + 190, Form1.Button2.Location.Y)
+                Form1.PictureBox12.Size = New System.Drawing.Size(Form1.PictureBox12.Size.Width - 190, Form1.PictureBox12.Size.Height)
+                Form1.PictureBox12.Location = New System.Drawing.Point(Form1.PictureBox12.Location.X + 190, Form1.PictureBox12.Location.Y)
                 Form1.Button12.BackColor = Color.WhiteSmoke
                 Form1.SettingsTab.Visible = True
                 Form1.Animator1.Show(Form1.PictureBox1)
@@ -41,12 +38,9 @@ Partial Public Class NewTab
         End If
         If WebControlMAINLB.Source.ToString = "http://vendor.example/lbnewtab.html#BookmarkShow" Then
             If Form1.SettingsTab.Visible = False Then
-                Dim X As Integer = (Form1.Button2.Location.X + 190)
-                Form1.Button2.Location = New System.Drawing.Point(X, Form1.Button2.Location.Y)
-                Dim XBMP1 As Integer = (Form1.PictureBox12.Size.Width - 190)
-                Form1.PictureBox12.Size = New System.Drawing.Size(XBMP1, Form1.PictureBox12.Size.Height)
-                Dim XBMP As Integer = (Form1.PictureBox12.Location.X + 190)
-                Form1.PictureBox12.Location = New System.Drawing.Point(XBMP, Form1.PictureBox12.Location.Y)
+                Form1.Button2.Location = New System.Drawing.Point(Form1.Button2.Location.X + 190, Form1.Button2.Location.Y)
+                Form1.PictureBox12.Size = New System.Drawing.Size(Form1.PictureBox12.Size.Width - 190, Form1.PictureBox12.Size.Height)
+                Form1.PictureBox12.Location = New System.Drawing.Point(Form1.PictureBox12.Location.X + 190, Form1.PictureBox12.Location.Y)
                 Form1.SettingsTab.Visible = True
                 Form1.Animator1.Show(Form1.PictureBox1)
                 Form1.TabControl1.SelectedTab = Form1.BookmarksTabItem
@@ -59,12 +53,9 @@ Partial Public Class NewTab
         End If
         If WebControlMAINLB.Source.ToString = "http://vendor.example/lbnewtab.html#SettingsShow" Then
             If Form1.SettingsTab.Visible = False Then
-                Dim X As Integer = (Form1.Button2.Location.X + 190)
-                Form1.Button2.Location = New System.Drawing.Point(X, Form1.Button2.Location.Y)
-                Dim XBMP1 As Integer = (Form1.PictureBox12.Size.Width - 190)
-                Form1.PictureBox12.Size = New System.Drawing.Size(XBMP1, Form1.PictureBox12.Size.Height)
-                Dim XBMP As Integer = (Form1.PictureBox12.Location.X + 190)
-                Form1.PictureBox12.Location = New System.Drawing.Point(XBMP, Form1.PictureBox12.Location.Y)
+                Form1.Button2.Location = New System.Drawing.Point(Form1.Button2.Location.X + 190, Form1.Button2.Location.Y)
+                Form1.PictureBox12.Size = New System.Drawing.Size(Form1.PictureBox12.Size.Width - 190, Form1.PictureBox12.Size.Height)
+                Form1.PictureBox12.Location = New System.Drawing.Point(Form1.PictureBox12.Location.X + 190, Form1.PictureBox12.Location.Y)
                 Form1.SettingsTab.Visible = True
                 Form1.Animator1.Show(Form1.PictureBox1)
                 Form1.TabControl1.SelectedTab = Form1.SettingsTabItem
@@ -355,12 +346,9 @@ Partial Public Class NewTab
         ' This is the same 190 shift as the settings addresses, but it is gated on FeedbackTab
         ' instead. The two tabs stack their offsets independently.
         If Form1.FeedbackTab.Visible = False Then
-            Dim X As Integer = (Form1.Button2.Location.X + 190)
-            Form1.Button2.Location = New System.Drawing.Point(X, Form1.Button2.Location.Y)
-            Dim XBMP1 As Integer = (Form1.PictureBox12.Size.Width - 190)
-            Form1.PictureBox12.Size = New System.Drawing.Size(XBMP1, Form1.PictureBox12.Size.Height)
-            Dim XBMP As Integer = (Form1.PictureBox12.Location.X + 190)
-            Form1.PictureBox12.Location = New System.Drawing.Point(XBMP, Form1.PictureBox12.Location.Y)
+            Form1.Button2.Location = New System.Drawing.Point(Form1.Button2.Location.X + 190, Form1.Button2.Location.Y)
+            Form1.PictureBox12.Size = New System.Drawing.Size(Form1.PictureBox12.Size.Width - 190, Form1.PictureBox12.Size.Height)
+            Form1.PictureBox12.Location = New System.Drawing.Point(Form1.PictureBox12.Location.X + 190, Form1.PictureBox12.Location.Y)
             Form1.FeedbackTab.Visible = True
             Form1.SuperTabControl1.SelectedTab = Form1.FeedbackTab
         Else

@@ -375,13 +375,9 @@ Partial Public Class NewTab
 			' repeated clicks do not shift it again. Button2 moves right by 190. PictureBox12
 			' shrinks by 190 and moves right by 190, so its right edge stays fixed: X 300 and
 			' width 400 become X 490 and width 210, with the right edge at 700 both times.
-			Dim buttonX As Integer = Form1.Button2.Location.X + 190
-			Form1.Button2.Location = New System.Drawing.Point(buttonX, Form1.Button2.Location.Y)
-			Dim width As Integer = Form1.PictureBox12.Size.Width - 190
-			Form1.PictureBox12.Size = New System.Drawing.Size(width, Form1.PictureBox12.Size.Height)
-			Dim pictureX As Integer
-			pictureX = Form1.PictureBox12.Location.X + 190
-			Form1.PictureBox12.Location = New System.Drawing.Point(pictureX, Form1.PictureBox12.Location.Y)
+			Form1.Button2.Location = New System.Drawing.Point(Form1.Button2.Location.X + 190, Form1.Button2.Location.Y)
+			Form1.PictureBox12.Size = New System.Drawing.Size(Form1.PictureBox12.Size.Width - 190, Form1.PictureBox12.Size.Height)
+			Form1.PictureBox12.Location = New System.Drawing.Point(Form1.PictureBox12.Location.X + 190, Form1.PictureBox12.Location.Y)
 			Form1.SettingsTab.Visible = True
 			Form1.Animator1.Show(Form1.PictureBox1)
 			Form1.TabControl1.SelectedTab = Form1.HistoryTabItem
@@ -402,13 +398,9 @@ Partial Public Class NewTab
 		If Form1.SettingsTab.Visible = False Then
 			' Same one-time shift as ButtonItem1, then the appearance page is selected instead of
 			' history.
-			Dim buttonX As Integer = Form1.Button2.Location.X + 190
-			Form1.Button2.Location = New System.Drawing.Point(buttonX, Form1.Button2.Location.Y)
-			Dim width As Integer = Form1.PictureBox12.Size.Width - 190
-			Form1.PictureBox12.Size = New System.Drawing.Size(width, Form1.PictureBox12.Size.Height)
-			Dim pictureX As Integer
-			pictureX = Form1.PictureBox12.Location.X + 190
-			Form1.PictureBox12.Location = New System.Drawing.Point(pictureX, Form1.PictureBox12.Location.Y)
+			Form1.Button2.Location = New System.Drawing.Point(Form1.Button2.Location.X + 190, Form1.Button2.Location.Y)
+			Form1.PictureBox12.Size = New System.Drawing.Size(Form1.PictureBox12.Size.Width - 190, Form1.PictureBox12.Size.Height)
+			Form1.PictureBox12.Location = New System.Drawing.Point(Form1.PictureBox12.Location.X + 190, Form1.PictureBox12.Location.Y)
 			Form1.SettingsTab.Visible = True
 			Form1.Animator1.Show(Form1.PictureBox1)
 			Form1.TabControl1.SelectedTab = Form1.AppearanceTabItem

@@ -349,12 +349,9 @@ Partial Public Class NewTab
             ' Turning private mode on moves Button2 190 pixels right. It also moves PictureBox12's
             ' left edge 190 pixels right while shrinking its width by 190, so its right edge stays
             ' put: X=100, W=500 becomes X=290, W=310, still ending at 600.
-            Dim buttonX As Integer = (Form1.Button2.Location.X + 190)
-            Form1.Button2.Location = New Point((buttonX), Form1.Button2.Location.Y)
-            Dim width As Integer = Form1.PictureBox12.Size.Width - 190
-            Form1.PictureBox12.Size = (New System.Drawing.Size((width), Form1.PictureBox12.Size.Height))
-            Dim pictureX = Form1.PictureBox12.Location.X + 190
-            Form1.PictureBox12.Location = New Point(pictureX, Form1.PictureBox12.Location.Y)
+            Form1.Button2.Location = New Point(Form1.Button2.Location.X + 190, Form1.Button2.Location.Y)
+            Form1.PictureBox12.Size = New System.Drawing.Size(Form1.PictureBox12.Size.Width - 190, Form1.PictureBox12.Size.Height)
+            Form1.PictureBox12.Location = New Point(Form1.PictureBox12.Location.X + 190, Form1.PictureBox12.Location.Y)
             Form1.PrivateModeLabel.Visible = True
             Form1.PrivateModeEnabled = True
             ButtonItem14.Checked = True
@@ -363,12 +360,9 @@ Partial Public Class NewTab
                 ' The off branch applies the same 190 in reverse. The two branches must keep equal
                 ' offsets, or each on/off cycle leaves the controls shifted. ButtonItem14.Checked
                 ' is the only record of which layout is in place.
-                Dim buttonX As Integer = (Form1.Button2.Location.X - 190)
-                Form1.Button2.Location = New Point((buttonX), Form1.Button2.Location.Y)
-                Dim width As Integer = Form1.PictureBox12.Size.Width + 190
-                Form1.PictureBox12.Size = (New System.Drawing.Size((width), Form1.PictureBox12.Size.Height))
-                Dim pictureX = Form1.PictureBox12.Location.X - 190
-                Form1.PictureBox12.Location = New Point(pictureX, Form1.PictureBox12.Location.Y)
+                Form1.Button2.Location = New Point(Form1.Button2.Location.X - 190, Form1.Button2.Location.Y)
+                Form1.PictureBox12.Size = New System.Drawing.Size(Form1.PictureBox12.Size.Width + 190, Form1.PictureBox12.Size.Height)
+                Form1.PictureBox12.Location = New Point(Form1.PictureBox12.Location.X - 190, Form1.PictureBox12.Location.Y)
                 Form1.PrivateModeLabel.Visible = False
                 Form1.PrivateModeEnabled = False
                 ButtonItem14.Checked = False

@@ -62,12 +62,9 @@ Partial Public Class NewTab
             ' shrinks by 190, so its right edge stays put. For example, X 100 and width 500 become
             ' X 290 and width 310, with the edge still at 600. This runs only while SettingsTab is
             ' hidden, because a second run would shift everything again.
-            Dim point As Integer = Form1.Button2.Location.X + 190
-            Form1.Button2.Location = New Point(point, Form1.Button2.Location.Y)
-            Dim width As Integer = Form1.PictureBox12.Size.Width - 190
-            Form1.PictureBox12.Size = New Size(width, Form1.PictureBox12.Size.Height)
-            Dim locx As Integer = Form1.PictureBox12.Location.X + 190
-            Form1.PictureBox12.Location = New Point(locx, Form1.PictureBox12.Location.Y)
+            Form1.Button2.Location = New Point(Form1.Button2.Location.X + 190, Form1.Button2.Location.Y)
+            Form1.PictureBox12.Size = New Size(Form1.PictureBox12.Size.Width - 190, Form1.PictureBox12.Size.Height)
+            Form1.PictureBox12.Location = New Point(Form1.PictureBox12.Location.X + 190, Form1.PictureBox12.Location.Y)
             Form1.SettingsTab.Visible = True
 
             Form1.Animator1.Show(Form1.PictureBox1)
@@ -168,12 +165,9 @@ Partial Public Class NewTab
     Private Sub ShowADDONSstore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         'addons store button
         If Form1.SettingsTab.Visible = False Then
-            Dim point As Integer = Form1.Button2.Location.X + 190
-            Form1.Button2.Location = New Point(point, Form1.Button2.Location.Y)
-            Dim width As Integer = Form1.PictureBox12.Size.Width - 190
-            Form1.PictureBox12.Size = New Size(width, Form1.PictureBox12.Size.Height)
-            Dim locx As Integer = Form1.PictureBox12.Location.X + 190
-            Form1.PictureBox12.Location = New Point(locx, Form1.PictureBox12.Location.Y)
+            Form1.Button2.Location = New Point(Form1.Button2.Location.X + 190, Form1.Button2.Location.Y)
+            Form1.PictureBox12.Size = New Size(Form1.PictureBox12.Size.Width - 190, Form1.PictureBox12.Size.Height)
+            Form1.PictureBox12.Location = New Point(Form1.PictureBox12.Location.X + 190, Form1.PictureBox12.Location.Y)
             ' Only this path highlights Button12.
             Form1.Button12.BackColor = Color.WhiteSmoke
             Form1.SettingsTab.Visible = True
@@ -264,12 +258,9 @@ Partial Public Class NewTab
 
     Private Sub ButtonItem41_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem41.Click
         If Form1.SettingsTab.Visible = False Then
-            Dim point As Integer = Form1.Button2.Location.X + 190
-            Form1.Button2.Location = New Point(point, Form1.Button2.Location.Y)
-            Dim width As Integer = Form1.PictureBox12.Size.Width - 190
-            Form1.PictureBox12.Size = New Size(width, Form1.PictureBox12.Size.Height)
-            Dim locx As Integer = Form1.PictureBox12.Location.X + 190
-            Form1.PictureBox12.Location = New Point(locx, Form1.PictureBox12.Location.Y)
+            Form1.Button2.Location = New Point(Form1.Button2.Location.X + 190, Form1.Button2.Location.Y)
+            Form1.PictureBox12.Size = New Size(Form1.PictureBox12.Size.Width - 190, Form1.PictureBox12.Size.Height)
+            Form1.PictureBox12.Location = New Point(Form1.PictureBox12.Location.X + 190, Form1.PictureBox12.Location.Y)
             Form1.SettingsTab.Visible = True
             Form1.Animator1.Show(Form1.PictureBox1)
             Form1.TabControl1.SelectedTab = Form1.AddonsTabItem
