@@ -20,7 +20,7 @@ Partial Public Class Form1
     ''' Handles all three taskbar buttons and tells them apart by tooltip text, so these strings
     ''' must stay identical to the captions passed to Btn1, Btn2 and Btn3 above.
     ''' </summary>
-    Public Sub Btn1_Click(ByVal sender As Object, ByVal e As Microsoft.WindowsAPICodePack.Taskbar.ThumbnailButtonClickedEventArgs)
+    Public Sub ThumbnailButton_Click(ByVal sender As Object, ByVal e As Microsoft.WindowsAPICodePack.Taskbar.ThumbnailButtonClickedEventArgs)
 
         If e.ThumbnailButton.Tooltip = "Add Tab" Then
             NewTabClick()

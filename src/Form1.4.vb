@@ -32,14 +32,14 @@ Partial Public Class Form1
         ElseIf My.Computer.FileSystem.DirectoryExists("C:\MelreRia\Themes") = False Then
             My.Computer.FileSystem.CreateDirectory("C:\MelreRia\Themes")
         End If
-        AddHandler Btn1.Click, AddressOf Btn1_Click
-        AddHandler Btn2.Click, AddressOf Btn1_Click
-        AddHandler Btn3.Click, AddressOf Btn1_Click
+        AddHandler Btn1.Click, AddressOf ThumbnailButton_Click
+        AddHandler Btn2.Click, AddressOf ThumbnailButton_Click
+        AddHandler Btn3.Click, AddressOf ThumbnailButton_Click
         AddHandler WebCore.Download, AddressOf WebbrowserAddOnDownload_Begin
         AddHandler DownloaderClient.DownloadFileCompleted, AddressOf DownloaderClient_DownloadFileCompleted
         AddHandler DownloaderClient.DownloadProgressChanged, AddressOf DownloadProgressChanged
         ' Reading Me.Handle here forces the window handle to exist before the thumbnail buttons
-        ' are attached. All three buttons share Btn1_Click.
+        ' are attached. All three buttons share ThumbnailButton_Click.
         TaskbarManager.Instance.ThumbnailToolBars.AddButtons(Me.Handle, Btn1, Btn2, Btn3)
         ComboBoxEx1.LoadFonts()
 
